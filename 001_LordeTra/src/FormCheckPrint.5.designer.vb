@@ -1,0 +1,4 @@
+Partial Class FormCheckPrint
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class formOverrides
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabFed As System.Windows.Forms.TabPage
+    Friend WithEvents TabState As System.Windows.Forms.TabPage
+    Friend WithEvents TabMedi As System.Windows.Forms.TabPage
+    Friend WithEvents TabSS As System.Windows.Forms.TabPage
+    Friend WithEvents TabOther1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabOther2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabOther3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabOther4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPreTax1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPreTax2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPreTax3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPreTax4 As System.Windows.Forms.TabPage
+    Friend WithEvents rdoFedAutomatic As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoFedPerc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoFedFixed As System.Windows.Forms.RadioButton
+    Friend WithEvents txtFedPerc As System.Windows.Forms.TextBox
+    Friend WithEvents txtFedFixed As System.Windows.Forms.TextBox
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents txtMediPerc As System.Windows.Forms.TextBox
+    Friend WithEvents txtMediFixed As System.Windows.Forms.TextBox
+    Friend WithEvents rdoMediPerc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoMediFixed As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoMediAutomatic As System.Windows.Forms.RadioButton
+    Friend WithEvents txtSSPerc As System.Windows.Forms.TextBox
+    Friend WithEvents txtSSFixed As System.Windows.Forms.TextBox
+    Friend WithEvents rdoSSPerc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoSSFixed As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoSSAutomatic As System.Windows.Forms.RadioButton
+    Friend WithEvents txtD1Perc As System.Windows.Forms.TextBox
+    Friend WithEvents txtD1Fixed As System.Windows.Forms.TextBox
+    Friend WithEvents rdoD1Perc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoD1Fixed As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtD1Title As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtD2Title As System.Windows.Forms.TextBox
+    Friend WithEvents txtD2Perc As System.Windows.Forms.TextBox
+    Friend WithEvents txtD2Fixed As System.Windows.Forms.TextBox
+    Friend WithEvents rdoD2Perc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoD2Fixed As System.Windows.Forms.RadioButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtD3Title As System.Windows.Forms.TextBox
+    Friend WithEvents txtD3Perc As System.Windows.Forms.TextBox
+    Friend WithEvents txtD3Fixed As System.Windows.Forms.TextBox
+    Friend WithEvents rdoD3Perc As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoD3Fixed As System.Windows.Forms.RadioButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtD4Title As System.Windows.Forms.TextBox
+    Friend WithEvents txtD4Perc As System.Windows.Forms.TextBox
+End Class

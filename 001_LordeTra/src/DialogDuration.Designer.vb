@@ -58,7 +58,6 @@ Partial Class DialogDuration
         'rdioYear
         '
         Me.rdioYear.AutoSize = True
-        Me.rdioYear.Checked = True
         Me.rdioYear.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.rdioYear.Location = New System.Drawing.Point(35, 0)
         Me.rdioYear.Name = "rdioYear"
@@ -66,6 +65,7 @@ Partial Class DialogDuration
         Me.rdioYear.TabIndex = 1
         Me.rdioYear.TabStop = True
         Me.rdioYear.Text = "Year"
+        Me.rdioYear.Checked = True
         Me.rdioYear.UseVisualStyleBackColor = True
         '
         'rdio4thQTR

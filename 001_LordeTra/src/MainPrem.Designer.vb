@@ -512,7 +512,7 @@ Partial Friend Class MainPrem
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnNewEmp, Me.Separator1, Me.btnDeleteEmp, Me.btnEmpDetail, Me.btnEmpSettings, Me.btnEmpDocs, Me.btnEnableEmpPictures})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnNewEmp, Me.Separator1, Me.btnDeleteEmp, Me.btnEmpDetail, Me.btnEmpSettings, Me.btnEmpDocs, Me.btnEnableEmpPictures, Me.ToolStripButton1, Me.HelpToolStripButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System

@@ -252,6 +252,9 @@ Friend Class MainPrem
             ReportError("MainPrem PrintButton line: " & Erl() & " ", ex)
         End Try
     End Sub
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        PrintMainScreen()
+    End Sub
     Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
         ActiveControl = Me.ToolStrip1
     End Sub
@@ -278,7 +281,7 @@ Friend Class MainPrem
             DetailForm = New EmployeeDetail(False, Me.EmployeesBindingSource, Me.EmployeesTableAdapter)
             strOldEmpName = Me.EmployeesBindingSource.Current.Item("FormattedName")
             'get the old path
-            strRootPath = Application.CommonAppDataPath & "\"
+            strRootPath = Application.CommonAppDataPath & "/"
             strOldPath = strRootPath & strOldEmpName
             'Show Details
             DetailForm.ShowDialog()
@@ -302,7 +305,7 @@ Friend Class MainPrem
                         dirNewEmp.Create()
                         If Not IsNothing(arrEmpFiles) Then
                             For Each fNextFile In arrEmpFiles
-                                fNextFile.MoveTo(dirNewEmp.FullName & "\" & fNextFile.Name)
+                                fNextFile.MoveTo(dirNewEmp.FullName & "/" & fNextFile.Name)
                             Next
                             dirEmp.Delete()
                         End If

@@ -230,4 +230,485 @@ Partial Public Class PayChecksPrem
         End Try
     End Sub
 
+    Private ReadOnly Durations() As String = {"Year", "1st Quarter", "2nd Quarter", "3rd Quarter", "4th Quarter"}
+
+    Private Sub PayChecksPrem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
+            Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
+            Me.Forms941TableAdapter.Fill(Me.LordeTraDataSet.Forms941)
+            EmployeesBindingSource.Sort = "FormattedName"
+            ShowDeductionTitles()
+            lblSutaCap.Text = Format(My.Settings.SutaCap, "#,##0")
+            btnYear.Text = Year(Today)
+            btnDuration.Text = "Year"
+            SetQtrToShow()
+            Loaded = True
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem Load line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The deduction titles are the defaults' (formOverrides), read again whenever the screen is
+    ''' activated.
+    ''' </summary>
+    Private Sub ShowDeductionTitles() Handles Me.Activated
+        lblDed1.Text = My.Settings.DD1Title
+        lblDed2.Text = My.Settings.DD2Title
+        lblDed3.Text = My.Settings.DD3Title
+        lblDed4.Text = My.Settings.DD4Title
+        lblPDed1.Text = My.Settings.PD1Title
+        lblPDed2.Text = My.Settings.PD2Title
+        lblPDed3.Text = My.Settings.PD3Title
+        lblPDed4.Text = My.Settings.PD4Title
+    End Sub
+
+    ''' <summary>
+    ''' The year shown and its span: the whole year, or the quarter chosen.
+    ''' </summary>
+    Private Sub SetQtrToShow()
+        Dim Qtr As Integer = Array.IndexOf(Durations, btnDuration.Text)
+        QtrToShow.curYear = CInt(btnYear.Text)
+        If Qtr < 1 Then
+            QtrToShow.StartDate = DateSerial(QtrToShow.curYear, 1, 1)
+            QtrToShow.EndDate = DateSerial(QtrToShow.curYear + 1, 1, 1)
+        Else
+            QtrToShow.StartDate = DateSerial(QtrToShow.curYear, Qtr * 3 - 2, 1)
+            QtrToShow.EndDate = QtrToShow.StartDate.AddMonths(3)
+        End If
+        btn941.Enabled = Qtr > 0
+    End Sub
+
+    Private Function PeriodFilter() As String
+        Return " And CurYear=" & QtrToShow.curYear & _
+            " And PayPeriodEnding >= #" & QtrToShow.StartDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#" & _
+            " And PayPeriodEnding < #" & QtrToShow.EndDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+    End Function
+
+    Private Sub EmployeesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeesBindingSource.CurrentChanged
+        ShowEmployee()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen employee's checks of the year and duration shown with the employee's
+    ''' totals, then the monthly and company totals.
+    ''' </summary>
+    Private Sub ShowEmployee()
+        Try
+            If Not Loaded Then Exit Sub
+            Dim Emp As DataRowView = EmployeesBindingSource.Current
+            WagesBindingSource.Filter = "EmpID=" & IIf(Emp Is Nothing, 0, Emp("RecID")) & PeriodFilter()
+            WagesBindingSource.Sort = "PayPeriodEnding"
+
+            YTDHours = 0 : YTDOvertimeHours = 0 : YTDGross = 0 : YTDFed = 0 : YTDTips = 0 : YTDSS = 0
+            YTDMedicare = 0 : YTDStateTax = 0 : YTDNet = 0 : YTDAEIC = 0
+            ytdDD1 = 0 : ytdDD2 = 0 : ytdDD3 = 0 : ytdDD4 = 0 : ytdPD1 = 0 : ytdPD2 = 0 : ytdPD3 = 0 : ytdPD4 = 0
+            ytdFedTaxable = 0 : ytdSSMedTaxable = 0 : ytdStateTaxable = 0
+            For Each Check As DataRowView In WagesBindingSource
+                YTDHours += Nz(Check("Hours"))
+                YTDOvertimeHours += Nz(Check("OvertimeHours"))
+                YTDGross += Nz(Check("Gross"))
+                YTDFed += Nz(Check("Fed"))
+                YTDTips += Nz(Check("Tips"))
+                YTDSS += Nz(Check("SS"))
+                YTDMedicare += Nz(Check("Medicare"))
+                YTDStateTax += Nz(Check("StateTax"))
+                YTDNet += Nz(Check("Net"))
+                YTDAEIC += Nz(Check("AEIC"))
+                ytdDD1 += Nz(Check("DD1"))
+                ytdDD2 += Nz(Check("DD2"))
+                ytdDD3 += Nz(Check("DD3"))
+                ytdDD4 += Nz(Check("DD4"))
+                ytdPD1 += Nz(Check("PD1"))
+                ytdPD2 += Nz(Check("PD2"))
+                ytdPD3 += Nz(Check("PD3"))
+                ytdPD4 += Nz(Check("PD4"))
+                ytdFedTaxable += Nz(Check("FedTaxable"))
+                ytdSSMedTaxable += Nz(Check("SSMedTaxable"))
+                ytdStateTaxable += Nz(Check("StateTaxable"))
+            Next
+            lblYTDHours.Text = FormatNumber(YTDHours, 2)
+            lblYTDOvertimeHours.Text = FormatNumber(YTDOvertimeHours, 2)
+            lblYTDGross.Text = FormatCurrency(YTDGross)
+            lblYTDFed.Text = FormatCurrency(YTDFed)
+            lblYTDSS.Text = FormatCurrency(YTDSS)
+            lblYTDMedicare.Text = FormatCurrency(YTDMedicare)
+            lblYTDStateTax.Text = FormatCurrency(YTDStateTax)
+            lblYTDAEIC.Text = FormatCurrency(YTDAEIC)
+            lblYTDNet.Text = FormatCurrency(YTDNet)
+            lblYTDFedTaxable.Text = FormatCurrency(ytdFedTaxable)
+            lblYTDSSMedTaxable.Text = FormatCurrency(ytdSSMedTaxable)
+            lblYTDStateTaxable.Text = FormatCurrency(ytdStateTaxable)
+            lblYTDSS941.Text = FormatCurrency(YTDGross * My.Settings.SS941Multiplier)
+            lblYTDMed941.Text = FormatCurrency(YTDGross * My.Settings.Med941Multiplier)
+
+            GridPreTax.Rows.Clear()
+            GridOtherDeductions.Rows.Clear()
+            If Emp IsNot Nothing Then
+                If IsOn(Emp("P1Visible")) Then GridPreTax.Rows.Add(My.Settings.PD1Title, ytdPD1)
+                If IsOn(Emp("P2Visible")) Then GridPreTax.Rows.Add(My.Settings.PD2Title, ytdPD2)
+                If IsOn(Emp("P3Visible")) Then GridPreTax.Rows.Add(My.Settings.PD3Title, ytdPD3)
+                If IsOn(Emp("P4Visible")) Then GridPreTax.Rows.Add(My.Settings.PD4Title, ytdPD4)
+                If IsOn(Emp("D1Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD1Title, ytdDD1)
+                If IsOn(Emp("D2Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD2Title, ytdDD2)
+                If IsOn(Emp("D3Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD3Title, ytdDD3)
+                If IsOn(Emp("D4Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD4Title, ytdDD4)
+            End If
+
+            CurEmpMonthlyTotals()
+            FillListViewAll()
+            ShowCompanyTotals()
+        Catch ex As Exception
+            ReportError("PayChecksPrem ShowEmployee line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The company tab: the totals FillListViewAll gathered, with the hours and net of the same
+    ''' checks.
+    ''' </summary>
+    Private Sub ShowCompanyTotals()
+        Dim CoHours, CoOvertimeHours, CoNet As Double
+        For Each Check As DataRowView In New DataView(LordeTraDataSet.Wages, Mid(PeriodFilter(), 6), "", DataViewRowState.CurrentRows)
+            CoHours += Nz(Check("Hours"))
+            CoOvertimeHours += Nz(Check("OvertimeHours"))
+            CoNet += Nz(Check("Net"))
+        Next
+        lblCoHours.Text = FormatNumber(CoHours, 2)
+        lblCoOvertimeHours.Text = FormatNumber(CoOvertimeHours, 2)
+        lblCoGross.Text = FormatCurrency(curQtrTotals.Gross)
+        lblCoFed.Text = FormatCurrency(curQtrTotals.Fed)
+        lblCoSS.Text = FormatCurrency(curQtrTotals.SS)
+        lblCoMedicare.Text = FormatCurrency(curQtrTotals.Medicare)
+        lblCoStateTax.Text = FormatCurrency(curQtrTotals.StateTax)
+        lblcoAEIC.Text = FormatCurrency(curQtrTotals.AEIC)
+        lblcoNet.Text = FormatCurrency(CoNet)
+        lblCo941SS.Text = FormatCurrency(curQtrTotals.Gross * My.Settings.SS941Multiplier)
+        lblCo941Med.Text = FormatCurrency(curQtrTotals.Gross * My.Settings.Med941Multiplier)
+    End Sub
+
+    ''' <summary>
+    ''' While a check is edited only the check and its buttons can be used.
+    ''' </summary>
+    Private Sub EnableEditing(ByVal Editing As Boolean)
+        grpCheck.Enabled = Editing
+        ToolStripSave.Visible = Editing
+        btnSave.Enabled = False
+        WagesToolStrip.Enabled = Not Editing
+        ComboBox1.Enabled = Not Editing
+        TabControl1.Enabled = Not Editing
+        If Not Editing Then lblStateTaxMsg.Text = ""
+    End Sub
+
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        Try
+            Dim Emp As DataRowView = EmployeesBindingSource.Current
+            If Emp Is Nothing Then
+                MessageBox.Show("Add an employee first.", "New Paycheck", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            Dim Check As DataRowView = WagesBindingSource.AddNew()
+            Check("EmpID") = Emp("RecID")
+            Check("PayPeriodEnding") = Today
+            Check("CheckDate") = Today
+            Check("CurYear") = Year(Today)
+            For Each Column As String In Split("Tips,Gross,Fed,StateTax,SS,Medicare,AEIC,Hours,OvertimeHours,Net,DD1,DD2,DD3,DD4,PD1,PD2,PD3,PD4,FedTaxable,StateTaxable,SSMedTaxable", ",")
+                Check(Column) = 0
+            Next
+            ' A salaried employee's rate is for the year.
+            If Emp("PayType") & "" = "Salaried" Then Check("Gross") = Cents(Nz(Emp("Rate")) / PeriodsPerYear(Emp("PayPeriod") & ""))
+            Calculated = False
+            WagesBindingSource.ResetCurrentItem()
+            EnableEditing(True)
+            HoursTextBox.Focus()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnNew line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Function PeriodsPerYear(ByVal PayPeriod As String) As Integer
+        Select Case PayPeriod
+            Case "Daily" : Return DailyFactor
+            Case "Weekly" : Return WeeklyFactor
+            Case "Biweekly" : Return BiWeeklyFactor
+            Case "Semimonthly" : Return SemiMonthlyFactor
+            Case Else : Return MonthlyFactor
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' An hourly employee's gross follows the hours and overtime hours.
+    ''' </summary>
+    Private Sub GrossFromHours()
+        If EmployeesBindingSource.Current("PayType") & "" <> "Hourly" Then Exit Sub
+        CalculateGrossPay()
+        HoursTextBox.DataBindings("Text").WriteValue()
+        OvertimeHoursTextBox.DataBindings("Text").WriteValue()
+        GrossTextBox.DataBindings("Text").WriteValue()
+    End Sub
+
+    Private Sub Hours_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles HoursTextBox.Validated, OvertimeHoursTextBox.Validated
+        Try
+            If Not grpCheck.Enabled Then Exit Sub
+            GrossFromHours()
+            UpdateNet()
+        Catch ex As Exception
+            ReportError("PayChecksPrem Hours Validated line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Amounts changed by hand: the net follows.
+    ''' </summary>
+    Private Sub Amount_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles GrossTextBox.Validated, FedTextBox.Validated, SSTextBox.Validated, MedicareTextBox.Validated, StateTaxTextBox.Validated, AEICTextBox.Validated, DD1TextBox.Validated, DD2TextBox.Validated, DD3TextBox.Validated, DD4TextBox.Validated
+        Try
+            If grpCheck.Enabled Then UpdateNet()
+        Catch ex As Exception
+            ReportError("PayChecksPrem Amount Validated line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub lblTaxable_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTaxableFed.Validated, lblTaxableSSMed.Validated, lblTaxableState.Validated
+        ' A taxable amount is shown as currency.
+        If IsNumeric(sender.Text) Then sender.Text = FormatCurrency(sender.Text)
+    End Sub
+
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        Try
+            Me.Validate()
+            GrossFromHours()
+            CalculateCheck()
+            btnSave.Enabled = Calculated
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnCalculate line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnReverseCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReverseCalculator.Click
+        Try
+            Me.Validate()
+            Dim Wanted As String = InputBox("The net pay wanted:", "Reverse Paycheck")
+            If Not IsNumeric(Wanted) OrElse CDbl(Wanted) <= 0 Then Exit Sub
+            Cursor = Cursors.WaitCursor
+            ReverseCalculate(CDbl(Wanted))
+            btnSave.Enabled = Calculated
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnReverseCalculator line: " & Erl() & " ", ex)
+        Finally
+            Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            Me.Validate()
+            If Trim(TextBoxCheckNo.Text) = "" Then
+                ToolTip1.ToolTipTitle = "Please Check Your Input"
+                ToolTip1.Show("A check number is required", TextBoxCheckNo, 0, TextBoxCheckNo.Height, 3000)
+                TextBoxCheckNo.Focus()
+                Exit Sub
+            End If
+            If Not Calculated Then Exit Sub
+            TextBoxCheckNo.DataBindings("Text").WriteValue()
+            Dim Check As DataRowView = WagesBindingSource.Current
+            Check("CurYear") = Year(Check("PayPeriodEnding"))
+            WagesBindingSource.EndEdit()
+            WagesTableAdapter.Update(LordeTraDataSet.Wages)
+            ' The saved check's key is the database's: fill again.
+            WagesTableAdapter.Fill(LordeTraDataSet.Wages)
+            EnableEditing(False)
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnSave line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Try
+            WagesBindingSource.CancelEdit()
+            LordeTraDataSet.Wages.RejectChanges()
+            EnableEditing(False)
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnCancel line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If WagesBindingSource.Current Is Nothing Then Exit Sub
+            If MessageBox.Show("Delete check number " & WagesBindingSource.Current("CheckNo") & "?", "Please Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+            WagesBindingSource.RemoveCurrent()
+            WagesTableAdapter.Update(LordeTraDataSet.Wages)
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnDelete line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYear.Click
+        Try
+            Using Years As New DialogYears
+                Years.Tag = QtrToShow.curYear
+                If Years.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+                btnYear.Text = Years.SelectedYear
+            End Using
+            SetQtrToShow()
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnYear line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnDuration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDuration.Click
+        Try
+            Using Duration As New DialogDuration
+                Duration.Tag = Array.IndexOf(Durations, btnDuration.Text)
+                If Duration.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+                btnDuration.Text = Duration.QtrSelected
+            End Using
+            SetQtrToShow()
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnDuration line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btn941_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn941.Click
+        Try
+            Using Form As New Form941(btnDuration.Text & " " & btnYear.Text, LordeTraDataSet.Forms941, Forms941TableAdapter)
+                Form.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            ReportError("PayChecksPrem btn941 line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnPurge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurge.Click
+        Try
+            Dim PurgeYear As Integer
+            Using Years As New DialogYears
+                Years.Tag = QtrToShow.curYear
+                If Years.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+                PurgeYear = Years.SelectedYear
+            End Using
+            If MessageBox.Show("Delete every paycheck of " & PurgeYear & "? This cannot be undone.", "Please Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.No Then Exit Sub
+            For Each Row As DataRow In LordeTraDataSet.Wages.Select("CurYear=" & PurgeYear)
+                Row.Delete()
+            Next
+            WagesTableAdapter.Update(LordeTraDataSet.Wages)
+            ShowEmployee()
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnPurge line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnPrtScr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrtScr.Click
+        Try
+            With PrintDialog1
+                .AllowPrintToFile = False
+                If .ShowDialog = Windows.Forms.DialogResult.OK Then
+                    PrintScreen(.PrinterSettings)
+                End If
+            End With
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnPrtScr line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    Private Sub btnPrintCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintCheck.Click
+        Try
+            If WagesBindingSource.Current Is Nothing Then Exit Sub
+            Dim ytd As YTDFigures = CheckYTD(WagesBindingSource.Current)
+            Dim CheckPrint As New FormCheckPrint(EmployeesBindingSource.Current, WagesBindingSource.Current, ytd)
+            CheckPrint.ShowDialog(Me)
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnPrintCheck line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The history report: every employee's checks of the year and duration shown, as on the All
+    ''' Employees tab, previewed and printed on the printer chosen.
+    ''' </summary>
+    Private Sub btnPrtRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrtRpt.Click
+        Try
+            Dim Report As New System.Drawing.Printing.PrintDocument
+            Report.DocumentName = "Paycheck History"
+            AddHandler Report.BeginPrint, AddressOf Report_BeginPrint
+            AddHandler Report.PrintPage, AddressOf Report_PrintPage
+            PrintDialog1.AllowPrintToFile = False
+            PrintDialog1.Document = Report
+            If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+                PrintPreviewDialog1.Document = Report
+                PrintPreviewDialog1.ShowDialog()
+            End If
+        Catch ex As Exception
+            ReportError("PayChecksPrem btnPrtRpt line: " & Erl() & " ", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The preview and the printer each print the report from its start.
+    ''' </summary>
+    Private Sub Report_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+        TitleFont = New Font("Arial", 14, FontStyle.Bold)
+        HeaderFont = New Font("Arial", 9, FontStyle.Bold)
+        PrintFont = New Font("Arial", 9)
+        GroupFont = New Font("Arial", 10, FontStyle.Bold Or FontStyle.Italic)
+        count = 0
+        GroupCount = 0
+        GroupItemCount = 0
+    End Sub
+
+    ''' <summary>
+    ''' GroupCount and GroupItemCount say where the last page stopped; count is the checks printed.
+    ''' </summary>
+    Private Sub Report_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim Left As Single = e.MarginBounds.Left
+        Dim y As Single = e.MarginBounds.Top
+        Dim LineHeight As Single = PrintFont.GetHeight(e.Graphics) + 2
+        Dim ColumnWidth As Single = e.MarginBounds.Width / ListViewAll.Columns.Count
+        Dim i As Integer
+
+        e.Graphics.DrawString(Replace(GrpCoTotals.Text, "Company Totals", "Paycheck History"), TitleFont, Brushes.Black, Left, y)
+        y += TitleFont.GetHeight(e.Graphics) * 2
+        For i = 0 To ListViewAll.Columns.Count - 1
+            e.Graphics.DrawString(ListViewAll.Columns(i).Text, HeaderFont, Brushes.Black, Left + i * ColumnWidth, y)
+        Next
+        y += LineHeight * 1.5F
+
+        Do While GroupCount < ListViewAll.Groups.Count
+            Dim Group As ListViewGroup = ListViewAll.Groups(GroupCount)
+            If GroupItemCount = 0 And Group.Items.Count > 0 Then
+                If y + LineHeight * 2 > e.MarginBounds.Bottom Then e.HasMorePages = True : Exit Sub
+                e.Graphics.DrawString(Group.Header, GroupFont, Brushes.Navy, Left, y)
+                y += GroupFont.GetHeight(e.Graphics) + 2
+            End If
+            Do While GroupItemCount < Group.Items.Count
+                If y + LineHeight > e.MarginBounds.Bottom Then e.HasMorePages = True : Exit Sub
+                For i = 0 To Group.Items(GroupItemCount).SubItems.Count - 1
+                    e.Graphics.DrawString(Group.Items(GroupItemCount).SubItems(i).Text, PrintFont, Brushes.Black, Left + i * ColumnWidth, y)
+                Next
+                y += LineHeight
+                GroupItemCount += 1
+                count += 1
+            Loop
+            GroupItemCount = 0
+            GroupCount += 1
+        Loop
+
+        y += LineHeight
+        e.Graphics.DrawString(count & " checks     Gross " & FormatCurrency(curQtrTotals.Gross) & "     Tips " & FormatCurrency(curQtrTotals.Tips) & _
+                              "     Federal " & FormatCurrency(curQtrTotals.Fed) & "     SS " & FormatCurrency(curQtrTotals.SS) & _
+                              "     Medicare " & FormatCurrency(curQtrTotals.Medicare) & "     State " & FormatCurrency(curQtrTotals.StateTax), HeaderFont, Brushes.Black, Left, y)
+        e.HasMorePages = False
+    End Sub
+
 End Class

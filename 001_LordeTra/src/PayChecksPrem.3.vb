@@ -205,4 +205,203 @@ Partial Public Class PayChecksPrem
 
     End Function
 
+    ''' <summary>
+    ''' Works out the current check from its gross and tips through LocalCalculator, following the
+    ''' tax calculation defaults and the employee's settings, and writes the amounts and the net
+    ''' into the check. Reverse is True while the reverse paycheck calculator tries grosses:
+    ''' then the calculator's messages are not shown.
+    ''' </summary>
+    Friend Sub CheckCalculate(ByVal Reverse As Boolean)
+        Dim Emp As DataRowView = EmployeesBindingSource.Current
+        Dim Check As DataRowView = WagesBindingSource.Current
+        Dim Gross As Double = Nz(Check("Gross"))
+        Dim Tips As Double = Nz(Check("Tips"))
+        Dim PD(4), DD(4) As Double
+        Dim FedPretax, SSMedPretax, StatePretax As Double
+        Dim i As Integer
+
+        For i = 1 To 4
+            If IsOn(Emp("P" & i & "Visible")) Then PD(i) = Cents(Deduction(Emp("P" & i & "Calc"), My.Settings.Item("PD" & i & "Calc"), Gross))
+            If IsOn(Emp("D" & i & "Visible")) Then DD(i) = Cents(Deduction(Emp("D" & i & "Calc"), My.Settings.Item("DD" & i & "Calc"), Gross))
+            ' A pretax deduction lowers a tax's base unless the defaults keep it taxable for that tax.
+            If Not My.Settings.Item("PD" & i & "FedTaxable") Then FedPretax += PD(i)
+            If Not My.Settings.Item("PD" & i & "SSMedTaxable") Then SSMedPretax += PD(i)
+            If Not My.Settings.Item("PD" & i & "StateTaxable") Then StatePretax += PD(i)
+        Next
+
+        Dim Tables As DataSet = LoadTaxTables(Emp("PayPeriod") & "", Emp("FilingStatus") & "")
+        Tables.Tables("Allowance").Rows(0)("EmployeeSS") = My.Settings.EmployeeSS
+        Tables.Tables("Allowance").Rows(0)("Medicare") = My.Settings.Medicare
+
+        Dim TaxEmp As New LocalCalculator.Employee
+        With TaxEmp
+            .UserName = UserName
+            .HDSN = ProdHDSN
+            .PayPeriod = Emp("PayPeriod") & ""
+            .FilingStatus = Emp("FilingStatus") & ""
+            .AEIC = IsOn(Emp("AEIC"))
+            .Allowance = Nz(Emp("Allowances"))
+            .AdditionalAllowances = Nz(Emp("AdditionalAllowances"))
+            .StateExemptions = Nz(Emp("StateExemptions"))
+            .HeadOfHousehold = IsOn(Emp("HeadOfHousehold"))
+            .BothSpousesFilingCert = IsOn(Emp("BothSpousesFilingCert"))
+            .grossamt = Gross
+            .TipsEarned = Tips
+            Dim ytd As YTDFigures = CheckYTD(Check)
+            .YTDGross = ytd.Gross + ytd.Tips - Gross - Tips
+            .PayPeriodEnding = Check("PayPeriodEnding")
+            .TaxState = TaxState()
+            .TaxStateMsg = StateMsg
+            .Msg = ""
+        End With
+        Dim Calculator As New LocalCalculator.Calc(Tables, TaxEmp, FedPretax, SSMedPretax)
+        Calculator.CalculateTempCheck()
+        ' The calculator starts the state base at the gross; the state pretax rule applies here.
+        TaxEmp.StateTaxable = Gross - StatePretax
+
+        Dim StateTax As Double = 0
+        If Trim(My.Settings.StateCalculation) = "" Or My.Settings.StateCalculation = "Automatic" Then
+            If TaxEmp.TaxState = "" Then
+                lblStateTaxMsg.Text = "No state tax subscription: state tax is not calculated"
+            Else
+                StateTax = Calculator.CalcStateTax()
+                lblStateTaxMsg.Text = StateName & " tax calculated"
+            End If
+        Else
+            lblStateTaxMsg.Text = ""
+            StateTax = ByDefault(My.Settings.StateCalculation, 0, Gross)
+        End If
+
+        For i = 1 To 4
+            Check("PD" & i) = PD(i)
+            Check("DD" & i) = DD(i)
+        Next
+        Check("Fed") = Cents(ByDefault(My.Settings.FedCalculation, TaxEmp.FedTax, Gross))
+        Check("SS") = Cents(ByDefault(My.Settings.SSCalculation, TaxEmp.SSTax, Gross))
+        Check("Medicare") = Cents(ByDefault(My.Settings.MediCalculation, TaxEmp.MedicareTax, Gross))
+        Check("StateTax") = Cents(StateTax)
+        Check("AEIC") = Cents(TaxEmp.AEICAmt)
+        Check("FedTaxable") = Cents(Gross + Tips - FedPretax)
+        Check("SSMedTaxable") = Cents(TaxEmp.SSMedTaxable)
+        Check("StateTaxable") = Cents(TaxEmp.StateTaxable)
+        UpdateNet()
+        WagesBindingSource.ResetCurrentItem()
+        If Not Reverse AndAlso TaxEmp.Msg & "" <> "" Then MessageBox.Show(TaxEmp.Msg, "Tax Calculation", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Calculated = True
+    End Sub
+
+    ''' <summary>
+    ''' Applies a calculation setting as formOverrides and PayrollDetail write it: "Automatic" (or
+    ''' blank) keeps the calculated amount, "25" is a fixed amount and "7.5%" that percent of the
+    ''' gross.
+    ''' </summary>
+    Private Function ByDefault(ByVal Setting As String, ByVal Automatic As Double, ByVal Gross As Double) As Double
+        Setting = Trim(Setting)
+        If Setting = "" Or Setting = "Automatic" Then Return Automatic
+        If Setting.EndsWith("%") Then Return Gross * Nz(Trim(Setting.TrimEnd("%"c))) / 100
+        Return Nz(Setting)
+    End Function
+
+    ''' <summary>
+    ''' A deduction follows the employee's own Calc, else the default for all employees.
+    ''' </summary>
+    Private Function Deduction(ByVal EmpCalc As Object, ByVal DefaultCalc As String, ByVal Gross As Double) As Double
+        If Trim(EmpCalc & "") = "" Then EmpCalc = DefaultCalc
+        Return ByDefault(EmpCalc & "", 0, Gross)
+    End Function
+
+    ''' <summary>
+    ''' The state of the state tax subscription, "" without one.
+    ''' </summary>
+    Private Function TaxState() As String
+        If StateMsg Is Nothing OrElse StateMsg = "None" OrElse Len(StateMsg) < 2 Then Return ""
+        Return Mid(StateMsg, 1, 2).ToUpper
+    End Function
+
+    ''' <summary>
+    ''' Net is the gross less the deductions and taxes, plus the advance EIC.
+    ''' </summary>
+    Private Sub UpdateNet()
+        Dim Check As DataRowView = WagesBindingSource.Current
+        TotDedAmt = 0
+        For Each Column As String In Split("PD1,PD2,PD3,PD4,DD1,DD2,DD3,DD4", ",")
+            TotDedAmt += Nz(Check(Column))
+        Next
+        Check("Net") = Cents(Nz(Check("Gross")) - TotDedAmt - Nz(Check("Fed")) - Nz(Check("SS")) - Nz(Check("Medicare")) - Nz(Check("StateTax")) + Nz(Check("AEIC")))
+        lblNet.DataBindings("Text").ReadValue()
+    End Sub
+
+    ''' <summary>
+    ''' Finds the gross whose net is the one wanted, halving the range of grosses tried, and
+    ''' leaves the check calculated with it.
+    ''' </summary>
+    Friend Sub ReverseCalculate(ByVal WantedNet As Double)
+        Dim Check As DataRowView = WagesBindingSource.Current
+        Dim Low As Double = 0
+        Dim High As Double = WantedNet * 2
+        Check("Gross") = High
+        CheckCalculate(True)
+        Do While Nz(Check("Net")) < WantedNet And High < 10000000
+            Low = High
+            High *= 2
+            Check("Gross") = High
+            CheckCalculate(True)
+        Loop
+        Do While High - Low > 0.001
+            Dim Middle As Double = (Low + High) / 2
+            Check("Gross") = Middle
+            CheckCalculate(True)
+            If Nz(Check("Net")) < WantedNet Then Low = Middle Else High = Middle
+        Loop
+        Check("Gross") = Cents(High)
+        CheckCalculate(True)
+        If Nz(Check("Net")) < WantedNet Then
+            Check("Gross") = Cents(High) + 0.01
+            CheckCalculate(True)
+        End If
+        CheckCalculate(False)
+    End Sub
+
+    ''' <summary>
+    ''' The employee's totals of the check's year up to and including the check.
+    ''' </summary>
+    Private Function CheckYTD(ByVal Check As DataRowView) As YTDFigures
+        Dim ytd As New YTDFigures
+        Dim Rows As New List(Of DataRow)(LordeTraDataSet.Wages.Select("EmpID=" & Check("EmpID") & " And CurYear=" & Year(Check("PayPeriodEnding"))))
+        If Not Rows.Contains(Check.Row) Then Rows.Add(Check.Row)
+        For Each Row As DataRow In Rows
+            If Row("PayPeriodEnding") <= Check("PayPeriodEnding") Then
+                ytd.Gross += Nz(Row("Gross"))
+                ytd.Fed += Nz(Row("Fed"))
+                ytd.SS += Nz(Row("SS"))
+                ytd.Medicare += Nz(Row("Medicare"))
+                ytd.State += Nz(Row("StateTax"))
+                ytd.Tips += Nz(Row("Tips"))
+                ytd.AEIC += Nz(Row("AEIC"))
+                ytd.PD1 += Nz(Row("PD1"))
+                ytd.PD2 += Nz(Row("PD2"))
+                ytd.PD3 += Nz(Row("PD3"))
+                ytd.PD4 += Nz(Row("PD4"))
+                ytd.DD1 += Nz(Row("DD1"))
+                ytd.DD2 += Nz(Row("DD2"))
+                ytd.DD3 += Nz(Row("DD3"))
+                ytd.DD4 += Nz(Row("DD4"))
+            End If
+        Next
+        Return ytd
+    End Function
+
+    Private Function Nz(ByVal Value As Object) As Double
+        If Value Is Nothing OrElse IsDBNull(Value) OrElse Not IsNumeric(Value) Then Return 0
+        Return CDbl(Value)
+    End Function
+
+    Private Function IsOn(ByVal Value As Object) As Boolean
+        Return Not IsDBNull(Value) AndAlso CBool(Value)
+    End Function
+
+    Private Function Cents(ByVal Amount As Double) As Double
+        Return Math.Round(Amount, 2, MidpointRounding.AwayFromZero)
+    End Function
+
 End Class

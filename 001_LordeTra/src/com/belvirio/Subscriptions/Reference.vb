@@ -233,6 +233,12 @@ Namespace com.belvirio.Subscriptions
         End Property
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub StartFreePremTrialCompletedEventHandler(ByVal sender As Object, ByVal e As StartFreePremTrialCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetDaysLeftCompletedEventHandler(ByVal sender As Object, ByVal e As GetDaysLeftCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _

@@ -1,0 +1,172 @@
+Imports System.Drawing.Printing
+
+Module Module1
+    Friend isPremium As Boolean
+    Friend DaysLeft As Integer
+    ''' <summary>
+    ''' "None", or the two-letter state followed by the subscription text, e.g. "VA until 12/31".
+    ''' </summary>
+    Friend StateMsg As String = "None"
+    Friend ProdHDSN As String = ""
+    Friend UserName As String = ""
+    Friend BusinessName As String = ""
+    Friend ErrorEmail As com.belvirio.www.Email.EmailInfo
+    Friend FeedbackEmail As com.belvirio.www.Email.EmailInfo
+    Friend ServerAnswer As String = ""
+    Friend curQtrTotals As QtrTotals
+
+    Private ReadOnly StateNames() As String = Split("AL Alabama,AK Alaska,AZ Arizona,AR Arkansas,CA California,CO Colorado,CT Connecticut,DE Delaware,DC District of Columbia,FL Florida,GA Georgia,HI Hawaii,ID Idaho,IL Illinois,IN Indiana,IA Iowa,KS Kansas,KY Kentucky,LA Louisiana,ME Maine,MD Maryland,MA Massachusetts,MI Michigan,MN Minnesota,MS Mississippi,MO Missouri,MT Montana,NE Nebraska,NV Nevada,NH New Hampshire,NJ New Jersey,NM New Mexico,NY New York,NC North Carolina,ND North Dakota,OH Ohio,OK Oklahoma,OR Oregon,PA Pennsylvania,RI Rhode Island,SC South Carolina,SD South Dakota,TN Tennessee,TX Texas,UT Utah,VT Vermont,VA Virginia,WA Washington,WV West Virginia,WI Wisconsin,WY Wyoming", ",")
+
+    ''' <summary>
+    ''' The name of the state whose two letters start StateMsg; the two letters themselves when
+    ''' they name no state.
+    ''' </summary>
+    Friend ReadOnly Property StateName() As String
+        Get
+            Dim Abbr As String = Mid(StateMsg, 1, 2).ToUpper
+            For Each s As String In StateNames
+                If s.StartsWith(Abbr & " ") Then Return s.Substring(3)
+            Next
+            Return Abbr
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Shows DialogError for the exception. Called from the worker thread too, so the dialog is
+    ''' always shown on the thread of the open forms.
+    ''' </summary>
+    Friend Sub ReportError(ByVal ModuleName As String, ByVal ex As Exception)
+        If Application.OpenForms.Count > 0 AndAlso Application.OpenForms(0).InvokeRequired Then
+            Application.OpenForms(0).Invoke(New Action(Of String, Exception)(AddressOf ReportError), ModuleName, ex)
+            Exit Sub
+        End If
+        DialogError.ModuleName = ModuleName
+        DialogError.anError = ex
+        DialogError.ShowDialog()
+    End Sub
+
+    Friend Function GetCopyright() As String
+        Return My.Application.Info.Copyright
+    End Function
+
+    ''' <summary>
+    ''' Shows the edition and the days left in the main window's title, and which state
+    ''' subscription button applies. With ShowMessage the same status is also told in a message.
+    ''' </summary>
+    Friend Sub ShowUsageStatus(ByVal Premium As Boolean, ByVal ShowMessage As Boolean)
+        Dim Status As String = IIf(Premium, "LordeTra Plus - " & DaysLeft & " days left", "LordeTra")
+        EzPayroll.Text = Status
+        EzPayroll.btnStateSubscriber.Visible = StateMsg <> "None"
+        EzPayroll.btnNotaStateSubscriber.Visible = StateMsg = "None"
+        If ShowMessage Then MessageBox.Show(Status, "Subscription", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' Turns the identifier into a form that can travel in a web address.
+    ''' </summary>
+    Friend Function Encypher(ByVal Plain As String) As String
+        Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(Plain)).TrimEnd("="c).Replace("+"c, "-"c).Replace("/"c, "_"c)
+    End Function
+
+    ''' <summary>
+    ''' A stable identifier of this machine: the serial of the disk holding the system, where the
+    ''' machine tells it, else the machine's own id, else its name.
+    ''' </summary>
+    Friend Function GetHDSN() As String
+        For Each f As String In New String() {"/sys/block/sda/device/serial", "/sys/block/vda/serial", "/sys/block/nvme0n1/device/serial", "/etc/machine-id", "/var/lib/dbus/machine-id"}
+            Try
+                If IO.File.Exists(f) AndAlso IO.File.ReadAllText(f).Trim <> "" Then Return IO.File.ReadAllText(f).Trim
+            Catch ex As Exception
+            End Try
+        Next
+        Return Environment.MachineName
+    End Function
+
+    ''' <summary>
+    ''' Prints an image of the main window on the chosen printer.
+    ''' </summary>
+    Friend Sub PrintScreen(ByVal ps As PrinterSettings)
+        Using pf As New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+            pf.Form = EzPayroll
+            pf.DocumentName = EzPayroll.Text
+            pf.PrinterSettings = ps
+            pf.PrintAction = PrintAction.PrintToPrinter
+            pf.Print()
+        End Using
+    End Sub
+
+    Private ReadOnly Ones() As String = Split(",One,Two,Three,Four,Five,Six,Seven,Eight,Nine,Ten,Eleven,Twelve,Thirteen,Fourteen,Fifteen,Sixteen,Seventeen,Eighteen,Nineteen", ",")
+    Private ReadOnly Tens() As String = Split(",,Twenty,Thirty,Forty,Fifty,Sixty,Seventy,Eighty,Ninety", ",")
+
+    Private Function HundredsToWords(ByVal n As Integer) As String
+        Dim Words As String = ""
+        If n >= 100 Then Words = Ones(n \ 100) & " Hundred"
+        n = n Mod 100
+        If n > 0 And Words <> "" Then Words &= " "
+        If n >= 20 Then
+            Words &= Tens(n \ 10) & IIf(n Mod 10 > 0, "-" & Ones(n Mod 10), "")
+        Else
+            Words &= Ones(n)
+        End If
+        Return Words
+    End Function
+
+    ''' <summary>
+    ''' The written line of a check: "1,234.50" gives "One Thousand Two Hundred Thirty-Four and
+    ''' 50/100".
+    ''' </summary>
+    Friend Function NumToWords(ByVal amount As String) As String
+        Dim Value As Decimal = Math.Round(CDec(amount), 2)
+        Dim Whole As Long = Math.Floor(Value)
+        Dim Cents As Integer = CInt((Value - Whole) * 100)
+        Dim Scales() As String = {"", " Thousand", " Million", " Billion"}
+        Dim Words As String = ""
+        Dim i As Integer = 0
+        Do While Whole > 0
+            If Whole Mod 1000 > 0 Then Words = Trim(HundredsToWords(Whole Mod 1000) & Scales(i) & " " & Words)
+            Whole \= 1000
+            i += 1
+        Loop
+        If Words = "" Then Words = "Zero"
+        Return Words & " and " & Format(Cents, "00") & "/100"
+    End Function
+End Module
+
+Public Enum TransmissionType
+    Feedback
+    ErrorReport
+    FreePremiumStart
+    Refresh
+End Enum
+
+''' <summary>
+''' The event picked in one of MainPrem's event lists; EventID is -1 when none is picked.
+''' </summary>
+Public Structure SelectedEvent
+    Dim EventID As Long
+    Dim EmpID As Long
+    Dim EmpName As String
+End Structure
+
+''' <summary>
+''' The year and the span of the duration shown: StartDate is included, EndDate is not.
+''' </summary>
+Public Structure aQtr
+    Dim curYear As Integer
+    Dim StartDate As Date
+    Dim EndDate As Date
+End Structure
+
+Public Structure QtrTotals
+    Dim Gross, GrossFed, GrossSSMed, Fed, Medicare, StateTax, SS, Tips, YearGross, AEIC As Double
+    Dim SSPerc, EmployeeSSPerc, MedPerc As Double
+    Dim NoEmployees As Integer
+End Structure
+
+''' <summary>
+''' An employee's totals for the check's year, up to and including that check.
+''' </summary>
+Public Structure YTDFigures
+    Dim Gross, Fed, SS, Medicare, State, Tips, AEIC As Double
+    Dim PD1, PD2, PD3, PD4, DD1, DD2, DD3, DD4 As Double
+End Structure

@@ -1,0 +1,96 @@
+Public Class MainTests
+
+    ''' <summary>
+    ''' Types into a bound control and hands the value on to the row, as leaving the field does.
+    ''' </summary>
+    Private Sub Enter(ByVal Box As Control, ByVal Text As String)
+        Box.Text = Text
+        For Each b As Binding In Box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Private Function OpenMain() As EzPayroll
+        UseFreshDatabase()
+        isPremium = False
+        Dim MainWindow As EzPayroll = LordeTra.My.MyProject.Forms.EzPayroll
+        MainWindow.Show()
+        Pump()
+        Return MainWindow
+    End Function
+
+    Private Function SavedEmployees() As LordeTraDataSet.EmployeesDataTable
+        Dim Table As New LordeTraDataSet.EmployeesDataTable
+        Using ta As New LordeTraDataSetTableAdapters.EmployeesTableAdapter
+            ta.Fill(Table)
+        End Using
+        Return Table
+    End Function
+
+    <Fact>
+    Public Sub NewEmployeeIsSavedAndListedThenDeleted()
+        Dim MainWindow As EzPayroll = OpenMain()
+        Using Watch As New ErrorWatch
+            Dim Screen As Main = CType(MainWindow.MdiChildren(0), Main)
+            Screen.NewToolStripButton.PerformClick()
+            Assert.False(MainWindow.ToolStrip.Enabled)
+            Enter(Screen.SSNTextBox, "123-45-6789")
+            Enter(Screen.FirstNameTextBox, "john")
+            Enter(Screen.MITextBox, "Q")
+            Enter(Screen.LastNameTextBox, "public")
+            ' The rates show as currency once entered, as leaving the field does.
+            Screen.EmployeesBindingSource.Current("Rate") = 12.5
+            Screen.EmployeesBindingSource.Current("OvertimeRate") = 18.75
+            Screen.RateTextBox.DataBindings(0).ReadValue()
+            Screen.OvertimeRateTextBox.DataBindings(0).ReadValue()
+            ' The lists and dates keep New's defaults, handed on as tabbing through them does.
+            For Each Box As Control In New Control() {Screen.cboStatus, Screen.cboPayperiod, Screen.cboFilingStatus, Screen.cboPaytype, Screen.DOBDateTimePicker, Screen.DateTimePickerStart}
+                Enter(Box, Box.Text)
+            Next
+            Screen.SaveToolStripButton.PerformClick()
+            Pump()
+            Dim Saved = SavedEmployees()
+            Assert.Equal(1, Saved.Count)
+            Assert.Equal("123-45-6789", Saved(0).SSN)
+            Assert.Equal(12.5D, Saved(0).Rate)
+            Assert.Equal("Active", Saved(0).Status)
+            Assert.True(MainWindow.ToolStrip.Enabled)
+            Assert.Equal("1 Current Employee", Screen.EmployeesDataGridView.Columns(0).HeaderText)
+            Assert.Empty(Watch.Reports)
+
+            WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) CType(f, Form).DialogResult = DialogResult.Yes)
+            Screen.BindingNavigatorDeleteEmployee.PerformClick()
+            Pump()
+            Assert.Equal(0, SavedEmployees.Count)
+        End Using
+        MainWindow.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAnEmptyLastNameAndABadSSN()
+        Dim MainWindow As EzPayroll = OpenMain()
+        Using Watch As New ErrorWatch
+            Dim Screen As Main = CType(MainWindow.MdiChildren(0), Main)
+            Screen.NewToolStripButton.PerformClick()
+            Enter(Screen.SSNTextBox, "12")
+            Enter(Screen.FirstNameTextBox, "Ann")
+            Screen.EmployeesBindingSource.Current("Rate") = 10
+            Screen.EmployeesBindingSource.Current("OvertimeRate") = 15
+            Screen.RateTextBox.DataBindings(0).ReadValue()
+            Screen.OvertimeRateTextBox.DataBindings(0).ReadValue()
+            Screen.SaveToolStripButton.PerformClick()
+            Assert.Equal(Screen.SSNTextBox.Name, Screen.ToolTip1.Tag)
+            Enter(Screen.SSNTextBox, "123-45-6789")
+            Screen.SaveToolStripButton.PerformClick()
+            Assert.Equal(Screen.LastNameTextBox.Name, Screen.ToolTip1.Tag)
+            Assert.Equal(0, SavedEmployees.Count)
+            ' Cancel drops the new row and leaves editing.
+            Screen.BindingNavigatorCancel.PerformClick()
+            Assert.True(MainWindow.ToolStrip.Enabled)
+            Assert.Equal(0, Screen.EmployeesBindingSource.Count)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+
+End Class

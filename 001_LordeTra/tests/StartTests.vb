@@ -1,0 +1,42 @@
+Imports System.Reflection
+
+Public Class StartTests
+
+    ''' <summary>
+    ''' The start as My.Application makes it: the main form is the EzPayroll MDI parent, and the
+    ''' basic edition opens Main as its first child.
+    ''' </summary>
+    <Fact>
+    Public Sub MainFormIsEzPayrollWithTheBasicEmployeeScreen()
+        UseFreshDatabase()
+        isPremium = False
+        Dim App = LordeTra.My.MyProject.Application
+        App.GetType.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App, Nothing)
+        Dim MainWindow As Form = App.GetType.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(App)
+        Assert.IsType(Of EzPayroll)(MainWindow)
+        Assert.True(MainWindow.IsMdiContainer)
+        Using Watch As New ErrorWatch
+            MainWindow.Show()
+            Pump()
+            Assert.IsType(Of Main)(MainWindow.MdiChildren(0))
+            Assert.Same(MainWindow.MainMenuStrip, CType(MainWindow, EzPayroll).MenuStrip)
+            MainWindow.Close()
+            Assert.Empty(Watch.Reports)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReportErrorShowsDialogErrorWithModuleAndException()
+        Dim Shown As DialogError = Nothing
+        WhenShown(Function(f) TypeOf f Is DialogError, Sub(f)
+                                                           Shown = CType(f, DialogError)
+                                                           Assert.Equal("Test module line: 0 ", Shown.ModuleName)
+                                                           Assert.Equal("boom", Shown.anError.Message)
+                                                           Shown.Cancel_Button.PerformClick()
+                                                       End Sub)
+        ReportError("Test module line: 0 ", New InvalidOperationException("boom"))
+        Assert.NotNull(Shown)
+        Assert.True(Shown.IsDisposed)
+    End Sub
+
+End Class

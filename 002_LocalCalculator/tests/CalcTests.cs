@@ -1,0 +1,78 @@
+using System.Data;
+using System.IO;
+using LocalCalculator;
+using Xunit;
+
+// Built from the TaxTables.xml shipped with LordeTra (2008 figures): weekly allowance 67.31,
+// SS 6.2% up to 102000, Medicare 1.45%, advance EIC Perc2 9.588.
+public class CalcTests
+{
+    // Reads the tables and keeps the Fed and AEIC rows of the employee as the program's loader does.
+    static DataSet Tables(string payPeriod, string filingStatus)
+    {
+        var ds = new DataSet();
+        ds.ReadXml(Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "TaxTables.xml"));
+        string fedStatus = filingStatus == "Single" ? "Single" : "Married";
+        foreach (DataRow row in ds.Tables["Fed"].Select())
+            if ((string)row["PayPeriod"] != payPeriod || (string)row["FilingStatus"] != fedStatus) row.Delete();
+        foreach (DataRow row in ds.Tables["AEIC"].Select())
+            if ((string)row["PayPeriod"] != payPeriod || (string)row["FilingStatus"] != filingStatus) row.Delete();
+        return ds;
+    }
+
+    static Employee Weekly(double gross, double ytd = 0, bool aeic = false) => new Employee
+    {
+        PayPeriod = "Weekly", FilingStatus = "Single", Allowance = 1, StateExemptions = 1,
+        grossamt = gross, YTDGross = ytd, AEIC = aeic
+    };
+
+    static Employee Check(Employee emp)
+    {
+        new Calc(Tables(emp.PayPeriod, emp.FilingStatus), emp, 0, 0).CalculateTempCheck();
+        Assert.Null(emp.Msg);
+        return emp;
+    }
+
+    [Fact]
+    public void FederalTaxIsMinDuePlusPercentOverMinimum()
+    {
+        // 800 less one allowance (67.31 taken as whole 67) = 733, in the weekly single bracket
+        // 653-1533: 82.95 + (733 - 653) * 25% = 102.95
+        var emp = Check(Weekly(800));
+        Assert.Equal(733, emp.FedTaxable, 2);
+        Assert.Equal(102.95, emp.FedTax, 2);
+    }
+
+    [Fact]
+    public void SocialSecurityStopsAtTheWageBase()
+    {
+        // YTD 101800 + 500 crosses 102000 by 300: SS on 200 = 12.40; Medicare on all 500 = 7.25
+        var crossing = Check(Weekly(500, 101800));
+        Assert.Equal(12.40, crossing.SSTax, 2);
+        Assert.Equal(7.25, crossing.MedicareTax, 2);
+        // YTD already past 102000: no SS, Medicare still 7.25
+        var past = Check(Weekly(500, 102500));
+        Assert.Equal(0, past.SSTax, 2);
+        Assert.Equal(7.25, past.MedicareTax, 2);
+    }
+
+    [Fact]
+    public void AdvanceEICPhasesDownAboveAmount2()
+    {
+        // weekly single: Amount2 302.69, PaymentAmt 33.65; 400 gives 33.65 - 9.588% * 97.31 = 24.32
+        Assert.Equal(24.32, Check(Weekly(400, aeic: true)).AEICAmt, 2);
+        // 700 gives 33.65 - 9.588% * 397.31 = -4.44, floored at 0
+        Assert.Equal(0, Check(Weekly(700, aeic: true)).AEICAmt, 2);
+    }
+
+    [Fact]
+    public void VirginiaAnnualizesAndDividesBack()
+    {
+        // 500 * 52 - (3000 + 930 for one exemption) = 22070; over 17000: 720 + 5070 * 5.75%
+        // = 1011.525, rounded 1012, over 52 = 19.46
+        var emp = Weekly(500);
+        emp.TaxState = "VA";
+        Assert.Equal(19.46, new Calc(Tables("Weekly", "Single"), emp, 0, 0).CalcStateTax(), 2);
+        Assert.Null(emp.Msg);
+    }
+}

@@ -1,0 +1,48 @@
+// Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, the component that prints an
+// image of a form. Only the members LordeTra calls: it draws the form onto one printed page,
+// scaled to fit inside the margins, through an ordinary PrintDocument.
+using System.ComponentModel;
+using System.Drawing;
+using System.Drawing.Printing;
+using System.Windows.Forms;
+
+namespace Microsoft.VisualBasic.PowerPacks.Printing
+{
+    public class PrintForm : Component
+    {
+        public PrintForm() { }
+        public PrintForm(IContainer container) { container?.Add(this); }
+
+        public Form Form { get; set; }
+        public string DocumentName { get; set; } = "document";
+        public PrintAction PrintAction { get; set; } = PrintAction.PrintToPrinter;
+        public PrinterSettings PrinterSettings { get; set; }
+        public string PrintFileName { get; set; }
+
+        public void Print()
+        {
+            using (var image = new Bitmap(Form.Width, Form.Height))
+            using (var doc = new PrintDocument())
+            {
+                Form.DrawToBitmap(image, new Rectangle(0, 0, image.Width, image.Height));
+                doc.DocumentName = DocumentName;
+                if (PrinterSettings != null) doc.PrinterSettings = PrinterSettings;
+                if (PrintAction == PrintAction.PrintToFile && !string.IsNullOrEmpty(PrintFileName))
+                {
+                    doc.PrinterSettings.PrintToFile = true;
+                    doc.PrinterSettings.PrintFileName = PrintFileName;
+                }
+                doc.PrintPage += (s, e) =>
+                {
+                    var area = e.MarginBounds;
+                    float scale = System.Math.Min(1f, System.Math.Min((float)area.Width / image.Width, (float)area.Height / image.Height));
+                    e.Graphics.DrawImage(image, area.Left, area.Top, image.Width * scale, image.Height * scale);
+                };
+                if (PrintAction == PrintAction.PrintToPreview)
+                    using (var preview = new PrintPreviewDialog { Document = doc }) preview.ShowDialog();
+                else
+                    doc.Print();
+            }
+        }
+    }
+}

@@ -124,10 +124,14 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.CheckPrintSettingsDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            ' One reset for the clear and the load together, so bound lists never see the table
+            ' empty in between.
+            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -298,10 +302,14 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.EventsDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            ' One reset for the clear and the load together, so bound lists never see the table
+            ' empty in between.
+            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -649,10 +657,14 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.Forms941DataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            ' One reset for the clear and the load together, so bound lists never see the table
+            ' empty in between.
+            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -869,10 +881,14 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.WagesDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            ' One reset for the clear and the load together, so bound lists never see the table
+            ' empty in between.
+            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -887,10 +903,14 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
         Public Overloads Overridable Function FillYears(ByVal dataTable As LordeTraDataSet.WagesDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            ' One reset for the clear and the load together, so bound lists never see the table
+            ' empty in between.
+            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -1199,10 +1219,14 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.EmployeesDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            ' One reset for the clear and the load together, so bound lists never see the table
+            ' empty in between.
+            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            dataTable.EndLoadData
             Return returnValue
         End Function
         

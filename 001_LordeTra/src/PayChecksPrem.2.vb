@@ -299,7 +299,7 @@ Partial Public Class PayChecksPrem
         Try
             If Not Loaded Then Exit Sub
             Dim Emp As DataRowView = EmployeesBindingSource.Current
-            WagesBindingSource.Filter = "EmpID=" & IIf(Emp Is Nothing, 0, Emp("RecID")) & PeriodFilter()
+            WagesBindingSource.Filter = "EmpID=" & If(Emp Is Nothing, 0, Emp("RecID")) & PeriodFilter()
             WagesBindingSource.Sort = "PayPeriodEnding"
 
             YTDHours = 0 : YTDOvertimeHours = 0 : YTDGross = 0 : YTDFed = 0 : YTDTips = 0 : YTDSS = 0
@@ -582,8 +582,8 @@ Partial Public Class PayChecksPrem
 
     Private Sub btn941_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn941.Click
         Try
-            Using Form As New Form941(btnDuration.Text & " " & btnYear.Text, LordeTraDataSet.Forms941, Forms941TableAdapter)
-                Form.ShowDialog(Me)
+            Using Dialog941 As New Form941(btnDuration.Text & " " & btnYear.Text, LordeTraDataSet.Forms941, Forms941TableAdapter)
+                Dialog941.ShowDialog(Me)
             End Using
         Catch ex As Exception
             ReportError("PayChecksPrem btn941 line: " & Erl() & " ", ex)
@@ -685,16 +685,16 @@ Partial Public Class PayChecksPrem
         y += LineHeight * 1.5F
 
         Do While GroupCount < ListViewAll.Groups.Count
-            Dim Group As ListViewGroup = ListViewAll.Groups(GroupCount)
-            If GroupItemCount = 0 And Group.Items.Count > 0 Then
+            Dim EmpGroup As ListViewGroup = ListViewAll.Groups(GroupCount)
+            If GroupItemCount = 0 And EmpGroup.Items.Count > 0 Then
                 If y + LineHeight * 2 > e.MarginBounds.Bottom Then e.HasMorePages = True : Exit Sub
-                e.Graphics.DrawString(Group.Header, GroupFont, Brushes.Navy, Left, y)
+                e.Graphics.DrawString(EmpGroup.Header, GroupFont, Brushes.Navy, Left, y)
                 y += GroupFont.GetHeight(e.Graphics) + 2
             End If
-            Do While GroupItemCount < Group.Items.Count
+            Do While GroupItemCount < EmpGroup.Items.Count
                 If y + LineHeight > e.MarginBounds.Bottom Then e.HasMorePages = True : Exit Sub
-                For i = 0 To Group.Items(GroupItemCount).SubItems.Count - 1
-                    e.Graphics.DrawString(Group.Items(GroupItemCount).SubItems(i).Text, PrintFont, Brushes.Black, Left + i * ColumnWidth, y)
+                For i = 0 To EmpGroup.Items(GroupItemCount).SubItems.Count - 1
+                    e.Graphics.DrawString(EmpGroup.Items(GroupItemCount).SubItems(i).Text, PrintFont, Brushes.Black, Left + i * ColumnWidth, y)
                 Next
                 y += LineHeight
                 GroupItemCount += 1

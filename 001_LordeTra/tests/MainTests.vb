@@ -56,12 +56,12 @@ Public Class MainTests
             Assert.Equal("Active", Saved(0).Status)
             Assert.True(MainWindow.ToolStrip.Enabled)
             Assert.Equal("1 Current Employee", Screen.EmployeesDataGridView.Columns(0).HeaderText)
-            Assert.Empty(Watch.Reports)
 
             WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) CType(f, Form).DialogResult = DialogResult.Yes)
             Screen.BindingNavigatorDeleteEmployee.PerformClick()
             Pump()
             Assert.Equal(0, SavedEmployees.Count)
+            Assert.Empty(Watch.Reports)
         End Using
         MainWindow.Close()
     End Sub
@@ -88,6 +88,24 @@ Public Class MainTests
             Screen.BindingNavigatorCancel.PerformClick()
             Assert.True(MainWindow.ToolStrip.Enabled)
             Assert.Equal(0, Screen.EmployeesBindingSource.Count)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheScreenToThePrinter()
+        Dim Printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Before As Integer = If(Directory.Exists(Printed), Directory.GetFiles(Printed).Length, 0)
+        Dim MainWindow As EzPayroll = OpenMain()
+        Using Watch As New ErrorWatch
+            WhenShown(Function(f) f.AcceptButton IsNot Nothing, Sub(f) f.AcceptButton.PerformClick())
+            CType(MainWindow.MdiChildren(0), Main).PrintToolStripButton.PerformClick()
+            Dim Until As Date = Now.AddSeconds(20)
+            Do While Now < Until AndAlso Not (Directory.Exists(Printed) AndAlso Directory.GetFiles(Printed).Length > Before)
+                Pump(200)
+            Loop
+            Assert.True(Directory.GetFiles(Printed).Length > Before)
             Assert.Empty(Watch.Reports)
         End Using
         MainWindow.Close()

@@ -1,6 +1,6 @@
 // Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, the component that prints an
-// image of a form. Only the members LordeTra calls: it draws the form onto one printed page,
-// scaled to fit inside the margins, through an ordinary PrintDocument.
+// image of a form. Only the members LordeTra calls: it copies the form from the screen onto one
+// printed page, scaled to fit inside the margins, through an ordinary PrintDocument.
 using System.ComponentModel;
 using System.Drawing;
 using System.Drawing.Printing;
@@ -24,7 +24,11 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing
             using (var image = new Bitmap(Form.Width, Form.Height))
             using (var doc = new PrintDocument())
             {
-                Form.DrawToBitmap(image, new Rectangle(0, 0, image.Width, image.Height));
+                // Lets the form repaint where a closed dialog stood before it is copied.
+                Application.DoEvents();
+                Form.Refresh();
+                using (var g = Graphics.FromImage(image))
+                    g.CopyFromScreen(Form.Location, Point.Empty, image.Size);
                 doc.DocumentName = DocumentName;
                 if (PrinterSettings != null) doc.PrinterSettings = PrinterSettings;
                 if (PrintAction == PrintAction.PrintToFile && !string.IsNullOrEmpty(PrintFileName))

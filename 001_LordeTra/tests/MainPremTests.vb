@@ -56,8 +56,8 @@ Public Class MainPremTests
     <Fact>
     Public Sub NewEmployeeWithPayrollSettingsAndAnEvent()
         UseFreshDatabase()
-        Dim Screen As MainPrem = OpenMainPrem()
         Using Watch As New ErrorWatch
+            Dim Screen As MainPrem = OpenMainPrem()
             WhenShown(Function(f) TypeOf f Is EmployeeDetail, Sub(f)
                                                                  Dim d = CType(f, EmployeeDetail)
                                                                  d.SSNTextBox.Text = "123-45-6789"
@@ -130,8 +130,8 @@ Public Class MainPremTests
             Table.AddEmployeesRow(Former)
             ta.Update(Table)
         End Using
-        Dim Screen As MainPrem = OpenMainPrem()
         Using Watch As New ErrorWatch
+            Dim Screen As MainPrem = OpenMainPrem()
             Dim Refused As Boolean
             WhenShown(Function(f) TypeOf f Is EmployeeDetail, Sub(f)
                                                                  Dim d = CType(f, EmployeeDetail)
@@ -187,9 +187,9 @@ Public Class MainPremTests
         Using ta As New LordeTraDataSetTableAdapters.EventsTableAdapter
             ta.Update(Data.Events)
         End Using
-        Dim Screen As MainPrem = OpenMainPrem()
         Dim BackupFile As String = Path.Combine(Path.GetTempPath(), "LordeTraBackup" & Guid.NewGuid.ToString("N") & ".xml")
         Using Watch As New ErrorWatch
+            Dim Screen As MainPrem = OpenMainPrem()
             AnswerFileDialog(MainWindow.SaveFileDialog1, BackupFile)
             AnswerMessage("Database Backup", DialogResult.OK)
             MainWindow.BackupDatabaseMenu.PerformClick()

@@ -1,0 +1,198 @@
+''' <summary>
+''' The paychecks screen as the main window opens it: a check worked out through LocalCalculator
+''' and the shipped tax tables, saved and totalled; the defaults' fixed and percent rules, the
+''' Social Security cap, the reverse calculator, the duration and the purge of a year.
+''' </summary>
+Public Class PayChecksPremTests
+    Private MainWindow As EzPayroll
+
+    Public Sub New()
+        UseFreshDatabase()
+        isPremium = False
+        StateMsg = "None"
+        With Global.LordeTra.My.Settings
+            .FedCalculation = "Automatic" : .StateCalculation = "Automatic"
+            .SSCalculation = "Automatic" : .MediCalculation = "Automatic"
+            .EmployeeSS = 4.2 : .Medicare = 1.45
+        End With
+    End Sub
+
+    Private Sub Enter(ByVal Box As Control, ByVal Text As String)
+        Box.Text = Text
+        For Each b As Binding In Box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A weekly, single, hourly employee with one allowance and one state exemption.
+    ''' </summary>
+    Private Function AddEmployee(ByVal Rate As Decimal) As Integer
+        Dim Table As New LordeTraDataSet.EmployeesDataTable
+        Using ta As New LordeTraDataSetTableAdapters.EmployeesTableAdapter
+            Dim Emp = Table.NewEmployeesRow()
+            Emp.SSN = "123-45-6789" : Emp.FirstName = "John" : Emp.MI = "Q" : Emp.LastName = "Public"
+            Emp.FormattedName = "John Q Public" : Emp.Status = "Active"
+            Emp.PayPeriod = "Weekly" : Emp.FilingStatus = "Single" : Emp.PayType = "Hourly"
+            Emp.Rate = Rate : Emp.OvertimeRate = Rate * 1.5D
+            Emp.Allowances = 1 : Emp.AdditionalAllowances = 0 : Emp.StateExemptions = 1
+            Emp.HeadOfHousehold = False : Emp.AEIC = False : Emp.BothSpousesFilingCert = False
+            Emp.D1Visible = False : Emp.D2Visible = False : Emp.D3Visible = False : Emp.D4Visible = False
+            Emp.P1Visible = False : Emp.P2Visible = False : Emp.P3Visible = False : Emp.P4Visible = False
+            Table.AddEmployeesRow(Emp)
+            ta.Update(Table)
+            ta.Fill(Table)
+        End Using
+        Return Table(0).RecID
+    End Function
+
+    Private Sub AddCheck(ByVal EmpID As Integer, ByVal Ending As Date, ByVal Gross As Decimal)
+        Dim Table As New LordeTraDataSet.WagesDataTable
+        Using ta As New LordeTraDataSetTableAdapters.WagesTableAdapter
+            Dim Check = Table.NewWagesRow()
+            Check.EmpID = EmpID : Check.CheckNo = "900" : Check.PayPeriodEnding = Ending : Check.CheckDate = Ending
+            Check.CurYear = Ending.Year : Check.Gross = Gross : Check.Net = Gross : Check.Tips = 0
+            Check.Fed = 0 : Check.SS = 0 : Check.Medicare = 0 : Check.StateTax = 0 : Check.AEIC = 0
+            Table.AddWagesRow(Check)
+            ta.Update(Table)
+        End Using
+    End Sub
+
+    Private Function SavedChecks() As LordeTraDataSet.WagesDataTable
+        Dim Table As New LordeTraDataSet.WagesDataTable
+        Using ta As New LordeTraDataSetTableAdapters.WagesTableAdapter
+            ta.Fill(Table)
+        End Using
+        Return Table
+    End Function
+
+    Private Function OpenPayChecks() As PayChecksPrem
+        MainWindow = New EzPayroll
+        MainWindow.Show()
+        Pump()
+        MainWindow.btnPayChecks.PerformClick()
+        Pump()
+        Return MainWindow.MdiChildren.OfType(Of PayChecksPrem).Single()
+    End Function
+
+    Private Function Amount(ByVal Screen As PayChecksPrem, ByVal Column As String) As Decimal
+        Return CDec(Screen.WagesBindingSource.Current(Column))
+    End Function
+
+    <Fact>
+    Public Sub NewCheckIsCalculatedSavedAndTotalled()
+        AddEmployee(15D)
+        Using Watch As New ErrorWatch
+            Dim Screen = OpenPayChecks()
+            Screen.btnNew.PerformClick()
+            Assert.True(Screen.grpCheck.Enabled)
+            Enter(Screen.HoursTextBox, "40")
+            Screen.btnCalculate.PerformClick()
+            ' 600 less one weekly allowance (67) is 533: 14.70 + 15% of (533 - 198) = 64.95.
+            Assert.Equal(600D, Amount(Screen, "Gross"))
+            Assert.Equal(64.95D, Amount(Screen, "Fed"))
+            Assert.Equal(25.2D, Amount(Screen, "SS"))
+            Assert.Equal(8.7D, Amount(Screen, "Medicare"))
+            Assert.Equal(0D, Amount(Screen, "StateTax"))
+            Assert.Contains("subscription", Screen.lblStateTaxMsg.Text)
+            Assert.Equal(501.15D, Amount(Screen, "Net"))
+            ' Virginia: 52 x 600 - 3000 - 930 = 27270; 720 + 5.75% of 10270 = 1311 a year.
+            StateMsg = "VA until 12/31"
+            Screen.btnCalculate.PerformClick()
+            Assert.Equal(25.21D, Amount(Screen, "StateTax"))
+            Assert.Equal(475.94D, Amount(Screen, "Net"))
+            Assert.True(Screen.btnSave.Enabled)
+
+            Screen.btnSave.PerformClick()
+            Assert.Equal(0, SavedChecks.Count)
+            Enter(Screen.TextBoxCheckNo, "1001")
+            Screen.btnSave.PerformClick()
+            Pump()
+            Dim Saved = SavedChecks()
+            Assert.Equal(1, Saved.Count)
+            Assert.Equal(475.94D, Saved(0).Net)
+            Assert.Equal(CShort(Today.Year), Saved(0).CurYear)
+            Assert.False(Screen.grpCheck.Enabled)
+            Assert.Equal(1, Screen.ListViewAll.Items.Count)
+            Assert.Equal(600.0, curQtrTotals.Gross)
+            Assert.Equal(FormatCurrency(600), Screen.lblYTDGross.Text)
+            Assert.Equal(FormatCurrency(600), Screen.lblGrossWages.Text)
+
+            WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) f.DialogResult = DialogResult.Yes)
+            Screen.btnDelete.PerformClick()
+            Pump()
+            Assert.Equal(0, SavedChecks.Count)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FixedAndPercentDefaultsTheSSCapAndTheReverseCalculator()
+        Dim EmpID = AddEmployee(10D)
+        AddCheck(EmpID, DateSerial(Today.Year, 1, 1), 101800D)
+        Using Watch As New ErrorWatch
+            Dim Screen = OpenPayChecks()
+            Screen.btnNew.PerformClick()
+            Enter(Screen.HoursTextBox, "40")
+            Global.LordeTra.My.Settings.FedCalculation = "50"
+            Screen.btnCalculate.PerformClick()
+            Assert.Equal(50D, Amount(Screen, "Fed"))
+            ' Only 200 of the 400 is under the 102000 cap.
+            Assert.Equal(8.4D, Amount(Screen, "SS"))
+            Assert.Equal(5.8D, Amount(Screen, "Medicare"))
+            Global.LordeTra.My.Settings.FedCalculation = "10%"
+            Screen.CheckCalculate(False)
+            Assert.Equal(40D, Amount(Screen, "Fed"))
+
+            Global.LordeTra.My.Settings.FedCalculation = "Automatic"
+            Screen.ReverseCalculate(300)
+            Assert.Equal(339.14D, Amount(Screen, "Gross"))
+            Assert.Equal(300D, Amount(Screen, "Net"))
+            Screen.btnCancel.PerformClick()
+            Assert.Equal(1, SavedChecks.Count)
+            Assert.Empty(Watch.Reports)
+        End Using
+        Global.LordeTra.My.Settings.FedCalculation = "Automatic"
+        MainWindow.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DurationIsChosenAndAYearIsPurged()
+        Dim EmpID = AddEmployee(10D)
+        AddCheck(EmpID, DateSerial(Today.Year - 1, 6, 30), 500D)
+        AddCheck(EmpID, DateSerial(Today.Year, 1, 1), 400D)
+        Using Watch As New ErrorWatch
+            Dim Screen = OpenPayChecks()
+            ' Year left checked comes back as "Year".
+            WhenShown(Function(f) TypeOf f Is DialogDuration, Sub(f) CType(f, DialogDuration).OK_Button.PerformClick())
+            Screen.btnDuration.PerformClick()
+            Assert.Equal("Year", Screen.btnDuration.Text)
+            Assert.False(Screen.btn941.Enabled)
+            WhenShown(Function(f) TypeOf f Is DialogDuration, Sub(f)
+                                                                 CType(f, DialogDuration).rdio1stQTR.Checked = True
+                                                                 CType(f, DialogDuration).OK_Button.PerformClick()
+                                                             End Sub)
+            Screen.btnDuration.PerformClick()
+            Assert.Equal("1st Quarter", Screen.btnDuration.Text)
+            Assert.True(Screen.btn941.Enabled)
+            Assert.Equal(1, Screen.WagesBindingSource.Count)
+
+            WhenShown(Function(f) TypeOf f Is DialogYears, Sub(f)
+                                                              Dim Years = CType(f, DialogYears)
+                                                              For i = 0 To Years.ListBoxYears.Items.Count - 1
+                                                                  If Years.ListBoxYears.GetItemText(Years.ListBoxYears.Items(i)) = CStr(Today.Year - 1) Then Years.ListBoxYears.SelectedIndex = i
+                                                              Next
+                                                              Years.OK_Button.PerformClick()
+                                                          End Sub)
+            WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) f.DialogResult = DialogResult.Yes)
+            Screen.btnPurge.PerformClick()
+            Pump()
+            Dim Saved = SavedChecks()
+            Assert.Equal(1, Saved.Count)
+            Assert.Equal(CShort(Today.Year), Saved(0).CurYear)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+End Class

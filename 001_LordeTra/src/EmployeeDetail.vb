@@ -18,6 +18,9 @@ Public Class EmployeeDetail
             ' Main's defaults: Active, Daily, Single and Hourly, born 15 years before today. The
             ' payroll figures start at zero so the paychecks screen can read them.
             EmpRow = CType(bs.AddNew(), DataRowView)
+            ' The caller ends the edit of bs.Current, so the added row must be current; Mono's
+            ' BindingSource leaves the position where it was once the list holds rows.
+            bs.Position = bs.IndexOf(EmpRow)
             EmpRow("Status") = "Active"
             EmpRow("PayPeriod") = "Daily"
             EmpRow("FilingStatus") = "Single"
@@ -135,8 +138,10 @@ Public Class EmployeeDetail
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Try
-            ' Validate runs the focused field's proper case before the values are read.
-            Me.Validate()
+            ' Proper case as leaving each field gives it, also for a field OK was reached from.
+            For Each Box As TextBox In New TextBox() {FirstNameTextBox, MITextBox, LastNameTextBox, CityTextBox, StateTextBox}
+                Box.Text = StrConv(Box.Text, VbStrConv.ProperCase)
+            Next
             If ValidateUserInput() = False Then Exit Sub
             Dim first As String = FirstNameTextBox.Text
             Dim last As String = LastNameTextBox.Text

@@ -177,7 +177,7 @@ Partial Public Class PayChecksPrem
                         ' tips. If those alone pass the cap, all of this period's wages are
                         ' excess. Example: cap 7000, YearGross 12000, period 4000; outside 8000 >
                         ' 7000, so 4000 is added.
-                        If curEmpTotals.YearGross - (curEmpTotals.Gross + curEmpTotals.Tips) > My.Settings.Item("SutaCAp") Then ' this means all wages were in excess of SUTA cap
+                        If curEmpTotals.YearGross - (curEmpTotals.Gross + curEmpTotals.Tips) > My.Settings.Item("SutaCap") Then ' this means all wages were in excess of SUTA cap
                             InExcessOfSutaCap += curEmpTotals.Gross + curEmpTotals.Tips
                         Else
                             InExcessOfSutaCap += (curEmpTotals.YearGross - My.Settings.Item("SutaCap")) - (curEmpTotals.YearGross - (curEmpTotals.Gross + curEmpTotals.Tips))
@@ -238,6 +238,10 @@ Partial Public Class PayChecksPrem
             Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
             Me.Forms941TableAdapter.Fill(Me.LordeTraDataSet.Forms941)
             EmployeesBindingSource.Sort = "FormattedName"
+            ' The pickers show the dates through Value; their Text only writes back (Mono's
+            ' DateTimePicker cannot take a date with its time of day as Text).
+            PayPeriodPicker.DataBindings("Text").ControlUpdateMode = ControlUpdateMode.Never
+            CheckDatePicker.DataBindings("Text").ControlUpdateMode = ControlUpdateMode.Never
             ShowDeductionTitles()
             lblSutaCap.Text = Format(My.Settings.SutaCap, "#,##0")
             btnYear.Text = Year(Today)
@@ -419,8 +423,11 @@ Partial Public Class PayChecksPrem
             Next
             ' A salaried employee's rate is for the year.
             If Emp("PayType") & "" = "Salaried" Then Check("Gross") = Cents(Nz(Emp("Rate")) / PeriodsPerYear(Emp("PayPeriod") & ""))
+            ' Mono's BindingSource leaves the position where it was once the list holds rows.
+            WagesBindingSource.Position = WagesBindingSource.IndexOf(Check)
             Calculated = False
             WagesBindingSource.ResetCurrentItem()
+            ShowEntries()
             EnableEditing(True)
             HoursTextBox.Focus()
         Catch ex As Exception
@@ -447,6 +454,33 @@ Partial Public Class PayChecksPrem
         HoursTextBox.DataBindings("Text").WriteValue()
         OvertimeHoursTextBox.DataBindings("Text").WriteValue()
         GrossTextBox.DataBindings("Text").WriteValue()
+    End Sub
+
+    Private Function EntryBoxes() As TextBox()
+        Return New TextBox() {HoursTextBox, OvertimeHoursTextBox, GrossTextBox, TipsTextBox, FedTextBox, SSTextBox, MedicareTextBox, StateTaxTextBox, AEICTextBox, DD1TextBox, DD2TextBox, DD3TextBox, DD4TextBox, TextBoxCheckNo, TextBoxNotes}
+    End Function
+
+    ''' <summary>
+    ''' Hands what was typed in the check on to the row, also from the box that still has the focus
+    ''' (Mono's Validate does not); a box left blank keeps the row's value.
+    ''' </summary>
+    Private Sub TakeEntries()
+        For Each Box As TextBox In EntryBoxes()
+            If Box.Text <> "" Then Box.DataBindings("Text").WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the check's row again in its boxes (Mono's BindingSource does not on ResetCurrentItem).
+    ''' </summary>
+    Private Sub ShowEntries()
+        Dim Boxes As New List(Of Control)(EntryBoxes())
+        Boxes.AddRange(New Control() {PD1TextBox, PD2TextBox, PD3TextBox, PD4TextBox, lblNet, lblTaxableFed, lblTaxableSSMed, lblTaxableState})
+        For Each Box As Control In Boxes
+            Box.DataBindings("Text").ReadValue()
+        Next
+        PayPeriodPicker.DataBindings("Value").ReadValue()
+        CheckDatePicker.DataBindings("Value").ReadValue()
     End Sub
 
     Private Sub Hours_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles HoursTextBox.Validated, OvertimeHoursTextBox.Validated
@@ -478,6 +512,7 @@ Partial Public Class PayChecksPrem
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Try
             Me.Validate()
+            TakeEntries()
             GrossFromHours()
             CalculateCheck()
             btnSave.Enabled = Calculated
@@ -489,6 +524,7 @@ Partial Public Class PayChecksPrem
     Private Sub btnReverseCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReverseCalculator.Click
         Try
             Me.Validate()
+            TakeEntries()
             Dim Wanted As String = InputBox("The net pay wanted:", "Reverse Paycheck")
             If Not IsNumeric(Wanted) OrElse CDbl(Wanted) <= 0 Then Exit Sub
             Cursor = Cursors.WaitCursor
@@ -504,6 +540,7 @@ Partial Public Class PayChecksPrem
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             Me.Validate()
+            TakeEntries()
             If Trim(TextBoxCheckNo.Text) = "" Then
                 ToolTip1.ToolTipTitle = "Please Check Your Input"
                 ToolTip1.Show("A check number is required", TextBoxCheckNo, 0, TextBoxCheckNo.Height, 3000)
@@ -511,7 +548,6 @@ Partial Public Class PayChecksPrem
                 Exit Sub
             End If
             If Not Calculated Then Exit Sub
-            TextBoxCheckNo.DataBindings("Text").WriteValue()
             Dim Check As DataRowView = WagesBindingSource.Current
             Check("CurYear") = Year(Check("PayPeriodEnding"))
             WagesBindingSource.EndEdit()

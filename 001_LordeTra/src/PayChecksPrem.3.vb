@@ -286,6 +286,7 @@ Partial Public Class PayChecksPrem
         Check("StateTaxable") = Cents(TaxEmp.StateTaxable)
         UpdateNet()
         WagesBindingSource.ResetCurrentItem()
+        ShowEntries()
         If Not Reverse AndAlso TaxEmp.Msg & "" <> "" Then MessageBox.Show(TaxEmp.Msg, "Tax Calculation", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Calculated = True
     End Sub

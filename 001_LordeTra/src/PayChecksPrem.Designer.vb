@@ -1923,7 +1923,6 @@ Partial Class PayChecksPrem
         '
         'GridOtherDeductions
         '
-        Me.GridOtherDeductions.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.GridOtherDeductions.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
         Me.GridOtherDeductions.BackgroundColor = System.Drawing.Color.White
         Me.GridOtherDeductions.BorderStyle = System.Windows.Forms.BorderStyle.None
@@ -1938,6 +1937,7 @@ Partial Class PayChecksPrem
         Me.GridOtherDeductions.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle21
         Me.GridOtherDeductions.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.GridOtherDeductions.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
+        Me.GridOtherDeductions.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.GridOtherDeductions.Enabled = False
         Me.GridOtherDeductions.EnableHeadersVisualStyles = False
         Me.GridOtherDeductions.GridColor = System.Drawing.Color.White
@@ -1972,7 +1972,6 @@ Partial Class PayChecksPrem
         '
         'GridPreTax
         '
-        Me.GridPreTax.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.GridPreTax.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
         Me.GridPreTax.BackgroundColor = System.Drawing.Color.White
         Me.GridPreTax.BorderStyle = System.Windows.Forms.BorderStyle.None
@@ -1987,6 +1986,7 @@ Partial Class PayChecksPrem
         Me.GridPreTax.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle24
         Me.GridPreTax.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.GridPreTax.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.PreTaxItem, Me.PreTaxAmt})
+        Me.GridPreTax.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.GridPreTax.Enabled = False
         Me.GridPreTax.EnableHeadersVisualStyles = False
         Me.GridPreTax.GridColor = System.Drawing.Color.White

@@ -6,7 +6,7 @@ Friend Module TaxTables
     ''' </summary>
     Friend Function LoadTaxTables(ByVal PayPeriod As String, ByVal FilingStatus As String) As DataSet
         Dim ds As New DataSet
-        ds.ReadXml(IO.Path.Combine(My.Application.Info.DirectoryPath, "TaxTables.xml"))
+        ds.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TaxTables.xml"))
         For Each Row As DataRow In ds.Tables("Fed").Select()
             If Row("PayPeriod") <> PayPeriod Or Row("FilingStatus") <> IIf(FilingStatus = "Single", "Single", "Married") Then Row.Delete()
         Next

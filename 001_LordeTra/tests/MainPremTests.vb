@@ -64,7 +64,6 @@ Public Class MainPremTests
                                                                  d.FirstNameTextBox.Text = "John"
                                                                  d.MITextBox.Text = "Q"
                                                                  d.LastNameTextBox.Text = "public"
-                                                                 d.ActiveControl = d.LastNameTextBox
                                                                  d.OK_Button.PerformClick()
                                                              End Sub)
             Screen.btnNewEmp.PerformClick()

@@ -8,7 +8,7 @@ Public Class PayChecksPremTests
 
     Public Sub New()
         UseFreshDatabase()
-        isPremium = False
+        isPremium = True
         StateMsg = "None"
         With Global.LordeTra.My.Settings
             .FedCalculation = "Automatic" : .StateCalculation = "Automatic"
@@ -51,8 +51,11 @@ Public Class PayChecksPremTests
         Using ta As New LordeTraDataSetTableAdapters.WagesTableAdapter
             Dim Check = Table.NewWagesRow()
             Check.EmpID = EmpID : Check.CheckNo = "900" : Check.PayPeriodEnding = Ending : Check.CheckDate = Ending
-            Check.CurYear = Ending.Year : Check.Gross = Gross : Check.Net = Gross : Check.Tips = 0
-            Check.Fed = 0 : Check.SS = 0 : Check.Medicare = 0 : Check.StateTax = 0 : Check.AEIC = 0
+            For Each Column As String In Split("Tips,Fed,StateTax,SS,Medicare,AEIC,Hours,OvertimeHours,DD1,DD2,DD3,DD4,PD1,PD2,PD3,PD4", ",")
+                Check(Column) = 0
+            Next
+            Check.CurYear = Ending.Year : Check.Gross = Gross : Check.Net = Gross
+            Check.FedTaxable = Gross : Check.SSMedTaxable = Gross : Check.StateTaxable = Gross
             Table.AddWagesRow(Check)
             ta.Update(Table)
         End Using

@@ -400,7 +400,8 @@ Partial Public Class PayChecksPrem
         grpCheck.Enabled = Editing
         ToolStripSave.Visible = Editing
         btnSave.Enabled = False
-        WagesToolStrip.Enabled = Not Editing
+        ' The check's buttons take the place of the screen's.
+        WagesToolStrip.Visible = Not Editing
         ComboBox1.Enabled = Not Editing
         TabControl1.Enabled = Not Editing
         If Not Editing Then lblStateTaxMsg.Text = ""
@@ -671,7 +672,7 @@ Partial Public Class PayChecksPrem
 
     ''' <summary>
     ''' The history report: every employee's checks of the year and duration shown, as on the All
-    ''' Employees tab, previewed and printed on the printer chosen.
+    ''' Employees tab, previewed, then printed on the printer chosen.
     ''' </summary>
     Private Sub btnPrtRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrtRpt.Click
         Try
@@ -679,12 +680,12 @@ Partial Public Class PayChecksPrem
             Report.DocumentName = "Paycheck History"
             AddHandler Report.BeginPrint, AddressOf Report_BeginPrint
             AddHandler Report.PrintPage, AddressOf Report_PrintPage
+            PrintPreviewDialog1.Document = Report
+            PrintPreviewDialog1.ShowDialog()
+            ' Printed from here: the preview's own print button does nothing under Mono.
             PrintDialog1.AllowPrintToFile = False
             PrintDialog1.Document = Report
-            If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                PrintPreviewDialog1.Document = Report
-                PrintPreviewDialog1.ShowDialog()
-            End If
+            If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then Report.Print()
         Catch ex As Exception
             ReportError("PayChecksPrem btnPrtRpt line: " & Erl() & " ", ex)
         End Try

@@ -39,4 +39,20 @@ Public Class StartTests
         Assert.True(Shown.IsDisposed)
     End Sub
 
+    ''' <summary>
+    ''' Settings are saved on exit: a changed one comes back, and so do those left at their
+    ''' defaults.
+    ''' </summary>
+    <Fact>
+    Public Sub SavedSettingsComeBackWithTheirDefaults()
+        With LordeTra.My.MySettings.Default
+            .EmpGridWidth = 600
+            .Save()
+            .Reload()
+            Assert.Equal(600, .EmpGridWidth)
+            Assert.Equal("Deduction1", .DD1Title)
+            .Reset()
+        End With
+    End Sub
+
 End Class

@@ -124,14 +124,10 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.CheckPrintSettingsDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' One reset for the clear and the load together, so bound lists never see the table
-            ' empty in between.
-            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -302,14 +298,10 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.EventsDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' One reset for the clear and the load together, so bound lists never see the table
-            ' empty in between.
-            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -657,14 +649,10 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.Forms941DataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' One reset for the clear and the load together, so bound lists never see the table
-            ' empty in between.
-            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -881,14 +869,10 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.WagesDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' One reset for the clear and the load together, so bound lists never see the table
-            ' empty in between.
-            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -903,14 +887,10 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
         Public Overloads Overridable Function FillYears(ByVal dataTable As LordeTraDataSet.WagesDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
-            ' One reset for the clear and the load together, so bound lists never see the table
-            ' empty in between.
-            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            dataTable.EndLoadData
             Return returnValue
         End Function
         
@@ -1219,14 +1199,10 @@ Namespace LordeTraDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As LordeTraDataSet.EmployeesDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            ' One reset for the clear and the load together, so bound lists never see the table
-            ' empty in between.
-            dataTable.BeginLoadData
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            dataTable.EndLoadData
             Return returnValue
         End Function
         

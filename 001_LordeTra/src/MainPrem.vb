@@ -311,6 +311,7 @@ Friend Class MainPrem
                         End If
                     End If
                 End With
+                FillEventListView() : FillPastEventListView()
             Else : Me.EmployeesBindingSource.CancelEdit()
             End If
 
@@ -368,6 +369,7 @@ Friend Class MainPrem
                     Me.EmployeesBindingSource.RemoveCurrent()
                     Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
                     Me.EmployeesBindingSource.MoveLast()
+                    FillEventListView() : FillPastEventListView()
                 Else
                     ' On cancel the added row is dropped from the binding source.
                     EmployeesBindingSource.RemoveCurrent()
@@ -987,6 +989,7 @@ Friend Class MainPrem
             Setting941.Fill(Me.LordeTraDataSet.CheckPrintSettings)
             EmployeesBindingSource.Filter = VarEmp
             WagesBindingSource.Filter = VarWages
+            FillEventListView() : FillPastEventListView()
             ' With more than one MDI child open, the second is closed so it does not keep the
             ' replaced data.
             If EzPayroll.MdiChildren.GetUpperBound(0) > 0 Then EzPayroll.MdiChildren(1).Close()

@@ -549,6 +549,7 @@ Partial Public Class PayChecksPrem
                 Exit Sub
             End If
             If Not Calculated Then Exit Sub
+            UpdateNet()
             Dim Check As DataRowView = WagesBindingSource.Current
             Check("CurYear") = Year(Check("PayPeriodEnding"))
             WagesBindingSource.EndEdit()
@@ -676,27 +677,31 @@ Partial Public Class PayChecksPrem
     ''' </summary>
     Private Sub btnPrtRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrtRpt.Click
         Try
-            Dim Report As New System.Drawing.Printing.PrintDocument
-            Report.DocumentName = "Paycheck History"
-            AddHandler Report.BeginPrint, AddressOf Report_BeginPrint
-            AddHandler Report.PrintPage, AddressOf Report_PrintPage
-            PrintPreviewDialog1.Document = Report
+            PrintPreviewDialog1.Document = HistoryReport()
             PrintPreviewDialog1.ShowDialog()
-            ' Printed from here: the preview's own print button does nothing under Mono.
+            ' Printed from here on a document of its own: under Mono the preview's print button does
+            ' not print and the previewed document keeps printing to the preview.
             PrintDialog1.AllowPrintToFile = False
-            PrintDialog1.Document = Report
-            If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then Report.Print()
+            PrintDialog1.Document = HistoryReport()
+            If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then PrintDialog1.Document.Print()
         Catch ex As Exception
             ReportError("PayChecksPrem btnPrtRpt line: " & Erl() & " ", ex)
         End Try
     End Sub
+
+    Private Function HistoryReport() As System.Drawing.Printing.PrintDocument
+        HistoryReport = New System.Drawing.Printing.PrintDocument
+        HistoryReport.DocumentName = "Paycheck History"
+        AddHandler HistoryReport.BeginPrint, AddressOf Report_BeginPrint
+        AddHandler HistoryReport.PrintPage, AddressOf Report_PrintPage
+    End Function
 
     ''' <summary>
     ''' The preview and the printer each print the report from its start.
     ''' </summary>
     Private Sub Report_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
         TitleFont = New Font("Arial", 14, FontStyle.Bold)
-        HeaderFont = New Font("Arial", 9, FontStyle.Bold)
+        HeaderFont = New Font("Arial", 8, FontStyle.Bold)
         PrintFont = New Font("Arial", 9)
         GroupFont = New Font("Arial", 10, FontStyle.Bold Or FontStyle.Italic)
         count = 0
@@ -708,16 +713,19 @@ Partial Public Class PayChecksPrem
     ''' GroupCount and GroupItemCount say where the last page stopped; count is the checks printed.
     ''' </summary>
     Private Sub Report_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        ' Mono's printer graphics place text in points, not in hundredths of an inch as the rest.
+        Dim TextScale As Single = IIf(Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not CType(sender, System.Drawing.Printing.PrintDocument).PrintController.IsPreview, 0.72F, 1.0F)
+        Dim Put = Sub(Text As String, TextFont As Font, x As Single, y0 As Single) e.Graphics.DrawString(Text, TextFont, Brushes.Black, x * TextScale, y0 * TextScale)
         Dim Left As Single = e.MarginBounds.Left
         Dim y As Single = e.MarginBounds.Top
-        Dim LineHeight As Single = PrintFont.GetHeight(e.Graphics) + 2
+        Dim LineHeight As Single = PrintFont.GetHeight(100) + 2
         Dim ColumnWidth As Single = e.MarginBounds.Width / ListViewAll.Columns.Count
         Dim i As Integer
 
-        e.Graphics.DrawString(Replace(GrpCoTotals.Text, "Company Totals", "Paycheck History"), TitleFont, Brushes.Black, Left, y)
-        y += TitleFont.GetHeight(e.Graphics) * 2
+        Put(Replace(GrpCoTotals.Text, "Company Totals", "Paycheck History"), TitleFont, Left, y)
+        y += TitleFont.GetHeight(100) * 2
         For i = 0 To ListViewAll.Columns.Count - 1
-            e.Graphics.DrawString(ListViewAll.Columns(i).Text, HeaderFont, Brushes.Black, Left + i * ColumnWidth, y)
+            Put(ListViewAll.Columns(i).Text, HeaderFont, Left + i * ColumnWidth, y)
         Next
         y += LineHeight * 1.5F
 
@@ -725,13 +733,13 @@ Partial Public Class PayChecksPrem
             Dim EmpGroup As ListViewGroup = ListViewAll.Groups(GroupCount)
             If GroupItemCount = 0 And EmpGroup.Items.Count > 0 Then
                 If y + LineHeight * 2 > e.MarginBounds.Bottom Then e.HasMorePages = True : Exit Sub
-                e.Graphics.DrawString(EmpGroup.Header, GroupFont, Brushes.Navy, Left, y)
-                y += GroupFont.GetHeight(e.Graphics) + 2
+                Put(EmpGroup.Header, GroupFont, Left, y)
+                y += GroupFont.GetHeight(100) + 2
             End If
             Do While GroupItemCount < EmpGroup.Items.Count
                 If y + LineHeight > e.MarginBounds.Bottom Then e.HasMorePages = True : Exit Sub
                 For i = 0 To EmpGroup.Items(GroupItemCount).SubItems.Count - 1
-                    e.Graphics.DrawString(EmpGroup.Items(GroupItemCount).SubItems(i).Text, PrintFont, Brushes.Black, Left + i * ColumnWidth, y)
+                    Put(EmpGroup.Items(GroupItemCount).SubItems(i).Text, PrintFont, Left + i * ColumnWidth, y)
                 Next
                 y += LineHeight
                 GroupItemCount += 1
@@ -742,9 +750,10 @@ Partial Public Class PayChecksPrem
         Loop
 
         y += LineHeight
-        e.Graphics.DrawString(count & " checks     Gross " & FormatCurrency(curQtrTotals.Gross) & "     Tips " & FormatCurrency(curQtrTotals.Tips) & _
-                              "     Federal " & FormatCurrency(curQtrTotals.Fed) & "     SS " & FormatCurrency(curQtrTotals.SS) & _
-                              "     Medicare " & FormatCurrency(curQtrTotals.Medicare) & "     State " & FormatCurrency(curQtrTotals.StateTax), HeaderFont, Brushes.Black, Left, y)
+        Put(count & " checks     Gross " & FormatCurrency(curQtrTotals.Gross) & "     Tips " & FormatCurrency(curQtrTotals.Tips) & _
+            "     Federal " & FormatCurrency(curQtrTotals.Fed), HeaderFont, Left, y)
+        Put("SS " & FormatCurrency(curQtrTotals.SS) & "     Medicare " & FormatCurrency(curQtrTotals.Medicare) & _
+            "     State " & FormatCurrency(curQtrTotals.StateTax), HeaderFont, Left, y + LineHeight)
         e.HasMorePages = False
     End Sub
 

@@ -17,6 +17,7 @@ Public Class MainPremTests
 
     Private Function OpenMainPrem() As MainPrem
         isPremium = True
+        NewMainWindow()
         MainWindow.Show()
         Pump()
         Return CType(MainWindow.MdiChildren(0), MainPrem)
@@ -39,7 +40,7 @@ Public Class MainPremTests
     End Function
 
     ''' <summary>
-    ''' Answers the file dialog by typing the name into its file name box and pressing Save/Open.
+    ''' Answers Mono's file dialog by typing the name into its file name box and pressing Save/Open.
     ''' </summary>
     Private Sub AnswerFileDialog(ByVal Dialog As FileDialog, ByVal FileName As String)
         Dim Part = Function(Name As String) GetType(FileDialog).GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
@@ -47,10 +48,6 @@ Public Class MainPremTests
                                                      CType(Part("fileNameComboBox"), ComboBox).Text = FileName
                                                      CType(Part("openSaveButton"), Button).PerformClick()
                                                  End Sub)
-    End Sub
-
-    Private Sub AnswerMessage(ByVal Caption As String, ByVal Answer As DialogResult)
-        WhenShown(Function(f) f.Text = Caption, Sub(f) f.DialogResult = Answer)
     End Sub
 
     <Fact>
@@ -160,9 +157,7 @@ Public Class MainPremTests
         UseFreshDatabase()
         Dim Data As New LordeTraDataSet
         Dim Emp = Data.Employees.NewEmployeesRow
-        Emp.SSN = "987-65-4321"
-        Emp.FormattedName = "Eve  Stone"
-        Emp.Status = "Active"
+        Emp.SSN = "987-65-4321" : Emp.FormattedName = "Eve  Stone" : Emp.Status = "Active"
         Data.Employees.AddEmployeesRow(Emp)
         Using ta As New LordeTraDataSetTableAdapters.EmployeesTableAdapter
             ta.Update(Data.Employees)
@@ -170,19 +165,14 @@ Public Class MainPremTests
         End Using
         Dim EmpID As Integer = Data.Employees(0).RecID
         Dim Wage = Data.Wages.NewWagesRow
-        Wage.EmpID = EmpID
-        Wage.CheckNo = "1001"
-        Wage.Gross = 500D
+        Wage.EmpID = EmpID : Wage.CheckNo = "1001" : Wage.Gross = 500D
         Data.Wages.AddWagesRow(Wage)
+        Dim Ev = Data.Events.NewEventsRow
+        Ev.EmpID = EmpID : Ev.EventDate = Today.AddDays(3) : Ev.EventDesc = "Review" : Ev.AutoDelete = False
+        Data.Events.AddEventsRow(Ev)
         Using ta As New LordeTraDataSetTableAdapters.WagesTableAdapter
             ta.Update(Data.Wages)
         End Using
-        Dim Ev = Data.Events.NewEventsRow
-        Ev.EmpID = EmpID
-        Ev.EventDate = Today.AddDays(3)
-        Ev.EventDesc = "Review"
-        Ev.AutoDelete = False
-        Data.Events.AddEventsRow(Ev)
         Using ta As New LordeTraDataSetTableAdapters.EventsTableAdapter
             ta.Update(Data.Events)
         End Using
@@ -190,14 +180,14 @@ Public Class MainPremTests
         Using Watch As New ErrorWatch
             Dim Screen As MainPrem = OpenMainPrem()
             AnswerFileDialog(MainWindow.SaveFileDialog1, BackupFile)
-            AnswerMessage("Database Backup", DialogResult.OK)
+            WhenShown(Function(f) f.Text = "Database Backup", Sub(f) f.DialogResult = DialogResult.OK)
             MainWindow.BackupDatabaseMenu.PerformClick()
             Pump()
             Assert.True(File.Exists(BackupFile))
 
             AnswerFileDialog(Screen.OpenFileDialog1, BackupFile)
             WhenShown(Function(f) f.Text = "Please Confirm", Sub(f)
-                                                                 AnswerMessage("Database Restore", DialogResult.OK)
+                                                                 WhenShown(Function(g) g.Text = "Database Restore", Sub(g) g.DialogResult = DialogResult.OK)
                                                                  f.DialogResult = DialogResult.Yes
                                                              End Sub)
             MainWindow.RestoreDatabaseMenu.PerformClick()
@@ -216,6 +206,7 @@ Public Class MainPremTests
             Assert.Equal(1, SavedEvents.Count)
             Assert.Equal(Employees(0).RecID, SavedEvents(0).EmpID)
             Assert.Equal("Review", SavedEvents(0).EventDesc)
+            Assert.Equal(SavedEvents(0).RecID, Screen.ListViewEvents.Items(0).Tag)
             Assert.Empty(Watch.Reports)
         End Using
         MainWindow.Close()

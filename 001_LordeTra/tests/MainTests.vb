@@ -10,10 +10,10 @@ Public Class MainTests
         Next
     End Sub
 
-    Private Function OpenMain() As EzPayroll
-        UseFreshDatabase()
+    Private Function OpenMain(Optional ByVal FreshDatabase As Boolean = True) As EzPayroll
+        If FreshDatabase Then UseFreshDatabase()
         isPremium = False
-        Dim MainWindow As EzPayroll = LordeTra.My.MyProject.Forms.EzPayroll
+        Dim MainWindow As EzPayroll = NewMainWindow()
         MainWindow.Show()
         Pump()
         Return MainWindow
@@ -109,6 +109,28 @@ Public Class MainTests
             Assert.Empty(Watch.Reports)
         End Using
         MainWindow.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A start with saved employees fills the list without an error report.
+    ''' </summary>
+    <Fact>
+    Public Sub OpensWithSavedEmployees()
+        UseFreshDatabase()
+        Dim Saved As New LordeTraDataSet.EmployeesDataTable
+        Saved.AddEmployeesRow(Saved.NewEmployeesRow)
+        With Saved(0)
+            .SSN = "111-11-1111" : .FirstName = "Ann" : .MI = "" : .LastName = "Lee" : .FormattedName = "Ann  Lee" : .Status = "Active"
+        End With
+        Using ta As New LordeTraDataSetTableAdapters.EmployeesTableAdapter
+            ta.Update(Saved)
+        End Using
+        Using Watch As New ErrorWatch
+            Dim MainWindow As EzPayroll = OpenMain(False)
+            Assert.Equal("1 Current Employee", CType(MainWindow.MdiChildren(0), Main).EmployeesDataGridView.Columns(0).HeaderText)
+            MainWindow.Close()
+            Assert.Empty(Watch.Reports)
+        End Using
     End Sub
 
 End Class

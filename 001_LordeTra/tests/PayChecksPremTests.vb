@@ -104,6 +104,7 @@ Public Class PayChecksPremTests
             Screen.btnCalculate.PerformClick()
             Assert.Equal(25.21D, Amount(Screen, "StateTax"))
             Assert.Equal(475.94D, Amount(Screen, "Net"))
+            StateMsg = "None"
             Assert.True(Screen.btnSave.Enabled)
 
             Screen.btnSave.PerformClick()

@@ -10,6 +10,7 @@ Public Class StartTests
     Public Sub MainFormIsEzPayrollWithTheBasicEmployeeScreen()
         UseFreshDatabase()
         isPremium = False
+        NewMainWindow()
         Dim App = LordeTra.My.MyProject.Application
         App.GetType.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App, Nothing)
         Dim MainWindow As Form = App.GetType.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(App)

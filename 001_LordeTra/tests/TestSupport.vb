@@ -21,6 +21,15 @@ Friend Module TestSupport
     End Function
 
     ''' <summary>
+    ''' The main window's default instance, which the program's own code refers to, made anew so
+    ''' that no screen of an earlier test is still in it.
+    ''' </summary>
+    Friend Function NewMainWindow() As EzPayroll
+        LordeTra.My.MyProject.Forms.EzPayroll = Nothing
+        Return LordeTra.My.MyProject.Forms.EzPayroll
+    End Function
+
+    ''' <summary>
     ''' Runs Answer on the first open form that Match accepts, once it shows (a modal dialog or a
     ''' message box opened by the code under test). The timer ticks inside the dialog's own loop.
     ''' </summary>

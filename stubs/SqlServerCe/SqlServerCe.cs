@@ -251,6 +251,39 @@ namespace System.Data.SqlServerCe
             get => (SqlCeCommand)base.DeleteCommand;
             set => base.DeleteCommand = value;
         }
+
+        // Adds the rows one at a time rather than in one load: Mono's CurrencyManager, on the
+        // single reset that a load raises, reports a position change while its position is still
+        // -1, and a bound form reading Current then fails.
+        public new int Fill(DataTable dataTable)
+        {
+            var connection = SelectCommand.Connection;
+            bool close = connection.State != ConnectionState.Open;
+            if (close) connection.Open();
+            try
+            {
+                int count = 0;
+                using (var reader = SelectCommand.ExecuteReader())
+                    while (reader.Read())
+                    {
+                        DataRow row = dataTable.NewRow();
+                        for (int i = 0; i < reader.FieldCount; i++)
+                        {
+                            DataColumn column = dataTable.Columns[reader.GetName(i)];
+                            if (column != null)
+                                row[column] = reader.IsDBNull(i) ? DBNull.Value : Convert.ChangeType(reader.GetValue(i), column.DataType);
+                        }
+                        dataTable.Rows.Add(row);
+                        row.AcceptChanges();
+                        count++;
+                    }
+                return count;
+            }
+            finally
+            {
+                if (close) connection.Close();
+            }
+        }
     }
 
     public sealed class SqlCeEngine

@@ -367,6 +367,12 @@ Public Class Main
             cboFilingStatus.SelectedIndex = 0
             cboPaytype.SelectedIndex = 0
             cboStatus.SelectedIndex = 0
+            ' Mono hands a bound value on only when its box is left, so the defaults are handed on here.
+            For Each Box As Control In New Control() {DOBDateTimePicker, cboPayperiod, cboFilingStatus, cboPaytype, cboStatus}
+                For Each b As Binding In Box.DataBindings
+                    b.WriteValue()
+                Next
+            Next
             ' "New" tells Cancel to remove this added row.
             BindingNavigatorCancel.Tag = "New"
             EnableEditing(True)

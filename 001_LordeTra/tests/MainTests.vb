@@ -43,10 +43,6 @@ Public Class MainTests
             Screen.EmployeesBindingSource.Current("OvertimeRate") = 18.75
             Screen.RateTextBox.DataBindings(0).ReadValue()
             Screen.OvertimeRateTextBox.DataBindings(0).ReadValue()
-            ' The lists and dates keep New's defaults, handed on as tabbing through them does.
-            For Each Box As Control In New Control() {Screen.cboStatus, Screen.cboPayperiod, Screen.cboFilingStatus, Screen.cboPaytype, Screen.DOBDateTimePicker, Screen.DateTimePickerStart}
-                Enter(Box, Box.Text)
-            Next
             Screen.SaveToolStripButton.PerformClick()
             Pump()
             Dim Saved = SavedEmployees()
@@ -54,6 +50,7 @@ Public Class MainTests
             Assert.Equal("123-45-6789", Saved(0).SSN)
             Assert.Equal(12.5D, Saved(0).Rate)
             Assert.Equal("Active", Saved(0).Status)
+            Assert.Equal("Daily", Saved(0).PayPeriod)
             Assert.True(MainWindow.ToolStrip.Enabled)
             Assert.Equal("1 Current Employee", Screen.EmployeesDataGridView.Columns(0).HeaderText)
 

@@ -38,10 +38,6 @@ Public Class EmployeeDetail
         End If
     End Sub
 
-    Private Shared Function ColumnText(ByVal Value As Object) As String
-        If IsDBNull(Value) Then Return "" Else Return CStr(Value)
-    End Function
-
     Private Sub EmployeeDetail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If IsNew Then Me.Text = "New Employee" Else Me.Text = ColumnText(EmpRow("FormattedName"))

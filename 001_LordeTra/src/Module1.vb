@@ -45,6 +45,20 @@ Module Module1
         DialogError.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' A column's value as text, "" when it is null.
+    ''' </summary>
+    Friend Function ColumnText(ByVal Value As Object) As String
+        If IsDBNull(Value) Then Return "" Else Return CStr(Value)
+    End Function
+
+    ''' <summary>
+    ''' A yes/no column's value, False when it is null.
+    ''' </summary>
+    Friend Function ColumnBool(ByVal Value As Object) As Boolean
+        Return Not IsDBNull(Value) AndAlso CBool(Value)
+    End Function
+
     Friend Function GetCopyright() As String
         Return My.Application.Info.Copyright
     End Function
@@ -75,7 +89,8 @@ Module Module1
     Friend Function GetHDSN() As String
         For Each f As String In New String() {"/sys/block/sda/device/serial", "/sys/block/vda/serial", "/sys/block/nvme0n1/device/serial", "/etc/machine-id", "/var/lib/dbus/machine-id"}
             Try
-                If IO.File.Exists(f) AndAlso IO.File.ReadAllText(f).Trim <> "" Then Return IO.File.ReadAllText(f).Trim
+                Dim Id As String = If(IO.File.Exists(f), IO.File.ReadAllText(f).Trim, "")
+                If Id <> "" Then Return Id
             Catch ex As Exception
             End Try
         Next

@@ -351,14 +351,14 @@ Partial Public Class PayChecksPrem
             GridPreTax.Rows.Clear()
             GridOtherDeductions.Rows.Clear()
             If Emp IsNot Nothing Then
-                If IsOn(Emp("P1Visible")) Then GridPreTax.Rows.Add(My.Settings.PD1Title, ytdPD1)
-                If IsOn(Emp("P2Visible")) Then GridPreTax.Rows.Add(My.Settings.PD2Title, ytdPD2)
-                If IsOn(Emp("P3Visible")) Then GridPreTax.Rows.Add(My.Settings.PD3Title, ytdPD3)
-                If IsOn(Emp("P4Visible")) Then GridPreTax.Rows.Add(My.Settings.PD4Title, ytdPD4)
-                If IsOn(Emp("D1Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD1Title, ytdDD1)
-                If IsOn(Emp("D2Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD2Title, ytdDD2)
-                If IsOn(Emp("D3Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD3Title, ytdDD3)
-                If IsOn(Emp("D4Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD4Title, ytdDD4)
+                If ColumnBool(Emp("P1Visible")) Then GridPreTax.Rows.Add(My.Settings.PD1Title, ytdPD1)
+                If ColumnBool(Emp("P2Visible")) Then GridPreTax.Rows.Add(My.Settings.PD2Title, ytdPD2)
+                If ColumnBool(Emp("P3Visible")) Then GridPreTax.Rows.Add(My.Settings.PD3Title, ytdPD3)
+                If ColumnBool(Emp("P4Visible")) Then GridPreTax.Rows.Add(My.Settings.PD4Title, ytdPD4)
+                If ColumnBool(Emp("D1Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD1Title, ytdDD1)
+                If ColumnBool(Emp("D2Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD2Title, ytdDD2)
+                If ColumnBool(Emp("D3Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD3Title, ytdDD3)
+                If ColumnBool(Emp("D4Visible")) Then GridOtherDeductions.Rows.Add(My.Settings.DD4Title, ytdDD4)
             End If
 
             CurEmpMonthlyTotals()
@@ -590,13 +590,22 @@ Partial Public Class PayChecksPrem
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' The year picked in DialogYears, starting at the year shown; 0 when none is picked.
+    ''' </summary>
+    Private Function ChooseYear() As Integer
+        Using Years As New DialogYears
+            Years.Tag = QtrToShow.curYear
+            If Years.ShowDialog(Me) <> DialogResult.OK Then Return 0
+            Return Years.SelectedYear
+        End Using
+    End Function
+
     Private Sub btnYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYear.Click
         Try
-            Using Years As New DialogYears
-                Years.Tag = QtrToShow.curYear
-                If Years.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-                btnYear.Text = Years.SelectedYear
-            End Using
+            Dim Chosen As Integer = ChooseYear()
+            If Chosen = 0 Then Exit Sub
+            btnYear.Text = Chosen
             SetQtrToShow()
             ShowEmployee()
         Catch ex As Exception
@@ -630,12 +639,8 @@ Partial Public Class PayChecksPrem
 
     Private Sub btnPurge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurge.Click
         Try
-            Dim PurgeYear As Integer
-            Using Years As New DialogYears
-                Years.Tag = QtrToShow.curYear
-                If Years.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-                PurgeYear = Years.SelectedYear
-            End Using
+            Dim PurgeYear As Integer = ChooseYear()
+            If PurgeYear = 0 Then Exit Sub
             If MessageBox.Show("Delete every paycheck of " & PurgeYear & "? This cannot be undone.", "Please Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.No Then Exit Sub
             For Each Row As DataRow In LordeTraDataSet.Wages.Select("CurYear=" & PurgeYear)
                 Row.Delete()

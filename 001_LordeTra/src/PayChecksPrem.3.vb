@@ -221,8 +221,8 @@ Partial Public Class PayChecksPrem
         Dim i As Integer
 
         For i = 1 To 4
-            If IsOn(Emp("P" & i & "Visible")) Then PD(i) = Cents(Deduction(Emp("P" & i & "Calc"), My.Settings.Item("PD" & i & "Calc"), Gross))
-            If IsOn(Emp("D" & i & "Visible")) Then DD(i) = Cents(Deduction(Emp("D" & i & "Calc"), My.Settings.Item("DD" & i & "Calc"), Gross))
+            If ColumnBool(Emp("P" & i & "Visible")) Then PD(i) = Cents(Deduction(Emp("P" & i & "Calc"), My.Settings.Item("PD" & i & "Calc"), Gross))
+            If ColumnBool(Emp("D" & i & "Visible")) Then DD(i) = Cents(Deduction(Emp("D" & i & "Calc"), My.Settings.Item("DD" & i & "Calc"), Gross))
             ' A pretax deduction lowers a tax's base unless the defaults keep it taxable for that tax.
             If Not My.Settings.Item("PD" & i & "FedTaxable") Then FedPretax += PD(i)
             If Not My.Settings.Item("PD" & i & "SSMedTaxable") Then SSMedPretax += PD(i)
@@ -239,12 +239,12 @@ Partial Public Class PayChecksPrem
             .HDSN = ProdHDSN
             .PayPeriod = Emp("PayPeriod") & ""
             .FilingStatus = Emp("FilingStatus") & ""
-            .AEIC = IsOn(Emp("AEIC"))
+            .AEIC = ColumnBool(Emp("AEIC"))
             .Allowance = Nz(Emp("Allowances"))
             .AdditionalAllowances = Nz(Emp("AdditionalAllowances"))
             .StateExemptions = Nz(Emp("StateExemptions"))
-            .HeadOfHousehold = IsOn(Emp("HeadOfHousehold"))
-            .BothSpousesFilingCert = IsOn(Emp("BothSpousesFilingCert"))
+            .HeadOfHousehold = ColumnBool(Emp("HeadOfHousehold"))
+            .BothSpousesFilingCert = ColumnBool(Emp("BothSpousesFilingCert"))
             .grossamt = Gross
             .TipsEarned = Tips
             Dim ytd As YTDFigures = CheckYTD(Check)
@@ -395,10 +395,6 @@ Partial Public Class PayChecksPrem
     Private Function Nz(ByVal Value As Object) As Double
         If Value Is Nothing OrElse IsDBNull(Value) OrElse Not IsNumeric(Value) Then Return 0
         Return CDbl(Value)
-    End Function
-
-    Private Function IsOn(ByVal Value As Object) As Boolean
-        Return Not IsDBNull(Value) AndAlso CBool(Value)
     End Function
 
     Private Function Cents(ByVal Amount As Double) As Double

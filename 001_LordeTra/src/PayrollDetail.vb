@@ -11,14 +11,6 @@ Public Class PayrollDetail
         EmpRow = row
     End Sub
 
-    Private Shared Function ColumnText(ByVal Value As Object) As String
-        If IsDBNull(Value) Then Return "" Else Return CStr(Value)
-    End Function
-
-    Private Shared Function ColumnBool(ByVal Value As Object) As Boolean
-        Return Not IsDBNull(Value) AndAlso CBool(Value)
-    End Function
-
     Private Function DeductionCheck(ByVal Name As String) As CheckBox
         Return CType(Me.Controls(Name & "VisibleCheckBox"), CheckBox)
     End Function

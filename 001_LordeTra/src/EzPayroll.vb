@@ -7,6 +7,8 @@ Public Class EzPayroll
     Private Sub EzPayroll_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If My.Settings.StartMaximized Then Me.WindowState = FormWindowState.Maximized
+            ' Every screen's bindings format as its designer asks, from before the screen loads.
+            AddHandler Controls.OfType(Of MdiClient)().First().ControlAdded, Sub(s, a) EnableFormatting(a.Control)
             ShowUsageStatus(isPremium, False)
             ' The employee views apply to the Plus screen only.
             ViewSeparator.Visible = isPremium

@@ -104,9 +104,11 @@ Public Class Main
     End Sub
 
     Private Sub BindingNavigatorCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorCancel.Click
-        ' Only a row added by New is removed. For a modified row, the controls are just rebound.
+        ' Only a row added by New is removed. A modified row gets back the values it had.
         If BindingNavigatorCancel.Tag = "New" Then
             EmployeesBindingSource.Remove(EmployeesBindingSource.Current)
+        Else
+            EmployeesBindingSource.Current.Row.RejectChanges()
         End If
         EmployeesBindingSource.ResetBindings(False)
         EnableEditing(False)
@@ -189,6 +191,7 @@ Public Class Main
             ' two spaces. The grid and the delete prompt show this value.
             EmployeesBindingSource.Current("FormattedName") = first & IIf(MI = "", " ", " " & MI) & " " & last
             ' Validate pushes the focused control's value into the row before EndEdit commits it.
+            HandOnBoxes(Me, EmployeesBindingSource)
             Validate()
             EmployeesBindingSource.EndEdit()
             EmployeesTableAdapter.Update(LordeTraDataSet.Employees)
@@ -360,19 +363,14 @@ Public Class Main
             ' AddNew comes first so the defaults below are written into the new row through the
             ' bindings. With index 0 everywhere, the row starts as Daily, Single, Hourly and
             ' Active.
-            EmployeesBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current.
+            EmployeesBindingSource.Position = EmployeesBindingSource.IndexOf(EmployeesBindingSource.AddNew())
             ' Date of birth starts 15 years before today.
             DOBDateTimePicker.Value = DateAdd(DateInterval.Year, -15, Now)
             cboPayperiod.SelectedIndex = 0
             cboFilingStatus.SelectedIndex = 0
             cboPaytype.SelectedIndex = 0
             cboStatus.SelectedIndex = 0
-            ' Mono hands a bound value on only when its box is left, so the defaults are handed on here.
-            For Each Box As Control In New Control() {DOBDateTimePicker, cboPayperiod, cboFilingStatus, cboPaytype, cboStatus}
-                For Each b As Binding In Box.DataBindings
-                    b.WriteValue()
-                Next
-            Next
             ' "New" tells Cancel to remove this added row.
             BindingNavigatorCancel.Tag = "New"
             EnableEditing(True)

@@ -46,6 +46,42 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' Turns formatting on for every binding of the screen, as its designer asks: Mono's Binding
+    ''' drops the formattingEnabled argument, and a strict binding throws on a null value.
+    ''' </summary>
+    Friend Sub EnableFormatting(ByVal Parent As Control)
+        For Each b As Binding In Parent.DataBindings
+            b.FormattingEnabled = True
+            AddHandler b.Parse, AddressOf ParseNumber
+        Next
+        For Each Child As Control In Parent.Controls
+            EnableFormatting(Child)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads a number from a box as .NET's formatting does, with the currency sign and separators
+    ''' that the screens show; Mono's binding reads plain digits only.
+    ''' </summary>
+    Private Sub ParseNumber(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso (e.DesiredType.IsPrimitive Or e.DesiredType Is GetType(Decimal)) AndAlso IsNumeric(e.Value) Then
+            e.Value = Convert.ChangeType(CDec(e.Value), e.DesiredType)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Hands every bound box of the screen on to its record, as .NET's Validate and EndEdit do:
+    ''' each box is validated as leaving it does, then each binding writes what the box shows.
+    ''' Mono validates only a box that is left, and its EndEdit takes nothing from the boxes.
+    ''' </summary>
+    Friend Sub HandOnBoxes(ByVal Screen As ContainerControl, ByVal Source As BindingSource)
+        Screen.ValidateChildren()
+        For Each b As Binding In Source.CurrencyManager.Bindings
+            If b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' A column's value as text, "" when it is null.
     ''' </summary>
     Friend Function ColumnText(ByVal Value As Object) As String

@@ -66,35 +66,35 @@ Partial Public Class PayChecksPrem
             WagesDataGridView.Columns("PD3").Visible = False
             WagesDataGridView.Columns("PD4").Visible = False
 
-            If CBool(EmployeesBindingSource.Current("D1visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("D1visible")) Then
                 WagesDataGridView.Columns("DD1").HeaderText = My.Settings.DD1Title
                 WagesDataGridView.Columns("DD1").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("D2visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("D2visible")) Then
                 WagesDataGridView.Columns("DD2").HeaderText = My.Settings.DD2Title
                 WagesDataGridView.Columns("DD2").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("D3visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("D3visible")) Then
                 WagesDataGridView.Columns("DD3").HeaderText = My.Settings.DD3Title
                 WagesDataGridView.Columns("DD3").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("D4visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("D4visible")) Then
                 WagesDataGridView.Columns("DD4").HeaderText = My.Settings.DD4Title
                 WagesDataGridView.Columns("DD4").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("P1visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("P1visible")) Then
                 WagesDataGridView.Columns("PD1").HeaderText = My.Settings.PD1Title
                 WagesDataGridView.Columns("PD1").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("P2visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("P2visible")) Then
                 WagesDataGridView.Columns("PD2").HeaderText = My.Settings.PD2Title
                 WagesDataGridView.Columns("PD2").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("P3visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("P3visible")) Then
                 WagesDataGridView.Columns("PD3").HeaderText = My.Settings.PD3Title
                 WagesDataGridView.Columns("PD3").Visible = True
             End If
-            If CBool(EmployeesBindingSource.Current("P4visible")) Then
+            If ColumnBool(EmployeesBindingSource.Current("P4visible")) Then
                 WagesDataGridView.Columns("PD4").HeaderText = My.Settings.PD4Title
                 WagesDataGridView.Columns("PD4").Visible = True
             End If

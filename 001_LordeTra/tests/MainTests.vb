@@ -109,6 +109,69 @@ Public Class MainTests
     End Sub
 
     ''' <summary>
+    ''' New, then the boxes filled as a user types them (no box left), then Save.
+    ''' </summary>
+    Private Sub AddEmployee(ByVal Screen As Main, ByVal SSN As String, ByVal First As String, ByVal Last As String, ByVal City As String, ByVal Notes As String)
+        Screen.NewToolStripButton.PerformClick()
+        Screen.SSNTextBox.Text = SSN
+        Screen.FirstNameTextBox.Text = First
+        Screen.LastNameTextBox.Text = Last
+        Screen.CityTextBox.Text = City
+        Screen.RateTextBox.Text = "20"
+        Screen.OvertimeRateTextBox.Text = "28.125"
+        Screen.NotesTextBox.Text = Notes
+        Screen.SaveToolStripButton.PerformClick()
+        Pump()
+    End Sub
+
+    <Fact>
+    Public Sub TwoEmployeesAreStoredAsShownAndCancelChangesNothing()
+        Dim MainWindow As EzPayroll = OpenMain()
+        Using Watch As New ErrorWatch
+            Dim Screen As Main = CType(MainWindow.MdiChildren(0), Main)
+            AddEmployee(Screen, "111-11-1111", "ann", "o'brien", "new york", "First")
+            AddEmployee(Screen, "222-22-2222", "bob", "lee", "richmond", "Second")
+            Dim Saved = SavedEmployees()
+            Assert.Equal(2, Saved.Count)
+            Dim Ann = Saved.First(Function(r) r.SSN = "111-11-1111")
+            Assert.Equal("O'brien", Ann.LastName)
+            Assert.Equal("New York", Ann.City)
+            Assert.Equal("First", Ann.Notes)
+            Assert.Equal(28.13D, Ann.OvertimeRate)
+            Assert.False(Ann.IsHireDateNull Or Ann.IsAEICNull Or Ann.IsBothSpousesFilingCertNull)
+            Assert.Equal(2, Screen.EmployeesDataGridView.Rows.Count)
+            Assert.Equal("2 Current Employees", Screen.EmployeesDataGridView.Columns(0).HeaderText)
+
+            ' Modify, a box changed and left, then Cancel: the record is as it was.
+            Screen.EmployeesBindingSource.Position = Screen.EmployeesBindingSource.Find("SSN", "111-11-1111")
+            Screen.OpenToolStripButton.PerformClick()
+            Screen.CityTextBox.Text = "Boston"
+            Screen.CityTextBox.DataBindings(0).WriteValue()
+            Screen.BindingNavigatorCancel.PerformClick()
+            Assert.Equal("New York", Screen.CityTextBox.Text)
+            ' New, then Cancel: only the new row goes.
+            Screen.NewToolStripButton.PerformClick()
+            Screen.BindingNavigatorCancel.PerformClick()
+            Assert.Equal(2, Screen.EmployeesBindingSource.Count)
+            ' Modify and Save of the other employee changes only that one.
+            Screen.EmployeesBindingSource.Position = Screen.EmployeesBindingSource.Find("SSN", "222-22-2222")
+            Screen.OpenToolStripButton.PerformClick()
+            Screen.NotesTextBox.Text = "Changed"
+            Screen.SaveToolStripButton.PerformClick()
+            Pump()
+            Saved = SavedEmployees()
+            Assert.Equal("New York", Saved.First(Function(r) r.SSN = "111-11-1111").City)
+            Assert.Equal("Changed", Saved.First(Function(r) r.SSN = "222-22-2222").Notes)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+        ' After a restart both are listed.
+        MainWindow = OpenMain(False)
+        Assert.Equal(2, CType(MainWindow.MdiChildren(0), Main).EmployeesDataGridView.Rows.Count)
+        MainWindow.Close()
+    End Sub
+
+    ''' <summary>
     ''' A start with saved employees fills the list without an error report.
     ''' </summary>
     <Fact>

@@ -38,6 +38,10 @@ Partial Public Class FormCheckPrint
         YTDFig = myYtd
 
         ' Add any initialization after the InitializeComponent() call.
+        ' Mono draws the text of an AutoSize label with a border only with compatible text rendering.
+        For Each c As Control In Controls
+            If TypeOf c Is Label AndAlso CType(c, Label).BorderStyle <> BorderStyle.None Then CType(c, Label).UseCompatibleTextRendering = True
+        Next
     End Sub
 
     ''' <summary>

@@ -234,10 +234,11 @@ Partial Public Class PayChecksPrem
 
     Private Sub PayChecksPrem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' Sorted before the fill, so that the chooser lists the employees in the order it picks them.
+            EmployeesBindingSource.Sort = "FormattedName"
             Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
             Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
             Me.Forms941TableAdapter.Fill(Me.LordeTraDataSet.Forms941)
-            EmployeesBindingSource.Sort = "FormattedName"
             ' The pickers show the dates through Value; their Text only writes back (Mono's
             ' DateTimePicker cannot take a date with its time of day as Text).
             PayPeriodPicker.DataBindings("Text").ControlUpdateMode = ControlUpdateMode.Never
@@ -451,25 +452,19 @@ Partial Public Class PayChecksPrem
     ''' </summary>
     Private Sub GrossFromHours()
         If EmployeesBindingSource.Current("PayType") & "" <> "Hourly" Then Exit Sub
+        ' Only hours typed since change the gross, so a gross from the reverse calculator stays.
+        If Not (HoursTextBox.Modified Or OvertimeHoursTextBox.Modified) Then Exit Sub
         CalculateGrossPay()
         HoursTextBox.DataBindings("Text").WriteValue()
         OvertimeHoursTextBox.DataBindings("Text").WriteValue()
         GrossTextBox.DataBindings("Text").WriteValue()
+        HoursTextBox.Modified = False
+        OvertimeHoursTextBox.Modified = False
     End Sub
 
     Private Function EntryBoxes() As TextBox()
         Return New TextBox() {HoursTextBox, OvertimeHoursTextBox, GrossTextBox, TipsTextBox, FedTextBox, SSTextBox, MedicareTextBox, StateTaxTextBox, AEICTextBox, DD1TextBox, DD2TextBox, DD3TextBox, DD4TextBox, TextBoxCheckNo, TextBoxNotes}
     End Function
-
-    ''' <summary>
-    ''' Hands what was typed in the check on to the row, also from the box that still has the focus
-    ''' (Mono's Validate does not); a box left blank keeps the row's value.
-    ''' </summary>
-    Private Sub TakeEntries()
-        For Each Box As TextBox In EntryBoxes()
-            If Box.Text <> "" Then Box.DataBindings("Text").WriteValue()
-        Next
-    End Sub
 
     ''' <summary>
     ''' Shows the check's row again in its boxes (Mono's BindingSource does not on ResetCurrentItem).
@@ -513,7 +508,7 @@ Partial Public Class PayChecksPrem
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Try
             Me.Validate()
-            TakeEntries()
+            HandOnBoxes(Me, WagesBindingSource)
             GrossFromHours()
             CalculateCheck()
             btnSave.Enabled = Calculated
@@ -525,7 +520,7 @@ Partial Public Class PayChecksPrem
     Private Sub btnReverseCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReverseCalculator.Click
         Try
             Me.Validate()
-            TakeEntries()
+            HandOnBoxes(Me, WagesBindingSource)
             Dim Wanted As String = InputBox("The net pay wanted:", "Reverse Paycheck")
             If Not IsNumeric(Wanted) OrElse CDbl(Wanted) <= 0 Then Exit Sub
             Cursor = Cursors.WaitCursor
@@ -541,7 +536,7 @@ Partial Public Class PayChecksPrem
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             Me.Validate()
-            TakeEntries()
+            HandOnBoxes(Me, WagesBindingSource)
             If Trim(TextBoxCheckNo.Text) = "" Then
                 ToolTip1.ToolTipTitle = "Please Check Your Input"
                 ToolTip1.Show("A check number is required", TextBoxCheckNo, 0, TextBoxCheckNo.Height, 3000)

@@ -370,8 +370,11 @@ Partial Public Class PayChecksPrem
         Dim ytd As New YTDFigures
         Dim Rows As New List(Of DataRow)(LordeTraDataSet.Wages.Select("EmpID=" & Check("EmpID") & " And CurYear=" & Year(Check("PayPeriodEnding"))))
         If Not Rows.Contains(Check.Row) Then Rows.Add(Check.Row)
+        ' Of the checks with the same period ending, those saved before this one count; a new
+        ' check (its key below zero) comes last.
+        Dim Order = Function(Row As DataRow) If(Row("RecID") < 0, Long.MaxValue, CLng(Row("RecID")))
         For Each Row As DataRow In Rows
-            If Row("PayPeriodEnding") <= Check("PayPeriodEnding") Then
+            If Row("PayPeriodEnding") < Check("PayPeriodEnding") Or (Row("PayPeriodEnding") = Check("PayPeriodEnding") And Order(Row) <= Order(Check.Row)) Then
                 ytd.Gross += Nz(Row("Gross"))
                 ytd.Fed += Nz(Row("Fed"))
                 ytd.SS += Nz(Row("SS"))
@@ -398,7 +401,8 @@ Partial Public Class PayChecksPrem
     End Function
 
     Private Function Cents(ByVal Amount As Double) As Double
-        Return Math.Round(Amount, 2, MidpointRounding.AwayFromZero)
+        ' Rounded as a decimal: 1.45% of 1290 is 18.705, which a double holds as 18.70499...
+        Return Math.Round(CDec(Amount), 2, MidpointRounding.AwayFromZero)
     End Function
 
 End Class

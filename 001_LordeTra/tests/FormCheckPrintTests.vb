@@ -8,6 +8,8 @@ Public Class FormCheckPrintTests
     ''' Opens the check form as the paychecks screen does, with the rows as DataRowViews.
     ''' </summary>
     Private Function OpenCheck() As FormCheckPrint
+        ' As the program's start sets it.
+        Application.SetCompatibleTextRenderingDefault(False)
         Dim ds As New LordeTraDataSet
         Dim Emp = ds.Employees.NewEmployeesRow()
         Emp.FormattedName = "John Q Public"
@@ -26,6 +28,20 @@ Public Class FormCheckPrintTests
         Return CheckForm
     End Function
 
+    ''' <summary>
+    ''' The dark pixels that a label draws inside its border.
+    ''' </summary>
+    Private Function InkInside(ByVal Field As Label) As Integer
+        Using Image As New Drawing.Bitmap(Field.Width, Field.Height)
+            Field.DrawToBitmap(Image, New Drawing.Rectangle(0, 0, Field.Width, Field.Height))
+            For x = 2 To Field.Width - 3
+                For y = 2 To Field.Height - 3
+                    If Image.GetPixel(x, y).GetBrightness < 0.5 Then InkInside += 1
+                Next
+            Next
+        End Using
+    End Function
+
     <Fact>
     Public Sub OpeningACheckShowsItsAmountsAndTheAmountInWords()
         UseFreshDatabase()
@@ -41,6 +57,10 @@ Public Class FormCheckPrintTests
             Assert.Equal("34.29", CheckForm.lblYTDStateTax.Text)
             Assert.Equal("1,250.00", CheckForm.lblYTDPreTax1Amt.Text)
             Assert.Equal(Global.LordeTra.My.Settings.FedTaxLabel, CheckForm.lblFed.Text)
+            ' The bordered amount fields draw their text, not only the border.
+            For Each Field As Label In New Label() {CheckForm.lblPayee, CheckForm.lblCheckAmt, CheckForm.lblWordAmount}
+                Assert.True(InkInside(Field) > 10, Field.Name)
+            Next
             CheckForm.Close()
             Assert.Empty(Watch.Reports)
         End Using

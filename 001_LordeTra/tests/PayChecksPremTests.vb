@@ -19,6 +19,7 @@ Public Class PayChecksPremTests
 
     Private Sub Enter(ByVal Box As Control, ByVal Text As String)
         Box.Text = Text
+        CType(Box, TextBox).Modified = True
         For Each b As Binding In Box.DataBindings
             b.WriteValue()
         Next
@@ -27,12 +28,13 @@ Public Class PayChecksPremTests
     ''' <summary>
     ''' A weekly, single, hourly employee with one allowance and one state exemption.
     ''' </summary>
-    Private Function AddEmployee(ByVal Rate As Decimal) As Integer
+    Private Function AddEmployee(ByVal Rate As Decimal, Optional ByVal SSN As String = "123-45-6789", Optional ByVal Name As String = "John Q Public") As Integer
         Dim Table As New LordeTraDataSet.EmployeesDataTable
         Using ta As New LordeTraDataSetTableAdapters.EmployeesTableAdapter
             Dim Emp = Table.NewEmployeesRow()
-            Emp.SSN = "123-45-6789" : Emp.FirstName = "John" : Emp.MI = "Q" : Emp.LastName = "Public"
-            Emp.FormattedName = "John Q Public" : Emp.Status = "Active"
+            Dim Names() As String = Split(Name)
+            Emp.SSN = SSN : Emp.FirstName = Names(0) : Emp.MI = Names(1) : Emp.LastName = Names(2)
+            Emp.FormattedName = Name : Emp.Status = "Active"
             Emp.PayPeriod = "Weekly" : Emp.FilingStatus = "Single" : Emp.PayType = "Hourly"
             Emp.Rate = Rate : Emp.OvertimeRate = Rate * 1.5D
             Emp.Allowances = 1 : Emp.AdditionalAllowances = 0 : Emp.StateExemptions = 1
@@ -43,7 +45,7 @@ Public Class PayChecksPremTests
             ta.Update(Table)
             ta.Fill(Table)
         End Using
-        Return Table(0).RecID
+        Return Table.First(Function(r) r.SSN = SSN).RecID
     End Function
 
     Private Sub AddCheck(ByVal EmpID As Integer, ByVal Ending As Date, ByVal Gross As Decimal)
@@ -91,19 +93,19 @@ Public Class PayChecksPremTests
             Assert.True(Screen.grpCheck.Enabled)
             Enter(Screen.HoursTextBox, "40")
             Screen.btnCalculate.PerformClick()
-            ' 600 less one weekly allowance (67) is 533: 14.70 + 15% of (533 - 198) = 64.95.
+            ' 600 less one weekly allowance (67.31) is 532.69: 14.70 + 15% of (532.69 - 198) = 64.90.
             Assert.Equal(600D, Amount(Screen, "Gross"))
-            Assert.Equal(64.95D, Amount(Screen, "Fed"))
+            Assert.Equal(64.9D, Amount(Screen, "Fed"))
             Assert.Equal(25.2D, Amount(Screen, "SS"))
             Assert.Equal(8.7D, Amount(Screen, "Medicare"))
             Assert.Equal(0D, Amount(Screen, "StateTax"))
             Assert.Contains("subscription", Screen.lblStateTaxMsg.Text)
-            Assert.Equal(501.15D, Amount(Screen, "Net"))
+            Assert.Equal(501.2D, Amount(Screen, "Net"))
             ' Virginia: 52 x 600 - 3000 - 930 = 27270; 720 + 5.75% of 10270 = 1311 a year.
             StateMsg = "VA until 12/31"
             Screen.btnCalculate.PerformClick()
             Assert.Equal(25.21D, Amount(Screen, "StateTax"))
-            Assert.Equal(475.94D, Amount(Screen, "Net"))
+            Assert.Equal(475.99D, Amount(Screen, "Net"))
             StateMsg = "None"
             Assert.True(Screen.btnSave.Enabled)
 
@@ -114,7 +116,7 @@ Public Class PayChecksPremTests
             Pump()
             Dim Saved = SavedChecks()
             Assert.Equal(1, Saved.Count)
-            Assert.Equal(475.94D, Saved(0).Net)
+            Assert.Equal(475.99D, Saved(0).Net)
             Assert.Equal(CShort(Today.Year), Saved(0).CurYear)
             Assert.False(Screen.grpCheck.Enabled)
             Assert.Equal(1, Screen.ListViewAll.Items.Count)
@@ -126,6 +128,52 @@ Public Class PayChecksPremTests
             Screen.btnDelete.PerformClick()
             Pump()
             Assert.Equal(0, SavedChecks.Count)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The chooser shows the employee chosen; two checks on dates picked keep those dates, each
+    ''' check's year-to-date stops at itself, and Medicare rounds half a cent up.
+    ''' </summary>
+    <Fact>
+    Public Sub ChosenEmployeePickedDatesAndEachChecksYearToDate()
+        AddEmployee(10D, "987-65-4321", "Zed A Young")
+        AddEmployee(32.25D)
+        Dim Ending As Date = DateSerial(Today.Year, 1, 2), Paid As Date = DateSerial(Today.Year, 1, 5)
+        Using Watch As New ErrorWatch
+            Dim Screen = OpenPayChecks()
+            For i = 1 To 0 Step -1
+                Screen.ComboBox1.SelectedIndex = i
+                Assert.Equal(Screen.ComboBox1.GetItemText(Screen.ComboBox1.Items(i)), Screen.EmployeesBindingSource.Current("FormattedName"))
+            Next
+            For Each CheckNo In {"2001", "2002"}
+                Screen.btnNew.PerformClick()
+                Screen.PayPeriodPicker.Value = Ending
+                Screen.CheckDatePicker.Value = Paid
+                ' Typed, not yet handed on.
+                Screen.HoursTextBox.Text = "40"
+                Screen.HoursTextBox.Modified = True
+                Screen.btnCalculate.PerformClick()
+                ' 1.45% of 1290 is 18.705.
+                Assert.Equal(18.71D, Amount(Screen, "Medicare"))
+                Screen.TextBoxCheckNo.Text = CheckNo
+                Screen.btnSave.PerformClick()
+                Pump()
+            Next
+            Assert.All(SavedChecks, Sub(c)
+                                        Assert.Equal(Ending, c.PayPeriodEnding)
+                                        Assert.Equal(Paid, c.CheckDate)
+                                    End Sub)
+            Screen.WagesBindingSource.Position = Screen.WagesBindingSource.Find("CheckNo", "2001")
+            Dim YtdGross As String = ""
+            WhenShown(Function(f) TypeOf f Is FormCheckPrint, Sub(f)
+                                                                  YtdGross = CType(f, FormCheckPrint).lblYTDGrossAmt.Text
+                                                                  f.Close()
+                                                              End Sub)
+            Screen.btnPrintCheck.PerformClick()
+            Assert.Equal("1,290.00", YtdGross)
             Assert.Empty(Watch.Reports)
         End Using
         MainWindow.Close()
@@ -151,10 +199,18 @@ Public Class PayChecksPremTests
 
             Global.LordeTra.My.Settings.FedCalculation = "Automatic"
             Screen.ReverseCalculate(300)
-            Assert.Equal(339.14D, Amount(Screen, "Gross"))
+            Assert.Equal(339.09D, Amount(Screen, "Gross"))
             Assert.Equal(300D, Amount(Screen, "Net"))
+            ' The hours give another gross; the reverse calculator's stays through Calculate and Save.
+            Screen.btnCalculate.PerformClick()
+            Enter(Screen.TextBoxCheckNo, "1002")
+            Screen.btnSave.PerformClick()
+            Dim Saved = SavedChecks().First(Function(c) c.CheckNo = "1002")
+            Assert.Equal(339.09D, Saved.Gross)
+            Assert.Equal(300D, Saved.Net)
+            Screen.btnNew.PerformClick()
             Screen.btnCancel.PerformClick()
-            Assert.Equal(1, SavedChecks.Count)
+            Assert.Equal(2, SavedChecks.Count)
             Assert.Empty(Watch.Reports)
         End Using
         Global.LordeTra.My.Settings.FedCalculation = "Automatic"

@@ -50,7 +50,7 @@ namespace LocalCalculator
                 // The Allowance table's first row has one column per PayPeriod value, so PayPeriod
                 // must match a column name exactly. With 2 allowances and a per-period value of
                 // 80, 160 is taken off.
-                TotalAllowances = System.Convert.ToInt32(dt.Rows[0][this.Emp.PayPeriod]) * this.Emp.Allowance;
+                TotalAllowances = System.Convert.ToDouble(dt.Rows[0][this.Emp.PayPeriod]) * this.Emp.Allowance;
                 this.Emp.FedTaxable = this.Emp.grossamt;
                 // State and SS/Medicare bases start from gross pay before tips and allowances are
                 // taken off below, so these copies must be made before FedTaxable is reduced.
@@ -140,18 +140,17 @@ namespace LocalCalculator
                         YTDAEICamt = 0;
                         YTDAEICamt = this.Emp.grossamt + Emp.TipsEarned + Emp.YTDGross -
                             System.Convert.ToDouble(this.ds.Tables["Allowance"].Rows[0]["SSCap"]);
-                        // Tips are added here even though SSMedTaxable already includes them from
-                        // the line above.
-                        this.Emp.SSTax = (this.Emp.SSMedTaxable + Emp.TipsEarned - YTDAEICamt) *
+                        // SSMedTaxable already includes the tips from the line above.
+                        this.Emp.SSTax = (this.Emp.SSMedTaxable - YTDAEICamt) *
                             System.Convert.ToDouble(this.ds.Tables["Allowance"].Rows[0]["EmployeeSS"]) / 100;
                     }
                     else
                         this.Emp.SSTax = System.Convert.ToDouble(this.ds.Tables["Allowance"].Rows[0]["EmployeeSS"]) / 100 *
-                        (this.Emp.SSMedTaxable + Emp.TipsEarned);
+                        this.Emp.SSMedTaxable;
 
                 // calculate medicare always
                 this.Emp.MedicareTax = System.Convert.ToDouble(this.ds.Tables["Allowance"].Rows[0]["Medicare"]) / 100 *
-                    (this.Emp.SSMedTaxable + Emp.TipsEarned);
+                    this.Emp.SSMedTaxable;
 
                 // Taken from the final FedTaxable, so it must stay after the federal step.
                 this.Emp.TaxableAmt = this.Emp.FedTaxable + Emp.TipsEarned - TotalAllowances;

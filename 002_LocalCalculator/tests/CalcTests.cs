@@ -36,11 +36,11 @@ public class CalcTests
     [Fact]
     public void FederalTaxIsMinDuePlusPercentOverMinimum()
     {
-        // 800 less one allowance (67.31 taken as whole 67) = 733, in the weekly single bracket
-        // 653-1533: 82.95 + (733 - 653) * 25% = 102.95
+        // 800 less one allowance (67.31) = 732.69, in the weekly single bracket
+        // 653-1533: 82.95 + (732.69 - 653) * 25% = 102.87
         var emp = Check(Weekly(800));
-        Assert.Equal(733, emp.FedTaxable, 2);
-        Assert.Equal(102.95, emp.FedTax, 2);
+        Assert.Equal(732.69, emp.FedTaxable, 2);
+        Assert.Equal(102.87, emp.FedTax, 2);
     }
 
     [Fact]
@@ -54,6 +54,22 @@ public class CalcTests
         var past = Check(Weekly(500, 102500));
         Assert.Equal(0, past.SSTax, 2);
         Assert.Equal(7.25, past.MedicareTax, 2);
+    }
+
+    [Fact]
+    public void TipsAreTaxedOnce()
+    {
+        // 600 gross and 50 of tips: SS and Medicare on 650
+        var emp = Weekly(600);
+        emp.TipsEarned = 50;
+        Check(emp);
+        Assert.Equal(650, emp.SSMedTaxable, 2);
+        Assert.Equal(40.30, emp.SSTax, 2);
+        Assert.Equal(9.425, emp.MedicareTax, 3);
+        // Crossing the cap: 101800 + 550 is 350 over, so SS on 200 = 12.40
+        var crossing = Weekly(500, 101800);
+        crossing.TipsEarned = 50;
+        Assert.Equal(12.40, Check(crossing).SSTax, 2);
     }
 
     [Fact]

@@ -916,6 +916,7 @@ Friend Class MainPrem
             ' employee's wages or the active employees. Both filters are saved first and restored
             ' once the IDs are remapped.
             WagesBindingSource.RemoveFilter()
+            Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
             While WagesBindingSource.Count > 0
                 WagesBindingSource.RemoveCurrent()
             End While
@@ -924,6 +925,7 @@ Friend Class MainPrem
 
             VarEmp = EmployeesBindingSource.Filter
             EmployeesBindingSource.RemoveFilter()
+            Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
             While EmployeesBindingSource.Count > 0
                 EmployeesBindingSource.RemoveCurrent()
             End While

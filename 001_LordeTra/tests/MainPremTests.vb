@@ -149,8 +149,8 @@ Public Class MainPremTests
     End Sub
 
     ''' <summary>
-    ''' Restore puts back what Backup wrote, with the events and wages pointing at the employees'
-    ''' new record numbers.
+    ''' Restore puts back what Backup wrote and nothing else, with the events and wages pointing at
+    ''' the employees' new record numbers.
     ''' </summary>
     <Fact>
     Public Sub BackupThenRestoreGivesBackEmployeesWagesAndEvents()
@@ -158,6 +158,8 @@ Public Class MainPremTests
         Dim Data As New LordeTraDataSet
         Dim Emp = Data.Employees.NewEmployeesRow
         Emp.SSN = "987-65-4321" : Emp.FormattedName = "Eve  Stone" : Emp.Status = "Active"
+        Emp.FirstName = "Eve" : Emp.MI = "" : Emp.LastName = "Stone"
+        Emp.PayType = "Salaried" : Emp.Rate = 52000D : Emp.PayPeriod = "Weekly" : Emp.FilingStatus = "Single"
         Data.Employees.AddEmployeesRow(Emp)
         Using ta As New LordeTraDataSetTableAdapters.EmployeesTableAdapter
             ta.Update(Data.Employees)
@@ -165,7 +167,11 @@ Public Class MainPremTests
         End Using
         Dim EmpID As Integer = Data.Employees(0).RecID
         Dim Wage = Data.Wages.NewWagesRow
+        For Each Column As String In Split("Tips,Fed,StateTax,SS,Medicare,AEIC,Hours,OvertimeHours,DD1,DD2,DD3,DD4,PD1,PD2,PD3,PD4,Net,FedTaxable,SSMedTaxable,StateTaxable", ",")
+            Wage(Column) = 0
+        Next
         Wage.EmpID = EmpID : Wage.CheckNo = "1001" : Wage.Gross = 500D
+        Wage.PayPeriodEnding = Today : Wage.CheckDate = Today : Wage.CurYear = Today.Year
         Data.Wages.AddWagesRow(Wage)
         Dim Ev = Data.Events.NewEventsRow
         Ev.EmpID = EmpID : Ev.EventDate = Today.AddDays(3) : Ev.EventDesc = "Review" : Ev.AutoDelete = False
@@ -184,6 +190,18 @@ Public Class MainPremTests
             MainWindow.BackupDatabaseMenu.PerformClick()
             Pump()
             Assert.True(File.Exists(BackupFile))
+
+            ' A check written in the paychecks screen after the backup is not in it.
+            MainWindow.btnPayChecks.PerformClick()
+            Pump()
+            Dim Checks = MainWindow.MdiChildren.OfType(Of PayChecksPrem).Single()
+            Checks.btnNew.PerformClick()
+            Checks.btnCalculate.PerformClick()
+            Checks.TextBoxCheckNo.Text = "1002"
+            Checks.btnSave.PerformClick()
+            Assert.Equal(2, Checks.ListViewAll.Items.Count)
+            Checks.Close()
+            Pump()
 
             AnswerFileDialog(Screen.OpenFileDialog1, BackupFile)
             WhenShown(Function(f) f.Text = "Please Confirm", Sub(f)
@@ -207,6 +225,10 @@ Public Class MainPremTests
             Assert.Equal(Employees(0).RecID, SavedEvents(0).EmpID)
             Assert.Equal("Review", SavedEvents(0).EventDesc)
             Assert.Equal(SavedEvents(0).RecID, Screen.ListViewEvents.Items(0).Tag)
+            MainWindow.btnPayChecks.PerformClick()
+            Pump()
+            Checks = MainWindow.MdiChildren.OfType(Of PayChecksPrem).Single()
+            Assert.Equal("1001", Checks.ListViewAll.Items.Cast(Of ListViewItem).Single().Text)
             Assert.Empty(Watch.Reports)
         End Using
         MainWindow.Close()

@@ -61,11 +61,17 @@ Module Module1
 
     ''' <summary>
     ''' Reads a number from a box as .NET's formatting does, with the currency sign and separators
-    ''' that the screens show; Mono's binding reads plain digits only.
+    ''' that the screens show; Mono's binding reads plain digits only. An empty box that shows a
+    ''' null gives the null back: .NET reads only a box the user changed, Mono reads every box and
+    ''' would keep the cursor in it, and a screen with it from closing.
     ''' </summary>
     Private Sub ParseNumber(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If TypeOf e.Value Is String AndAlso (e.DesiredType.IsPrimitive Or e.DesiredType Is GetType(Decimal)) AndAlso IsNumeric(e.Value) Then
+        If Not (TypeOf e.Value Is String AndAlso (e.DesiredType.IsPrimitive Or e.DesiredType Is GetType(Decimal))) Then Exit Sub
+        Dim b As Binding = sender
+        If IsNumeric(e.Value) Then
             e.Value = Convert.ChangeType(CDec(e.Value), e.DesiredType)
+        ElseIf e.Value = "" AndAlso IsDBNull(b.BindingManagerBase.Current(b.BindingMemberInfo.BindingField)) Then
+            e.Value = DBNull.Value
         End If
     End Sub
 

@@ -234,11 +234,10 @@ Partial Public Class PayChecksPrem
 
     Private Sub PayChecksPrem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Sorted before the fill, so that the chooser lists the employees in the order it picks them.
-            EmployeesBindingSource.Sort = "FormattedName"
             Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
             Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
             Me.Forms941TableAdapter.Fill(Me.LordeTraDataSet.Forms941)
+            EmployeesBindingSource.Sort = "FormattedName"
             ' The pickers show the dates through Value; their Text only writes back (Mono's
             ' DateTimePicker cannot take a date with its time of day as Text).
             PayPeriodPicker.DataBindings("Text").ControlUpdateMode = ControlUpdateMode.Never

@@ -95,6 +95,9 @@ Public Class MainTests
         Dim Printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim Before As Integer = If(Directory.Exists(Printed), Directory.GetFiles(Printed).Length, 0)
         Dim MainWindow As EzPayroll = OpenMain()
+        ' As maximized with its frame, the window reaches past the screen's edges.
+        MainWindow.Bounds = Drawing.Rectangle.Inflate(Screen.FromControl(MainWindow).Bounds, 4, 12)
+        Pump()
         Using Watch As New ErrorWatch
             WhenShown(Function(f) f.AcceptButton IsNot Nothing, Sub(f) f.AcceptButton.PerformClick())
             CType(MainWindow.MdiChildren(0), Main).PrintToolStripButton.PerformClick()

@@ -217,6 +217,29 @@ Public Class PayChecksPremTests
         MainWindow.Close()
     End Sub
 
+    ''' <summary>
+    ''' File > Exit closes the program while the paychecks screen shows a check with an empty
+    ''' column, the cursor in that column's box.
+    ''' </summary>
+    <Fact>
+    Public Sub ExitClosesOverACheckWithAnEmptyColumn()
+        Dim EmpID = AddEmployee(10D)
+        AddCheck(EmpID, DateSerial(Today.Year, 1, 1), 400D)
+        Using ta As New LordeTraDataSetTableAdapters.WagesTableAdapter
+            Dim Table = SavedChecks()
+            Table(0)("Hours") = DBNull.Value
+            ta.Update(Table)
+        End Using
+        Using Watch As New ErrorWatch
+            Dim Screen = OpenPayChecks()
+            Screen.HoursTextBox.Focus()
+            MainWindow.ExitMenu.PerformClick()
+            Pump()
+            Assert.True(MainWindow.IsDisposed)
+            Assert.Empty(Watch.Reports)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub DurationIsChosenAndAYearIsPurged()
         Dim EmpID = AddEmployee(10D)

@@ -21,14 +21,17 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing
 
         public void Print()
         {
-            using (var image = new Bitmap(Form.Width, Form.Height))
+            // Only what is on the screen of the form can be copied (a maximized form's frame lies
+            // past the screen's edges).
+            var shown = Rectangle.Intersect(Form.Bounds, Screen.FromControl(Form).Bounds);
+            using (var image = new Bitmap(shown.Width, shown.Height))
             using (var doc = new PrintDocument())
             {
                 // Lets the form repaint where a closed dialog stood before it is copied.
                 Application.DoEvents();
                 Form.Refresh();
                 using (var g = Graphics.FromImage(image))
-                    g.CopyFromScreen(Form.Location, Point.Empty, image.Size);
+                    g.CopyFromScreen(shown.Location, Point.Empty, image.Size);
                 doc.DocumentName = DocumentName;
                 if (PrinterSettings != null) doc.PrinterSettings = PrinterSettings;
                 if (PrintAction == PrintAction.PrintToFile && !string.IsNullOrEmpty(PrintFileName))

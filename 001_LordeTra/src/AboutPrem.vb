@@ -66,7 +66,7 @@ Public NotInheritable Class AboutPrem
 
             Dim v As System.Version = My.Application.Info.Version
             ' The version is sent as major.minor.build.revision.
-            Process.Start("http://www.belvirio.example/belvirio/jigarosoftware/LordeTraPrem/RenewPremiumSubscription.aspx?UserName=" & UserName & "&version=" & v.Major & "." & v.Minor & "." & v.Build & "." & v.Revision & "&custom=" & Encypher(ProdHDSN))
+            StartDocument("http://www.belvirio.example/belvirio/jigarosoftware/LordeTraPrem/RenewPremiumSubscription.aspx?UserName=" & UserName & "&version=" & v.Major & "." & v.Minor & "." & v.Build & "." & v.Revision & "&custom=" & Encypher(ProdHDSN))
             v = Nothing
         Catch ex As Exception
             Call ReportError("AboutPrem btnAddDays " & " line: " & Erl() & " ", ex)

@@ -147,7 +147,7 @@ Partial Public Class FormCheckPrint
             ' could be empty or cut short.
             sw.Close()
             ' Opens the page in whatever program is registered for .htm files.
-            Diagnostics.Process.Start("CheckPreview.htm")
+            StartDocument("CheckPreview.htm")
         Catch ex As Exception
             ReportError("FormCheckPrint CreateHTML " & " line: " & Erl() & " ", ex)
         End Try

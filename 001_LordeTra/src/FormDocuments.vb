@@ -110,7 +110,7 @@ Public Class FormDocuments
             End With
         Else
             ' External documents open through the program associated with the path in Tag.
-            Process.Start(DocTreeView.SelectedNode.Tag)
+            StartDocument(DocTreeView.SelectedNode.Tag)
         End If
 
     End Sub
@@ -152,7 +152,7 @@ Public Class FormDocuments
                 .Close()
             End With
         Else
-            Process.Start(DocTreeView.SelectedNode.Tag)
+            StartDocument(DocTreeView.SelectedNode.Tag)
         End If
     End Sub
     

@@ -101,6 +101,18 @@ Module Module1
         Return Not IsDBNull(Value) AndAlso CBool(Value)
     End Function
 
+    ''' <summary>
+    ''' Opens an address or a document with the desktop's program for it, as Process.Start does.
+    ''' Mono's Process.Start looks up xdg-open for it but does not start it: then it is started here.
+    ''' </summary>
+    Friend Sub StartDocument(ByVal Target As String)
+        Try
+            Process.Start(Target)
+        Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+            Process.Start(New ProcessStartInfo("xdg-open", """" & Target & """") With {.UseShellExecute = False})
+        End Try
+    End Sub
+
     Friend Function GetCopyright() As String
         Return My.Application.Info.Copyright
     End Function

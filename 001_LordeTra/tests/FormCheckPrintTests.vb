@@ -96,6 +96,29 @@ Public Class FormCheckPrintTests
         Global.LordeTra.My.Settings.Reset()
     End Sub
 
+    ''' <summary>
+    ''' Preview hands the page it writes to the desktop's browser (the stand-in's log).
+    ''' </summary>
+    <Fact>
+    Public Sub PreviewHandsThePageToTheBrowser()
+        UseFreshDatabase()
+        Dim Log As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("LORDETRA_BROWSER_LOG", Log)
+        Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/bin")) & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Using Watch As New ErrorWatch
+            Dim CheckForm = OpenCheck()
+            WhenShown(Function(f) f.Text = "Check Preview and Print", Sub(f) f.DialogResult = DialogResult.OK)
+            CheckForm.PreviewToolStripMenuItem.PerformClick()
+            Dim Until As Date = Now.AddSeconds(10)
+            Do While Now < Until AndAlso Not File.ReadAllText(Log).Contains("CheckPreview.htm")
+                Pump()
+            Loop
+            Assert.Contains("CheckPreview.htm", File.ReadAllText(Log))
+            CheckForm.Close()
+            Assert.Empty(Watch.Reports)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub NumToWordsWritesTheAmountAsOnACheck()
         Assert.Equal("Forty-Five and 00/100", NumToWords("45.00"))

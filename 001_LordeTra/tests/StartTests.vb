@@ -56,4 +56,32 @@ Public Class StartTests
         End With
     End Sub
 
+    ''' <summary>
+    ''' An exception that no Catch takes ends in the error report, and the main window stays.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEscapingExceptionIsReportedAndTheProgramGoesOn()
+        UseFreshDatabase()
+        isPremium = False
+        Dim App = LordeTra.My.MyProject.Application
+        Dim MainWindow = NewMainWindow()
+        MainWindow.Show()
+        Pump()
+        ' Thrown by a handler that the message loop runs (Mono hides a window whose Paint throws).
+        Dim Box As TextBox = CType(MainWindow.MdiChildren(0), Main).LastNameTextBox
+        Dim Thrown As Boolean
+        AddHandler Box.GotFocus, Sub()
+                                     If Thrown Then Exit Sub
+                                     Thrown = True
+                                     Throw New InvalidOperationException("escaped")
+                                 End Sub
+        Using Watch As New ErrorWatch
+            Box.Focus()
+            Pump(500)
+            Assert.Contains(Watch.Reports, Function(r) r.EndsWith("escaped"))
+        End Using
+        Assert.True(MainWindow.Visible)
+        MainWindow.Close()
+    End Sub
+
 End Class

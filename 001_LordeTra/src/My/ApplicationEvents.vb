@@ -27,6 +27,15 @@ Namespace My
             isPremium = DaysLeft > 0
         End Sub
 
+        ''' <summary>
+        ''' An exception that no Catch takes ends in the error report, as every other fault does,
+        ''' and the program goes on.
+        ''' </summary>
+        Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+            e.ExitApplication = False
+            ReportError("Unhandled exception ", e.Exception)
+        End Sub
+
     End Class
 
 End Namespace

@@ -76,6 +76,7 @@ Public Class TransmissionForm
     ''' Because the form disposes itself on close, each transmission needs a new instance.
     ''' </summary>
     Private Sub TransmissionForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If Not IsNothing(CallingForm) Then CallingForm.Visible = True
         Me.Dispose()
     End Sub
     Private Sub TrialForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint

@@ -129,16 +129,36 @@ Public Class ServicesTests
     Public Sub AboutShowsNoDaysAndRefreshAsksAgain()
         DaysLeft = 0
         StateMsg = "None"
-        Dim About As New AboutPrem
-        About.Show()
+        UseFreshDatabase()
+        isPremium = False
+        Dim MainWindow As EzPayroll = NewMainWindow()
+        MainWindow.Show()
         Pump()
-        Assert.Equal("0", About.lblDays.Text)
-        Assert.Equal("No state subscription", About.LblStateMsg.Text)
-        About.btnRefresh.PerformClick()
+        Dim About As AboutPrem = Nothing, Days As String = "", State As String = ""
+        WhenShown(Function(f) TypeOf f Is AboutPrem, Sub(f)
+                                                         About = CType(f, AboutPrem)
+                                                         Days = About.lblDays.Text
+                                                         State = About.LblStateMsg.Text
+                                                         About.btnRefresh.PerformClick()
+                                                     End Sub)
+        ' The menu opens the box with ShowDialog; under Mono the hiding by Refresh ends it.
+        MainWindow.AboutMenu.PerformClick()
+        Assert.Equal("0", Days)
+        Assert.Equal("No state subscription", State)
         Dim Box = Transmitted()
         Assert.Equal("Refresh Failed", Box.lblMsg.Text)
+        ' Blanked, so that only the box's own VisibleChanged redraw fills it in again.
+        About.lblDays.Text = ""
         Box.btnCancel.PerformClick()
-        About.Close()
+        Pump()
+        Assert.True(About.Visible)
+        Assert.Equal("0", About.lblDays.Text)
+        About.btnClose.PerformClick()
+        Pump()
+        Assert.True(About.IsDisposed)
+        Assert.True(MainWindow.Enabled)
+        Assert.True(MainWindow.MenuStrip.Enabled)
+        MainWindow.Dispose()
     End Sub
 
     <Fact>

@@ -24,8 +24,13 @@ Public Class StubServer
         WebRequest.DefaultWebProxy = Proxy
     End Sub
 
+    ''' <summary>
+    ''' dotnet run starts the built server as its child and ends when it does; Kill would end only
+    ''' dotnet run and leave the server running.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Server.Kill()
+        Process.Start("pkill", "-P " & Server.Id).WaitForExit()
+        Server.WaitForExit()
     End Sub
 End Class
 

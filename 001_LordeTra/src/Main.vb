@@ -162,7 +162,9 @@ Public Class Main
             WagesTableAdapter.Update(LordeTraDataSet.Wages)
 
             If EmployeesBindingSource.Count > 0 Then
-                ' When the last employee is gone, the Delete button is disabled.
+                ' When the last employee is gone, the Delete button is disabled. Mono's grid does
+                ' not follow the binding's position after RemoveCurrent, so it is moved there.
+                EmployeesDataGridView.CurrentCell = EmployeesDataGridView.Rows(EmployeesBindingSource.Position).Cells(0)
                 EmployeesDataGridView.CurrentRow.Selected = True
             Else
                 BindingNavigatorDeleteEmployee.Enabled = False
@@ -371,6 +373,9 @@ Public Class Main
             cboFilingStatus.SelectedIndex = 0
             cboPaytype.SelectedIndex = 0
             cboStatus.SelectedIndex = 0
+            ' The new row's AEIC is null, which the box cannot show: it starts unticked, and so
+            ' does Both Spouses through CheckStateChanged.
+            AEICCheckBox.Checked = False
             ' "New" tells Cancel to remove this added row.
             BindingNavigatorCancel.Tag = "New"
             EnableEditing(True)

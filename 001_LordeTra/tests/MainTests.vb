@@ -174,6 +174,46 @@ Public Class MainTests
         MainWindow.Close()
     End Sub
 
+    <Fact>
+    Public Sub NewStartsWithoutAEICAndDeleteKeepsTheGridOnTheCurrentEmployee()
+        Dim MainWindow As EzPayroll = OpenMain()
+        Using Watch As New ErrorWatch
+            Dim Screen As Main = CType(MainWindow.MdiChildren(0), Main)
+            Dim Grid As DataGridView = Screen.EmployeesDataGridView
+            AddEmployee(Screen, "111-11-1111", "anna", "adams", "", "")
+            Screen.OpenToolStripButton.PerformClick()
+            Screen.AEICCheckBox.Checked = True
+            Screen.SaveToolStripButton.PerformClick()
+            Pump()
+            ' New after an employee with AEIC: the box starts unticked and is stored so.
+            Screen.NewToolStripButton.PerformClick()
+            Assert.False(Screen.AEICCheckBox.Checked)
+            Screen.BindingNavigatorCancel.PerformClick()
+            AddEmployee(Screen, "222-22-2222", "bob", "brown", "", "")
+            AddEmployee(Screen, "333-33-3333", "carol", "clark", "", "")
+            Dim Saved = SavedEmployees()
+            Assert.True(Saved.First(Function(r) r.SSN = "111-11-1111").AEIC)
+            Assert.False(Saved.Any(Function(r) r.SSN <> "111-11-1111" AndAlso Not r.IsAEICNull AndAlso r.AEIC))
+
+            ' Delete the first row: the grid's current row, the details and the next prompt agree.
+            Grid.CurrentCell = Grid.Rows(0).Cells(0)
+            Assert.Equal("111-11-1111", Screen.SSNTextBox.Text)
+            WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) CType(f, Form).DialogResult = DialogResult.Yes)
+            Screen.BindingNavigatorDeleteEmployee.PerformClick()
+            Pump()
+            Assert.Equal(2, SavedEmployees.Count)
+            Assert.Equal(Screen.EmployeesBindingSource.Position, Grid.CurrentRow.Index)
+            Assert.Equal({Grid.CurrentRow}, Grid.SelectedRows.Cast(Of DataGridViewRow))
+            ' A click on each remaining row shows that employee.
+            For Each Row As DataGridViewRow In Grid.Rows
+                Grid.CurrentCell = Row.Cells(0)
+                Assert.Equal(Row.Cells(0).Value, Screen.EmployeesBindingSource.Current("FormattedName"))
+            Next
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+
     ''' <summary>
     ''' A start with saved employees fills the list without an error report.
     ''' </summary>

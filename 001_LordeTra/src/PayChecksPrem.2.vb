@@ -238,6 +238,8 @@ Partial Public Class PayChecksPrem
             Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
             Me.Forms941TableAdapter.Fill(Me.LordeTraDataSet.Forms941)
             EmployeesBindingSource.Sort = "FormattedName"
+            ' Mono's chooser is filled after it took the position, so it shows no name until told.
+            ComboBox1.SelectedIndex = EmployeesBindingSource.Position
             ' The pickers show the dates through Value; their Text only writes back (Mono's
             ' DateTimePicker cannot take a date with its time of day as Text).
             PayPeriodPicker.DataBindings("Text").ControlUpdateMode = ControlUpdateMode.Never
@@ -252,6 +254,14 @@ Partial Public Class PayChecksPrem
         Catch ex As Exception
             ReportError("PayChecksPrem Load line: " & Erl() & " ", ex)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The chooser stays 16 pixels beside the screen's buttons, as designed: with Mono's wider
+    ''' fonts the tool strip grows over the chooser's designed place.
+    ''' </summary>
+    Private Sub WagesToolStrip_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WagesToolStrip.SizeChanged
+        ComboBox1.Left = WagesToolStrip.Right + 16
     End Sub
 
     ''' <summary>
@@ -303,8 +313,20 @@ Partial Public Class PayChecksPrem
         Try
             If Not Loaded Then Exit Sub
             Dim Emp As DataRowView = EmployeesBindingSource.Current
+            ' Mono keeps the position when the list changes, and once it is past the end it can no
+            ' longer be moved. So the list is left at its first row and the position is brought
+            ' within the new list afterwards, to the last row at most, as .NET does.
+            Dim Shown As Integer = WagesBindingSource.Position
+            If WagesBindingSource.Count > 0 Then WagesBindingSource.MoveFirst()
             WagesBindingSource.Filter = "EmpID=" & If(Emp Is Nothing, 0, Emp("RecID")) & PeriodFilter()
             WagesBindingSource.Sort = "PayPeriodEnding"
+            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = Math.Min(Math.Max(Shown, 0), WagesBindingSource.Count - 1)
+            ' With no check, Mono's bindings leave the last check in the boxes; .NET empties them.
+            If WagesBindingSource.Count = 0 Then
+                For Each b As Binding In WagesBindingSource.CurrencyManager.Bindings
+                    If b.PropertyName = "Text" And b.ControlUpdateMode <> ControlUpdateMode.Never Then b.Control.Text = ""
+                Next
+            End If
 
             YTDHours = 0 : YTDOvertimeHours = 0 : YTDGross = 0 : YTDFed = 0 : YTDTips = 0 : YTDSS = 0
             YTDMedicare = 0 : YTDStateTax = 0 : YTDNet = 0 : YTDAEIC = 0

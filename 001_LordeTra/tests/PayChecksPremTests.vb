@@ -179,6 +179,59 @@ Public Class PayChecksPremTests
         MainWindow.Close()
     End Sub
 
+    ''' <summary>
+    ''' The chooser shows the name beside the screen's buttons; after a change of employee or of
+    ''' duration to a shorter list the panel shows a check of that list, or none.
+    ''' </summary>
+    <Fact>
+    Public Sub ChooserIsShownAndAShorterListShowsOneOfItsChecks()
+        Dim Anna = AddEmployee(10D, "111-11-1111", "Anna B Adams")
+        Dim Bob = AddEmployee(10D, "222-22-2222", "Bob C Brown")
+        Dim Carol = AddEmployee(10D, "333-33-3333", "Carol D Clark")
+        AddEmployee(10D, "444-44-4444", "Dan E Dill")
+        For Each EmpID In {Anna, Anna, Carol, Bob, Bob, Bob, Bob}
+            AddCheck(EmpID, DateSerial(Today.Year, 3 * (SavedChecks.Count Mod 4 + 1), 1), 100D)
+        Next
+        Using Watch As New ErrorWatch
+            Dim Screen = OpenPayChecks()
+            Dim Wages As BindingSource = Screen.WagesBindingSource
+            Assert.Equal("Anna B Adams", Screen.ComboBox1.Text)
+            Assert.True(Screen.ComboBox1.Left >= Screen.WagesToolStrip.Right)
+            ' Bob's last check, then Carol with one check.
+            Screen.ComboBox1.SelectedIndex = 1
+            Wages.MoveLast()
+            Screen.ComboBox1.SelectedIndex = 2
+            Assert.Equal("Carol D Clark", Screen.ComboBox1.Text)
+            Assert.Equal(Carol, Wages.Current("EmpID"))
+            ' Bob's December check, then the 3rd Quarter; a row click and Delete there.
+            Screen.ComboBox1.SelectedIndex = 1
+            Wages.MoveLast()
+            WhenShown(Function(f) TypeOf f Is DialogDuration, Sub(f)
+                                                                 CType(f, DialogDuration).rdio3rdQTR.Checked = True
+                                                                 CType(f, DialogDuration).OK_Button.PerformClick()
+                                                             End Sub)
+            Screen.btnDuration.PerformClick()
+            Assert.Equal(9, CDate(Wages.Current("PayPeriodEnding")).Month)
+            Screen.WagesDataGridView.CurrentCell = Screen.WagesDataGridView.Rows(0).Cells(0)
+            WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) f.DialogResult = DialogResult.Yes)
+            Screen.btnDelete.PerformClick()
+            Pump()
+            Assert.Equal(6, SavedChecks.Count)
+            ' Dan, with none: empty boxes; New and Cancel, Delete, then Close.
+            Screen.ComboBox1.SelectedIndex = 3
+            Assert.Null(Wages.Current)
+            Assert.Equal("", Screen.TextBoxCheckNo.Text)
+            Screen.btnNew.PerformClick()
+            Screen.btnCancel.PerformClick()
+            Screen.btnDelete.PerformClick()
+            Screen.btnClose.PerformClick()
+            Pump()
+            Assert.True(Screen.IsDisposed)
+            Assert.Empty(Watch.Reports)
+        End Using
+        MainWindow.Close()
+    End Sub
+
     <Fact>
     Public Sub FixedAndPercentDefaultsTheSSCapAndTheReverseCalculator()
         Dim EmpID = AddEmployee(10D)

@@ -320,9 +320,10 @@ Partial Public Class PayChecksPrem
             If WagesBindingSource.Count > 0 Then WagesBindingSource.MoveFirst()
             WagesBindingSource.Filter = "EmpID=" & If(Emp Is Nothing, 0, Emp("RecID")) & PeriodFilter()
             WagesBindingSource.Sort = "PayPeriodEnding"
-            If WagesBindingSource.Count > 0 Then WagesBindingSource.Position = Math.Min(Math.Max(Shown, 0), WagesBindingSource.Count - 1)
-            ' With no check, Mono's bindings leave the last check in the boxes; .NET empties them.
-            If WagesBindingSource.Count = 0 Then
+            If WagesBindingSource.Count > 0 Then
+                WagesBindingSource.Position = Math.Min(Math.Max(Shown, 0), WagesBindingSource.Count - 1)
+            Else
+                ' With no check, Mono's bindings leave the last check in the boxes; .NET empties them.
                 For Each b As Binding In WagesBindingSource.CurrencyManager.Bindings
                     If b.PropertyName = "Text" And b.ControlUpdateMode <> ControlUpdateMode.Never Then b.Control.Text = ""
                 Next

@@ -27,11 +27,12 @@ Public Class DialogYears
             ' ClearBeforeFill is on, so reloading replaces the year rows rather than appending.
             Me.WagesTableAdapter.FillYears(Me.LordeTraDataSet.Wages)
             ' The list goes through WagesBindingSource (Mono's ListBox shows no "Wages.CurYear" of a
-            ' DataSet), so the Position below also picks the year in the list.
+            ' DataSet). Moving its Position alone does not always select the row in the list.
             ListBoxYears.DataSource = WagesBindingSource
             ListBoxYears.DisplayMember = "CurYear"
             ' Tag carries the year to preselect.
             WagesBindingSource.Position = WagesBindingSource.Find("CurYear", Me.Tag)
+            ListBoxYears.SelectedIndex = ListBoxYears.FindStringExact(CStr(Me.Tag))
 
         Catch ex As Exception
             ReportError("DialogYears Load  line: " & Erl() & " ", ex)

@@ -169,6 +169,7 @@ Partial Public Class FormCheckPrint
         Dim rec As New Rectangle(0, 0, sender.Width - 1, sender.Height - 1)
         Dim brush As New Drawing2D.LinearGradientBrush(rec, Color.GhostWhite, Color.Gainsboro, Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(brush, rec)
+        brush.Dispose()
     End Sub
 
 End Class

@@ -125,11 +125,11 @@ Partial Public Class FormCheckPrint
             For Each ctrl In Me.Controls
                 ' Only visible controls whose full type name matches one of these strings are
                 ' written, so hidden fields never reach the preview.
-                If ctrl.Visible = True AndAlso (ctrl.GetType.ToString = "System.Windows.Forms.CheckPreviewBox" Or ctrl.GetType.ToString = "System.Windows.Forms.Label" Or ctrl.GetType.ToString = "System.Windows.Forms.TextBox") Then
+                If ctrl.Visible = True AndAlso (ctrl.GetType.ToString = "System.Windows.Forms.CheckBox" Or ctrl.GetType.ToString = "System.Windows.Forms.Label" Or ctrl.GetType.ToString = "System.Windows.Forms.TextBox") Then
                     ' Top adds 1.5/Height*1000 to the form Y, e.g. Height 600 adds 2.5 so Y 120
                     ' becomes 122.5px. Left scales X to a 1000px wide page, e.g. X 300 on a Width
                     ' of 800 gives 375px.
-                    sw.WriteLine("<div style='z-index: 101; width: 100%; position: absolute; top:" & ctrl.Location.Y + (1.5 / Me.Height * 1000) & "px;  left:" & Convert.ToDouble(ctrl.Location.X) / Convert.ToDouble(Me.Width) * 1000 & "px; height: 23px'>" & ctrl.Text & "</div>")
+                    sw.WriteLine("<div style='z-index: 101; width: 100%; position: absolute; top:" & ctrl.Location.Y + (1.5 / Me.Height * 1000) & "px;  left:" & Convert.ToDouble(ctrl.Location.X) / Convert.ToDouble(Me.Width) * 1000 & "px; height: 23px'>" & HtmlText(ctrl.Text) & "</div>")
                     ' Keeps this control's top so the three-part copy sits a fixed offset below
                     ' it.
                     pos = ctrl.Location.Y + (1.5 / Me.Height * 1000)
@@ -137,7 +137,7 @@ Partial Public Class FormCheckPrint
                     ' gets a second copy ThreePartOffset pixels lower when three-part checks are
                     ' on.
                     If ctrl.Name <> "lblCheckDate" And ctrl.Name <> "lblCheckAmt" And ctrl.Name <> "TextBox1" And ctrl.Name <> "lblEmpFormattedName" AndAlso My.Settings.ThreePartCheck = True Then
-                        sw.WriteLine("<div style='z-index: 101; width: 100%; position: absolute; top:" & pos + My.Settings.ThreePartOffset & "px;  left:" & Convert.ToDouble(ctrl.Location.X) / Convert.ToDouble(Me.Width) * 1000 & "px; height: 23px'>" & ctrl.Text & "</div>")
+                        sw.WriteLine("<div style='z-index: 101; width: 100%; position: absolute; top:" & pos + My.Settings.ThreePartOffset & "px;  left:" & Convert.ToDouble(ctrl.Location.X) / Convert.ToDouble(Me.Width) * 1000 & "px; height: 23px'>" & HtmlText(ctrl.Text) & "</div>")
                     End If
                 End If
             Next
@@ -150,8 +150,15 @@ Partial Public Class FormCheckPrint
             StartDocument("CheckPreview.htm")
         Catch ex As Exception
             ReportError("FormCheckPrint CreateHTML " & " line: " & Erl() & " ", ex)
+        Finally
+            sw.Close()
         End Try
     End Sub
+
+    Private Function HtmlText(ByVal s As String) As String
+        If s Is Nothing Then Return ""
+        Return s.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
+    End Function
 
 
     Private Sub GetFont()

@@ -18,8 +18,12 @@ Public Class FormDocuments
             ' The note is stored as <CommonAppDataPath>/<EmpName>/<node text>.rtf, so renaming the
             ' node must rename the file. CopyTo without overwrite throws if the new name already
             ' exists, and the old file is then kept.
-            oldfile.CopyTo(Application.CommonAppDataPath & "/" & EmpName & "/" & e.Label & ".rtf")
-            oldfile.Delete()
+            Try
+                oldfile.CopyTo(Application.CommonAppDataPath & "/" & EmpName & "/" & e.Label & ".rtf")
+                oldfile.Delete()
+            Catch ex As IOException
+                e.CancelEdit = True
+            End Try
         End If
     End Sub
 

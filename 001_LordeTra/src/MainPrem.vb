@@ -564,8 +564,9 @@ Friend Class MainPrem
         Try
             ShowFilterHeaders()
             ' Resets the selected event so DeleteEvent and the per-employee deletes do nothing
-            ' until a row is clicked again.
+            ' until a row is clicked again, and New Event takes the grid's employee.
             curEvent.EventID = -1
+            curEvent.EmpID = 0
             ListViewEvents.Items.Clear()
 
             ' This commits every pending change in the whole dataset, not only in Events. Any row
@@ -1000,6 +1001,8 @@ Friend Class MainPrem
 DoneRestoring:
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            ReportError("MainPrem RestoreDatabase line: " & Erl() & " ", ex)
         Finally
             LordeTraDataSet.EnforceConstraints = True
             EventsTableAdapter.Dispose()
@@ -1020,8 +1023,9 @@ DoneRestoring:
     End Sub
     Private Sub ToolStrip1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles ToolStrip1.Paint
         Dim r As Rectangle = New Rectangle(0, 0, sender.Width - 1, sender.Height - 1)
-        Dim brush As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.Gainsboro, Color.GhostWhite, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
-        e.Graphics.FillRectangle(brush, r)
+        Using brush As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.Gainsboro, Color.GhostWhite, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
+            e.Graphics.FillRectangle(brush, r)
+        End Using
     End Sub
     Private Sub ShowToolTip(ByVal WindowControl As System.Windows.Forms.IWin32Window, ByVal ToolTipTitle As String, ByVal ToolTipMessage As String)
         ' Initialize the ToolTip control.

@@ -180,7 +180,7 @@ Partial Public Class PayChecksPrem
                         If curEmpTotals.YearGross - (curEmpTotals.Gross + curEmpTotals.Tips) > My.Settings.Item("SutaCap") Then ' this means all wages were in excess of SUTA cap
                             InExcessOfSutaCap += curEmpTotals.Gross + curEmpTotals.Tips
                         Else
-                            InExcessOfSutaCap += (curEmpTotals.YearGross - My.Settings.Item("SutaCap")) - (curEmpTotals.YearGross - (curEmpTotals.Gross + curEmpTotals.Tips))
+                            InExcessOfSutaCap += curEmpTotals.YearGross - My.Settings.Item("SutaCap")
                         End If
                     End If
 

@@ -296,6 +296,7 @@ Public Class PayChecksPremTests
     <Fact>
     Public Sub DurationIsChosenAndAYearIsPurged()
         Dim EmpID = AddEmployee(10D)
+        AddCheck(EmpID, DateSerial(Today.Year - 1, 3, 31), 6700D)
         AddCheck(EmpID, DateSerial(Today.Year - 1, 6, 30), 500D)
         AddCheck(EmpID, DateSerial(Today.Year, 1, 1), 400D)
         Using Watch As New ErrorWatch
@@ -313,6 +314,21 @@ Public Class PayChecksPremTests
             Assert.Equal("1st Quarter", Screen.btnDuration.Text)
             Assert.True(Screen.btn941.Enabled)
             Assert.Equal(1, Screen.WagesBindingSource.Count)
+
+            ' Last year's 2nd quarter: 6700 before it and 500 in it, so 200 is over the 7000 SUTA cap.
+            WhenShown(Function(f) TypeOf f Is DialogYears, Sub(f)
+                                                              Dim Years = CType(f, DialogYears)
+                                                              Years.ListBoxYears.SelectedIndex = Years.ListBoxYears.FindStringExact(CStr(Today.Year - 1))
+                                                              Years.OK_Button.PerformClick()
+                                                          End Sub)
+            Screen.btnYear.PerformClick()
+            WhenShown(Function(f) TypeOf f Is DialogDuration, Sub(f)
+                                                                 CType(f, DialogDuration).rdio2ndQTR.Checked = True
+                                                                 CType(f, DialogDuration).OK_Button.PerformClick()
+                                                             End Sub)
+            Screen.btnDuration.PerformClick()
+            Assert.Equal(FormatCurrency(200), Screen.lblInExcessOfSutaCap.Text)
+            Assert.Equal(FormatCurrency(300), Screen.lblTaxableWages.Text)
 
             WhenShown(Function(f) TypeOf f Is DialogYears, Sub(f)
                                                               Dim Years = CType(f, DialogYears)

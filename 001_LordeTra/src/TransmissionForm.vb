@@ -84,6 +84,7 @@ Public Class TransmissionForm
         Dim rect As New Rectangle(0, 0, Me.Width - 1, Me.Height - 1)
         Dim lineargradientbrushPaint As New Drawing2D.LinearGradientBrush(rect, Color.DodgerBlue, Color.GhostWhite, Drawing2D.LinearGradientMode.BackwardDiagonal)
         e.Graphics.FillRectangle(lineargradientbrushPaint, rect)
+        lineargradientbrushPaint.Dispose()
 
     End Sub
     ''' <summary>
@@ -138,6 +139,7 @@ Public Class TransmissionForm
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim SendMail As New com.belvirio.www.Email.EmailService
         Try
+            ServerAnswer = ""
             ' Returning this exact string sends the completion handler down the retry path.
             If Not InternetConnection() Then
                 ServerAnswer = "No Internet Connection"
@@ -191,6 +193,7 @@ Public Class TransmissionForm
             Call ReportError("Background DoWork WebException: Server Anwer: " & ServerAnswer, ex)
 
         Catch ex As Exception
+            If ServerAnswer = "" Then ServerAnswer = ex.Message
             Call ReportError("Background DoWork: Server Anwer: " & ServerAnswer, ex)
 
         End Try

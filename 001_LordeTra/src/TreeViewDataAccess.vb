@@ -85,22 +85,26 @@ Public Class TreeViewDataAccess
     ' Here start the static functions that perform the actual work.
     Public Shared Sub SaveTreeViewData(ByVal treeView As TreeView, ByVal path As String)
         Dim serializer As New XmlSerializer(GetType(TreeViewData))
-        ' FileMode.Create overwrites any existing file at path. There is no Try in this method, so
+        ' FileMode.Create overwrites any existing file at path. There is no Catch in this method, so
         ' IO and serialization errors reach the caller.
         Dim fs As New FileStream(path, FileMode.Create)
-        Dim xmlWriter As New System.Xml.XmlTextWriter(fs, Nothing)
+        Try
+            Dim xmlWriter As New System.Xml.XmlTextWriter(fs, Nothing)
 
-        serializer.Serialize(xmlWriter, New TreeViewData(treeView))
+            serializer.Serialize(xmlWriter, New TreeViewData(treeView))
 
-        xmlWriter.Close()
-        fs.Close()
+            xmlWriter.Close()
+        Finally
+            fs.Close()
+        End Try
         fs = Nothing
     End Sub
 
     Public Shared Sub LoadTreeViewData(ByVal treeView As TreeView, ByVal path As String)
+        Dim fs As FileStream = Nothing
         Try
             Dim serializer As New XmlSerializer(GetType(TreeViewData))
-            Dim fs As New FileStream(path, FileMode.Open)
+            fs = New FileStream(path, FileMode.Open)
             Dim xmlReader As New System.Xml.XmlTextReader(fs)
             ' With no resolver, the reader does not fetch external DTDs or entities that the file
             ' refers to.
@@ -114,6 +118,8 @@ Public Class TreeViewDataAccess
             fs = Nothing
         Catch ex As Exception
             ReportError("TreeViewDataAccess LoadTreeViewData line: " & Erl & " ", ex)
+        Finally
+            If fs IsNot Nothing Then fs.Close()
         End Try
     End Sub
 End Class

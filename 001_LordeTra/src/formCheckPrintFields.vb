@@ -73,13 +73,15 @@ Public Class formCheckPrintFields
 
 #Region "Hide Show functions"
     Private Sub btnHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHide.Click
-        ' Needs a selected row. MultiSelect is off, so item 0 is the only one.
+        ' Does nothing without a selected row. MultiSelect is off, so item 0 is the only one.
+        If lstVisible.SelectedItems.Count = 0 Then Exit Sub
         ControlCol.Item(lstVisible.SelectedItems(0).Tag.ToString).visible = False
         lstVisible.SelectedItems(0).Font = HiddenFont
         lstVisible.SelectedItems(0).ForeColor = Color.LightGray
     End Sub
 
     Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
+        If lstVisible.SelectedItems.Count = 0 Then Exit Sub
         ControlCol.Item(lstVisible.SelectedItems(0).Tag.ToString).visible = True
         lstVisible.SelectedItems(0).Font = VisibleFont
         lstVisible.SelectedItems(0).ForeColor = Color.Black
@@ -104,6 +106,7 @@ Public Class formCheckPrintFields
 
         Dim LBrush As New Drawing2D.LinearGradientBrush(ColorBoxRect, Color.White, Color.Lavender, Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(LBrush, ColorBoxRect)
+        LBrush.Dispose()
 
     End Sub
 

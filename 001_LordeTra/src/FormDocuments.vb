@@ -210,7 +210,7 @@ Public Class FormDocuments
     End Sub
 
 
-    Private Sub NewFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewFolderMenu.Click, AddaFolderMenu.Click
+    Private Sub NewFolderMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewFolderMenu.Click, AddaFolderMenu.Click
         AddNewFolder()
     End Sub
 

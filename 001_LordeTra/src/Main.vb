@@ -445,7 +445,7 @@ Public Class Main
         End Try
     End Sub
 
-    Private Sub EmployeesBindingSource_PositionChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeesBindingSource.PositionChanged
+    Private Sub EmployeesBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeesBindingSource.PositionChanged
         Try
             ' With no rows the filter is left alone here. CurrentChanged clears it.
             If EmployeesBindingSource.Count > 0 Then SetWagesBindingSourceFilter()

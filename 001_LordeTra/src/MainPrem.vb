@@ -47,7 +47,7 @@ Friend Class MainPrem
     ''' event lists are built, since both lists read only the dataset. Setting PictureBoxEmp.Visible
     ''' last raises VisibleChanged, which docks the grid.
     ''' </summary>
-    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainPrem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Open emp data
             'restore preferences from lordeTra settings

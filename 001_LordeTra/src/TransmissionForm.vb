@@ -79,7 +79,7 @@ Public Class TransmissionForm
         If Not IsNothing(CallingForm) Then CallingForm.Visible = True
         Me.Dispose()
     End Sub
-    Private Sub TrialForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub TransmissionForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' The gradient paints over the DodgerBlue BackColor across the whole borderless form.
         Dim rect As New Rectangle(0, 0, Me.Width - 1, Me.Height - 1)
         Dim lineargradientbrushPaint As New Drawing2D.LinearGradientBrush(rect, Color.DodgerBlue, Color.GhostWhite, Drawing2D.LinearGradientMode.BackwardDiagonal)

@@ -92,7 +92,7 @@ Public Class formCheckPrintFields
     ''' <summary>
     ''' Done is also the CancelButton, so pressing Esc runs this too and saves both settings.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
+    Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
         My.Settings.ThreePartCheck = ThreePartCheckCheckBox.Checked
         My.Settings.ThreePartOffset = NumericOffset.Value
         My.Settings.Save()

@@ -852,14 +852,14 @@ Friend Class MainPrem
 
         End If
         Dim strSavedDataFile As String = ""
-        Dim DeleteEmp As New BindingSource
-        Dim DeleteWages As New BindingSource
-        Dim Delete941 As New LordeTraDataSetTableAdapters.Forms941TableAdapter
+        Dim DeleteEvents As New BindingSource
+        Dim Delete941s As New BindingSource
+        Dim Forms941Adapter As New LordeTraDataSetTableAdapters.Forms941TableAdapter
         Dim DeletePrintSettings As New BindingSource
-        Dim Setting941 As New LordeTraDataSetTableAdapters.CheckPrintSettingsTableAdapter
+        Dim PrintSettingsAdapter As New LordeTraDataSetTableAdapters.CheckPrintSettingsTableAdapter
         Dim EmpRestoreCollect As New Collection
-        Dim VarEmp As String
-        Dim VarWages As String
+        Dim SavedEmpFilter As String
+        Dim SavedWagesFilter As String
 
         Try
             With OpenFileDialog1
@@ -876,43 +876,43 @@ Friend Class MainPrem
             Me.Cursor = Cursors.WaitCursor
 
             'Delete All Events
-            DeleteEmp.DataSource = Me.LordeTraDataSet
-            DeleteEmp.DataMember = "Events"
+            DeleteEvents.DataSource = Me.LordeTraDataSet
+            DeleteEvents.DataMember = "Events"
 
             Me.EventsTableAdapter.Fill(Me.LordeTraDataSet.Events)
 
-            While DeleteEmp.Count > 0
-                DeleteEmp.RemoveCurrent()
+            While DeleteEvents.Count > 0
+                DeleteEvents.RemoveCurrent()
             End While
-            DeleteEmp.EndEdit()
+            DeleteEvents.EndEdit()
             Me.EventsTableAdapter.Update(Me.LordeTraDataSet.Events)
 
             'delete 941's
-            DeleteWages.DataSource = Me.LordeTraDataSet
-            DeleteWages.DataMember = "forms941"
+            Delete941s.DataSource = Me.LordeTraDataSet
+            Delete941s.DataMember = "Forms941"
 
-            Delete941.Fill(Me.LordeTraDataSet.Forms941)
+            Forms941Adapter.Fill(Me.LordeTraDataSet.Forms941)
 
-            While DeleteWages.Count > 0
-                DeleteWages.RemoveCurrent()
+            While Delete941s.Count > 0
+                Delete941s.RemoveCurrent()
             End While
-            DeleteWages.EndEdit()
-            Delete941.Update(Me.LordeTraDataSet.Forms941)
+            Delete941s.EndEdit()
+            Forms941Adapter.Update(Me.LordeTraDataSet.Forms941)
 
             'delete print setting for 941's
             DeletePrintSettings.DataSource = Me.LordeTraDataSet
             DeletePrintSettings.DataMember = "CheckPrintSettings"
 
-            Setting941.Fill(Me.LordeTraDataSet.CheckPrintSettings)
+            PrintSettingsAdapter.Fill(Me.LordeTraDataSet.CheckPrintSettings)
 
             While DeletePrintSettings.Count > 0
                 DeletePrintSettings.RemoveCurrent()
             End While
             DeletePrintSettings.EndEdit()
-            Setting941.Update(Me.LordeTraDataSet.CheckPrintSettings)
+            PrintSettingsAdapter.Update(Me.LordeTraDataSet.CheckPrintSettings)
 
             'Delete all wages and employees
-            VarWages = Me.WagesBindingSource.Filter
+            SavedWagesFilter = Me.WagesBindingSource.Filter
             ' The filters come off so RemoveCurrent reaches every row, not only the selected
             ' employee's wages or the active employees. Both filters are saved first and restored
             ' once the IDs are remapped.
@@ -924,7 +924,7 @@ Friend Class MainPrem
             WagesBindingSource.EndEdit()
             WagesTableAdapter.Update(Me.LordeTraDataSet.Wages)
 
-            VarEmp = EmployeesBindingSource.Filter
+            SavedEmpFilter = EmployeesBindingSource.Filter
             EmployeesBindingSource.RemoveFilter()
             Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
             While EmployeesBindingSource.Count > 0
@@ -962,8 +962,8 @@ Friend Class MainPrem
             Me.EmployeesTableAdapter.Update(Me.LordeTraDataSet.Employees)
             Me.EventsTableAdapter.Update(Me.LordeTraDataSet.Events)
             Me.WagesTableAdapter.Update(Me.LordeTraDataSet.Wages)
-            Delete941.Update(Me.LordeTraDataSet.Forms941)
-            Setting941.Update(Me.LordeTraDataSet.CheckPrintSettings)
+            Forms941Adapter.Update(Me.LordeTraDataSet.Forms941)
+            PrintSettingsAdapter.Update(Me.LordeTraDataSet.CheckPrintSettings)
 
             Me.LordeTraDataSet.AcceptChanges()
             Me.EmployeesTableAdapter.Fill(Me.LordeTraDataSet.Employees)
@@ -974,10 +974,10 @@ Friend Class MainPrem
             For intEmp As Integer = 0 To Me.EmployeesBindingSource.Count - 1
                 'Match employee, find new id and fill the old id with the new
                 EmpRestoreCollect(Me.EmployeesBindingSource.Item(intEmp)("FormattedName")).NewID = Me.EmployeesBindingSource.Item(intEmp)("RecID")
-                Dim ReplaceEmpID As Long = EmpRestoreCollect(Me.EmployeesBindingSource.Item(intEmp)("FormattedName")).oldid
+                Dim OldEmpID As Long = EmpRestoreCollect(Me.EmployeesBindingSource.Item(intEmp)("FormattedName")).oldid
                 Dim NewEmpID As Long = EmpRestoreCollect(Me.EmployeesBindingSource.Item(intEmp)("FormattedName")).NewID
-                Me.EventsTableAdapter.RestoreEmpID(CInt(NewEmpID), CInt(ReplaceEmpID))
-                Me.WagesTableAdapter.RestoreEmpID(CInt(NewEmpID), CInt(ReplaceEmpID))
+                Me.EventsTableAdapter.RestoreEmpID(CInt(NewEmpID), CInt(OldEmpID))
+                Me.WagesTableAdapter.RestoreEmpID(CInt(NewEmpID), CInt(OldEmpID))
             Next
 
             ' The remap rewrote rows in the database, not in the dataset, so each table is
@@ -986,12 +986,12 @@ Friend Class MainPrem
             Me.EventsTableAdapter.Fill(Me.LordeTraDataSet.Events)
             Me.WagesTableAdapter.Update(Me.LordeTraDataSet.Wages)
             Me.WagesTableAdapter.Fill(Me.LordeTraDataSet.Wages)
-            Delete941.Update(Me.LordeTraDataSet.Forms941)
-            Delete941.Fill(Me.LordeTraDataSet.Forms941)
-            Setting941.Update(Me.LordeTraDataSet.CheckPrintSettings)
-            Setting941.Fill(Me.LordeTraDataSet.CheckPrintSettings)
-            EmployeesBindingSource.Filter = VarEmp
-            WagesBindingSource.Filter = VarWages
+            Forms941Adapter.Update(Me.LordeTraDataSet.Forms941)
+            Forms941Adapter.Fill(Me.LordeTraDataSet.Forms941)
+            PrintSettingsAdapter.Update(Me.LordeTraDataSet.CheckPrintSettings)
+            PrintSettingsAdapter.Fill(Me.LordeTraDataSet.CheckPrintSettings)
+            EmployeesBindingSource.Filter = SavedEmpFilter
+            WagesBindingSource.Filter = SavedWagesFilter
             FillEventListView() : FillPastEventListView()
             ' With more than one MDI child open, the second is closed so it does not keep the
             ' replaced data.
@@ -1006,10 +1006,10 @@ DoneRestoring:
         Finally
             LordeTraDataSet.EnforceConstraints = True
             EventsTableAdapter.Dispose()
-            DeleteEmp.Dispose()
-            Delete941.Dispose()
-            DeleteWages.Dispose()
-            Setting941.Dispose()
+            DeleteEvents.Dispose()
+            Forms941Adapter.Dispose()
+            Delete941s.Dispose()
+            PrintSettingsAdapter.Dispose()
             DeletePrintSettings.Dispose()
         End Try
     End Sub

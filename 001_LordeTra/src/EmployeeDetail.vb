@@ -70,7 +70,7 @@ Public Class EmployeeDetail
     ''' to any other employee in the database, whatever the status.
     ''' </summary>
     Private Function ValidateUserInput() As Boolean
-        Dim ValidSSN As Boolean = True
+        Dim Valid As Boolean = True
         Try
             ' check entries
             ToolTip1.ToolTipTitle = "Please Check Your Input"
@@ -82,8 +82,8 @@ Public Class EmployeeDetail
                 ToolTip1.Tag = SSNTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("SSN is not Valid", SSNTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
             ' We need to check for duplicate employee
@@ -94,25 +94,25 @@ Public Class EmployeeDetail
                     ' already in the table 
                     ToolTip1.Tag = SSNTextBox.Name
                     ToolTip1.Show("This SSN belongs to an existing employee", SSNTextBox)
-                    ValidSSN = False
-                    Return ValidSSN
+                    Valid = False
+                    Return Valid
                 End If
             Next
 
-            If Trim(LastNameTextBox.TextLength) = 0 Then
+            If LastNameTextBox.TextLength = 0 Then
                 ToolTip1.Tag = LastNameTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employee's Last Name is Required", LastNameTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
-            If Trim(FirstNameTextBox.TextLength()) = 0 Then
+            If FirstNameTextBox.TextLength = 0 Then
                 ToolTip1.Tag = FirstNameTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employee's First Name is Required", FirstNameTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
             ' The end date is checked only while its picker is shown, which happens when the
@@ -121,11 +121,11 @@ Public Class EmployeeDetail
                 ToolTip1.Tag = DateTimePickerEnd.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employment end date must be After employment start date", DateTimePickerEnd)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
-            Return ValidSSN
+            Return Valid
 
         Catch x As Exception
             ReportError("EmployeeDetail ValidateInput line: " & Erl() & " ", x)

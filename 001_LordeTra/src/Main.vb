@@ -180,7 +180,7 @@ Public Class Main
     End Sub
 
     Private Sub EmployeeSave()
-        Dim empstring As String = ""
+        Dim SavedSSN As String = ""
         Try
             If ValidateUserInput() = False Then Exit Sub
             ' Writes 0 straight into the row, because the text set during validation may not have
@@ -198,13 +198,13 @@ Public Class Main
             EmployeesBindingSource.EndEdit()
             EmployeesTableAdapter.Update(LordeTraDataSet.Employees)
 
-            If Not EmployeesBindingSource.Current Is Nothing Then empstring = EmployeesBindingSource.Current("SSN")
+            If Not EmployeesBindingSource.Current Is Nothing Then SavedSSN = EmployeesBindingSource.Current("SSN")
             ' ClearBeforeFill is True, so this reloads the whole table. The saved row is then
             ' found again by SSN, because its position before the refill no longer applies.
             EmployeesTableAdapter.Fill(LordeTraDataSet.Employees)
             ' Find searches only the Status='Active' view. It returns -1 when the saved employee
             ' has another status.
-            EmployeesBindingSource.Position = EmployeesBindingSource.Find("SSN", empstring)
+            EmployeesBindingSource.Position = EmployeesBindingSource.Find("SSN", SavedSSN)
             EnableEditing(False)
 
             If PayChecksPrem.Visible = True Then
@@ -223,7 +223,7 @@ Public Class Main
     End Sub
 
     Private Function ValidateUserInput() As Boolean
-        Dim ValidSSN As Boolean = True
+        Dim Valid As Boolean = True
         Try
             ' check entries
             ToolTip1.ToolTipTitle = "Please Check Your Input"
@@ -238,44 +238,44 @@ Public Class Main
                 ToolTip1.Tag = SSNTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("SSN is not Valid", SSNTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
             ' We need to check for duplicate employee
-            Dim temp As Long = EmployeesBindingSource.Find("SSN", SSNTextBox.Text)
+            Dim SSNIndex As Long = EmployeesBindingSource.Find("SSN", SSNTextBox.Text)
             ' Find sees only Active rows. Skipping the current position lets a record keep its own
             ' SSN while being edited.
-            If temp > -1 And temp <> EmployeesBindingSource.Position Then
+            If SSNIndex > -1 And SSNIndex <> EmployeesBindingSource.Position Then
                 ' already in the table 
                 ToolTip1.Tag = SSNTextBox.Name
                 ToolTip1.Show("This SSN belongs to an existing employee", SSNTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
-            If Trim(LastNameTextBox.TextLength) = 0 Then
+            If LastNameTextBox.TextLength = 0 Then
                 ToolTip1.Tag = LastNameTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employee's Last Name is Required", LastNameTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
 
             ' A blank middle initial is stored as an empty string, not left null.
-            If Trim(MITextBox.TextLength) = 0 Then EmployeesBindingSource.Current("MI") = ""
+            If MITextBox.TextLength = 0 Then EmployeesBindingSource.Current("MI") = ""
 
-            If Trim(FirstNameTextBox.TextLength()) = 0 Then
+            If FirstNameTextBox.TextLength = 0 Then
                 ToolTip1.Tag = FirstNameTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employee's First Name is Required", FirstNameTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
             ' we check the allownaces
-            If Trim(AllowancesTextBox.TextLength()) = 0 Then
+            If AllowancesTextBox.TextLength = 0 Then
                 AllowancesTextBox.Text = "0"
             End If
 
@@ -284,8 +284,8 @@ Public Class Main
                 ToolTip1.Tag = RateTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employee's Pay Rate is Required", RateTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
             ' RateTextValidated turns a blank or non-numeric rate into a zero amount, so this is
@@ -294,8 +294,8 @@ Public Class Main
                 ToolTip1.Tag = RateTextBox.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employee's Pay Rate is Required", RateTextBox)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
             ' Overtime is required only for Hourly, which is the pay type that shows the overtime
@@ -305,16 +305,16 @@ Public Class Main
                     ToolTip1.Tag = OvertimeRateTextBox.Name
                     ToolTip1.ToolTipTitle = "Please Check your Entry"
                     ToolTip1.Show("Employee's Overtime Pay Rate is Required", OvertimeRateTextBox)
-                    ValidSSN = False
-                    Return ValidSSN
+                    Valid = False
+                    Return Valid
                 End If
 
                 If CDbl(OvertimeRateTextBox.Text) = 0 Then
                     ToolTip1.Tag = OvertimeRateTextBox.Name
                     ToolTip1.ToolTipTitle = "Please Check your Entry"
                     ToolTip1.Show("Employee's Overtime Pay Rate is Required", OvertimeRateTextBox)
-                    ValidSSN = False
-                    Return ValidSSN
+                    Valid = False
+                    Return Valid
                 End If
 
             End If
@@ -325,8 +325,8 @@ Public Class Main
                 ToolTip1.Tag = DateTimePickerEnd.Name
                 ToolTip1.ToolTipTitle = "Please Check your Entry"
                 ToolTip1.Show("Employment end date must be After employment start date", DateTimePickerEnd)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
 
@@ -334,11 +334,11 @@ Public Class Main
                 ToolTip1.Tag = cboPayperiod.Name
                 ToolTip1.ToolTipTitle = "Invalid Pay Period"
                 ToolTip1.Show("Daily is not a valid selection for Salaried Employees", cboPayperiod)
-                ValidSSN = False
-                Return ValidSSN
+                Valid = False
+                Return Valid
             End If
 
-            Return ValidSSN
+            Return Valid
 
         Catch x As Exception
             ' After an exception the function ends without a Return, so it yields False and the
@@ -456,9 +456,9 @@ Public Class Main
     End Sub
 
     Private Sub AllowancesTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles AllowancesTextBox.KeyPress
-        ' Allows only digits and backspace (8). With MaxLength 2, typed allowances range from 0 to
+        ' Allows only digits and backspace. With MaxLength 2, typed allowances range from 0 to
         ' 99.
-        If Not IsNumeric(e.KeyChar) And Not (Asc(e.KeyChar) = 8) Then
+        If Not IsNumeric(e.KeyChar) And Not (e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub

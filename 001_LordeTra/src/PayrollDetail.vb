@@ -89,9 +89,9 @@ Public Class PayrollDetail
         Try
             ToolTip1.ToolTipTitle = "Please Check Your Input"
             ' we check the allownaces
-            If Trim(AllowancesTextBox.TextLength()) = 0 Then AllowancesTextBox.Text = "0"
-            If Trim(AdditionalAllowancesTextBox.TextLength()) = 0 Then AdditionalAllowancesTextBox.Text = "0"
-            If Trim(StateExemptionsTextBox.TextLength()) = 0 Then StateExemptionsTextBox.Text = "0"
+            If AllowancesTextBox.TextLength = 0 Then AllowancesTextBox.Text = "0"
+            If AdditionalAllowancesTextBox.TextLength = 0 Then AdditionalAllowancesTextBox.Text = "0"
+            If StateExemptionsTextBox.TextLength = 0 Then StateExemptionsTextBox.Text = "0"
 
             If Not IsNumeric(RateTextBox.Text) Then
                 ToolTip1.Tag = RateTextBox.Name
@@ -200,8 +200,8 @@ Public Class PayrollDetail
     End Sub
 
     Private Sub AllowancesTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles AllowancesTextBox.KeyPress, AdditionalAllowancesTextBox.KeyPress, StateExemptionsTextBox.KeyPress
-        ' Allows only digits and backspace (8).
-        If Not IsNumeric(e.KeyChar) And Not (Asc(e.KeyChar) = 8) Then
+        ' Allows only digits and backspace.
+        If Not IsNumeric(e.KeyChar) And Not (e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub

@@ -39,10 +39,10 @@ namespace LocalCalculator
             DataTable dt;
             DataView dv;
             double TotalAllowances;
-            double boyretshare;
-            double YTDAEICamt;
+            double excessOverCap;
+            double excessOverSSCap;
             double GrossTaxable;
-            double YTDTaxableWages;
+            double aeicWageCap;
 
             try
             {
@@ -78,27 +78,27 @@ namespace LocalCalculator
                 // calcute AEIC always
                 if (this.Emp.AEIC == true)
                 {
-                    YTDTaxableWages = 0;
+                    aeicWageCap = 0;
                     if (this.Emp.FilingStatus == "Married Filing Jointly")
-                        YTDTaxableWages = System.Convert.ToDouble(this.ds.Tables["AEICperc"].Rows[0]["MarriedCap"]);
+                        aeicWageCap = System.Convert.ToDouble(this.ds.Tables["AEICperc"].Rows[0]["MarriedCap"]);
                     else
-                        YTDTaxableWages = System.Convert.ToDouble(this.ds.Tables["AEICperc"].Rows[0]["SingleCap"]);
+                        aeicWageCap = System.Convert.ToDouble(this.ds.Tables["AEICperc"].Rows[0]["SingleCap"]);
 
                     // Once year-to-date gross is already past the wage cap, no advance credit is
                     // paid on this check.
-                    if (YTDTaxableWages < Emp.YTDGross)
+                    if (aeicWageCap < Emp.YTDGross)
                         this.Emp.AEICAmt = 0;
                     else
                     {
-                        boyretshare = 0;
+                        excessOverCap = 0;
                         GrossTaxable = 0;
                         // When this check crosses the cap, only the part below it counts. With cap
                         // 30000, YTD 29800 and gross plus tips 500, the excess is 300 and 200
                         // counts.
-                        if (YTDTaxableWages < this.Emp.YTDGross + this.Emp.grossamt + Emp.TipsEarned)
+                        if (aeicWageCap < this.Emp.YTDGross + this.Emp.grossamt + Emp.TipsEarned)
                         {
-                            boyretshare = this.Emp.grossamt + Emp.TipsEarned + Emp.YTDGross - YTDTaxableWages;
-                            GrossTaxable = this.Emp.grossamt + Emp.TipsEarned - boyretshare;
+                            excessOverCap = this.Emp.grossamt + Emp.TipsEarned + Emp.YTDGross - aeicWageCap;
+                            GrossTaxable = this.Emp.grossamt + Emp.TipsEarned - excessOverCap;
                         }
                         else GrossTaxable = this.Emp.grossamt + Emp.TipsEarned;
                         // Past Amount2 the credit phases down from PaymentAmt by Perc2 percent of
@@ -137,11 +137,11 @@ namespace LocalCalculator
                     {
                         // This holds the part of this check above SSCap. It is taken off the SS
                         // base only in the branch where the check crosses the cap.
-                        YTDAEICamt = 0;
-                        YTDAEICamt = this.Emp.grossamt + Emp.TipsEarned + Emp.YTDGross -
+                        excessOverSSCap = 0;
+                        excessOverSSCap = this.Emp.grossamt + Emp.TipsEarned + Emp.YTDGross -
                             System.Convert.ToDouble(this.ds.Tables["Allowance"].Rows[0]["SSCap"]);
                         // SSMedTaxable already includes the tips from the line above.
-                        this.Emp.SSTax = (this.Emp.SSMedTaxable - YTDAEICamt) *
+                        this.Emp.SSTax = (this.Emp.SSMedTaxable - excessOverSSCap) *
                             System.Convert.ToDouble(this.ds.Tables["Allowance"].Rows[0]["EmployeeSS"]) / 100;
                     }
                     else
@@ -223,11 +223,10 @@ namespace LocalCalculator
             double grossamt;
             int ippaydiv;
             int stateexemptions;
-            int taxdepen;
+            int additionalAllowances;
             double yrtaxable;
             DataRowView drv;
-            double holderror;
-            double virgretstemp;
+            double tax;
 
             try
             {
@@ -235,19 +234,19 @@ namespace LocalCalculator
                 switch (this.Emp.PayPeriod)
                 {
                     case "Daily":
-                        period = 260;
+                        period = (int)Factor.Daily;
                         break;
                     case "Weekly":
-                        period = 52;
+                        period = (int)Factor.Weekly;
                         break;
                     case "Biweekly":
-                        period = 26;
+                        period = (int)Factor.BiWeekly;
                         break;
                     case "Semimonthly":
-                        period = 24;
+                        period = (int)Factor.SemiMonthly;
                         break;
                     case "Monthly":
-                        period = 12;
+                        period = (int)Factor.Monthly;
                         break;
                 }
                 grossamt = this.Emp.grossamt;
@@ -255,18 +254,17 @@ namespace LocalCalculator
                 yrretgross = grossamt;
                 ippaydiv = period;
                 stateexemptions = this.Emp.StateExemptions;
-                taxdepen = this.Emp.AdditionalAllowances;
-                yrtaxable = yrretgross * ippaydiv - (3000 + stateexemptions * 930 + taxdepen * 800);
+                additionalAllowances = this.Emp.AdditionalAllowances;
+                yrtaxable = yrretgross * ippaydiv - (3000 + stateexemptions * 930 + additionalAllowances * 800);
                 if (yrtaxable < 0) yrtaxable = 0;
                 // There is no null check on the result, so an amount outside every bracket throws
                 // and the method returns 0 with Msg set.
                 drv = this.getRow(this.ds.Tables["VAStateTax"], "Minimum<=" + yrtaxable + " And Maximum>=" + yrtaxable);
                 yrtaxable = yrtaxable - System.Convert.ToDouble(drv["Minimum"]);
-                holderror = System.Convert.ToDouble(drv["MinDue"]) + yrtaxable * System.Convert.ToDouble(drv["Percentage"]);
-                holderror = Math.Round(holderror, 0);
-                holderror = holderror / ippaydiv;
-                virgretstemp = holderror < 0 ? 0 : holderror;
-                return virgretstemp;
+                tax = System.Convert.ToDouble(drv["MinDue"]) + yrtaxable * System.Convert.ToDouble(drv["Percentage"]);
+                tax = Math.Round(tax, 0);
+                tax = tax / ippaydiv;
+                return tax < 0 ? 0 : tax;
             }
             catch (Exception ex)
             {
@@ -284,11 +282,11 @@ namespace LocalCalculator
         {
             double kyexemption = 0;
             double kydeduction = 0;
-            double gretamount = 0;
-            double gretamount1 = 0;
-            int ippaydiv = 0;
+            double yearlyTaxable = 0;
+            double overMinimum = 0;
+            int periods = 0;
             DataRowView drv;
-            double gretstemp = 0;
+            double tax = 0;
 
             try
             {
@@ -299,36 +297,36 @@ namespace LocalCalculator
                 switch (this.Emp.PayPeriod)
                 {
                     case "Daily":
-                        ippaydiv = System.Convert.ToInt32(Factor.Daily);
+                        periods = System.Convert.ToInt32(Factor.Daily);
                         break;
                     case "Weekly":
-                        ippaydiv = System.Convert.ToInt32(Factor.Weekly);
+                        periods = System.Convert.ToInt32(Factor.Weekly);
                         break;
                     case "Biweekly":
-                        ippaydiv = System.Convert.ToInt32(Factor.BiWeekly);
+                        periods = System.Convert.ToInt32(Factor.BiWeekly);
                         break;
                     case "Semimonthly":
-                        ippaydiv = System.Convert.ToInt32(Factor.SemiMonthly);
+                        periods = System.Convert.ToInt32(Factor.SemiMonthly);
                         break;
                     case "Monthly":
-                        ippaydiv = System.Convert.ToInt32(Factor.Monthly);
+                        periods = System.Convert.ToInt32(Factor.Monthly);
                         break;
                 }
-                gretamount = 0;
-                gretamount = this.Emp.StateTaxable * ippaydiv;
-                gretamount = gretamount - kydeduction;
-                if (gretamount < 0)
-                    gretamount = 0;
+                yearlyTaxable = 0;
+                yearlyTaxable = this.Emp.StateTaxable * periods;
+                yearlyTaxable = yearlyTaxable - kydeduction;
+                if (yearlyTaxable < 0)
+                    yearlyTaxable = 0;
 
                 // An amount in no bracket gives 0 withholding rather than an error.
-                drv = this.getRow(this.ds.Tables["KYStateTax"], "Minimum<=" + gretamount + " And Maximum>=" + gretamount);
+                drv = this.getRow(this.ds.Tables["KYStateTax"], "Minimum<=" + yearlyTaxable + " And Maximum>=" + yearlyTaxable);
                 if (drv == null)
                     return 0;
-                gretamount1 = gretamount - System.Convert.ToDouble(drv["Minimum"]);
-                gretstemp = System.Convert.ToDouble(drv["MinDue"]) + gretamount1 * System.Convert.ToDouble(drv["Percentage"]);
-                gretstemp = gretstemp - kyexemption;
-                gretstemp = gretstemp / ippaydiv;
-                return (gretstemp < 0) ? 0 : gretstemp;
+                overMinimum = yearlyTaxable - System.Convert.ToDouble(drv["Minimum"]);
+                tax = System.Convert.ToDouble(drv["MinDue"]) + overMinimum * System.Convert.ToDouble(drv["Percentage"]);
+                tax = tax - kyexemption;
+                tax = tax / periods;
+                return (tax < 0) ? 0 : tax;
             }
             catch (Exception ex)
             {
@@ -348,76 +346,76 @@ namespace LocalCalculator
             double ncallowance = 0;
             double gretamount = 0;
             int impaydiv = 0;
-            double  yrnctaxable = 0;
-            string sncheck = "";
-            char cnccode = ' ';
-            double yrretgross = 0;
+            double  tax = 0;
+            string allowanceColumn = "";
+            char statusCode = ' ';
+            double gross = 0;
             DataRowView drv;
 
             try
             {
-                yrretgross = this.Emp.grossamt;
+                gross = this.Emp.grossamt;
                 drv = this.getRow(this.ds.Tables["NCAllowanceMax"], "");
                 // impaydiv is still 0 at this point, so gretamount is always 0 when compared
                 // against the caps below.
-                gretamount = yrretgross * impaydiv;
+                gretamount = gross * impaydiv;
                 // Substring(0, 6) throws when FilingStatus is shorter than six characters. Any
-                // status other than Single or Married leaves sncheck empty, and the lookup on that
+                // status other than Single or Married leaves allowanceColumn empty, and the lookup on that
                 // column then fails into the catch.
-                switch (this.Emp.FilingStatus.ToString().Substring(0, 6))
+                switch (this.Emp.FilingStatus.Substring(0, 6))
                 {
                     case "Single":
                         if (this.Emp.HeadOfHousehold)
                         {
-                            cnccode = 'H';
+                            statusCode = 'H';
                             if (gretamount < System.Convert.ToDouble(drv["HeadOfHousehold"]))
-                                sncheck = "Column1";
+                                allowanceColumn = "Column1";
                             else
-                                sncheck = "Column2";
+                                allowanceColumn = "Column2";
                         }
                         else
                         {
-                            cnccode = 'S';
+                            statusCode = 'S';
                             if (gretamount < System.Convert.ToDouble(drv["Single"]))
-                                sncheck = "Column1";
+                                allowanceColumn = "Column1";
                             else
-                                sncheck = "Column2";
+                                allowanceColumn = "Column2";
                         }
                         break;
                     case "Marrie":
                         if (this.Emp.HeadOfHousehold)
                         {
-                            cnccode = 'H';
+                            statusCode = 'H';
                             if (gretamount < System.Convert.ToDouble(drv["HeadOfHousehold"]))
-                                sncheck = "Column1";
+                                allowanceColumn = "Column1";
                             else
-                                sncheck = "Column2";
+                                allowanceColumn = "Column2";
                         }
                         else
                         {
-                            cnccode = 'M';
+                            statusCode = 'M';
                             if (gretamount < System.Convert.ToDouble(drv["Married"]))
-                                sncheck = "Column1";
+                                allowanceColumn = "Column1";
                             else
-                                sncheck = "Column2";
+                                allowanceColumn = "Column2";
                         }
                         break;
                     default:
                         break;
                 }
                 drv = this.getRow(this.ds.Tables["NCAllowances"], "Period='" + this.Emp.PayPeriod + "'");
-                ncallowance = System.Convert.ToDouble(drv[sncheck]) * this.Emp.StateExemptions;
-                gretamount = yrretgross - ncallowance;
+                ncallowance = System.Convert.ToDouble(drv[allowanceColumn]) * this.Emp.StateExemptions;
+                gretamount = gross - ncallowance;
                 if (gretamount < 0)
                     gretamount = 0;
 
-                drv = this.getRow(this.ds.Tables["NC" + cnccode + this.Emp.PayPeriod], "Minimum<=" + gretamount + " And Maximum>=" + gretamount);
+                drv = this.getRow(this.ds.Tables["NC" + statusCode + this.Emp.PayPeriod], "Minimum<=" + gretamount + " And Maximum>=" + gretamount);
                 if (drv == null)
                     return 0;
 
-                yrnctaxable = gretamount * System.Convert.ToDouble(drv["Percentage"]) - System.Convert.ToDouble(drv["Less"]);
-                yrnctaxable = Math.Round(yrnctaxable, 0);
-                return (yrnctaxable < 0) ? 0 : yrnctaxable;
+                tax = gretamount * System.Convert.ToDouble(drv["Percentage"]) - System.Convert.ToDouble(drv["Less"]);
+                tax = Math.Round(tax, 0);
+                return (tax < 0) ? 0 : tax;
             }
             catch (Exception ex)
             {
@@ -432,10 +430,10 @@ namespace LocalCalculator
         /// </summary>
         private double CalcRITax()
         {
-            double gretexempt = 0;
+            double exemption = 0;
             string gridtable = "";
-            double gretstemp = 0;
-            double gretsmissed = 0;
+            double tax = 0;
+            double taxable = 0;
             double gretamount = 0;
             DataRowView drv;
 
@@ -448,28 +446,28 @@ namespace LocalCalculator
                 {
                     case "Daily":
                         if (this.Emp.StateTaxable <= System.Convert.ToDouble(drv["DailyMax"]))
-                            gretexempt = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
-                        else gretexempt = 0;
+                            exemption = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
+                        else exemption = 0;
                         break;
                     case "Weekly":
                         if (this.Emp.StateTaxable <= System.Convert.ToDouble(drv["WeeklyMax"]))
-                            gretexempt = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
-                        else gretexempt = 0;
+                            exemption = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
+                        else exemption = 0;
                         break;
                     case "Biweekly":
                         if (this.Emp.StateTaxable <= System.Convert.ToDouble(drv["BiweeklyMax"]))
-                            gretexempt = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
-                        else gretexempt = 0;
+                            exemption = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
+                        else exemption = 0;
                         break;
                     case "Semimonthly":
                         if (this.Emp.StateTaxable <= System.Convert.ToDouble(drv["SemimonthlyMax"]))
-                            gretexempt = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
-                        else gretexempt = 0;
+                            exemption = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
+                        else exemption = 0;
                         break;
                     case "Monthly":
                         if (this.Emp.StateTaxable <= System.Convert.ToDouble(drv["MonthlyMax"]))
-                            gretexempt = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
-                        else gretexempt = 0;
+                            exemption = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
+                        else exemption = 0;
                         break;
                 }
 
@@ -478,17 +476,17 @@ namespace LocalCalculator
                 else
                     gridtable = "RIM" + this.Emp.PayPeriod;
 
-                gretsmissed = this.Emp.StateTaxable - gretexempt;
-                if (gretsmissed < 0)
-                    gretsmissed = 0;
+                taxable = this.Emp.StateTaxable - exemption;
+                if (taxable < 0)
+                    taxable = 0;
                 
-                drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + gretsmissed + " And Maximum>=" + gretsmissed);
+                drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + taxable + " And Maximum>=" + taxable);
                 if (drv == null)
                     return 0;
 
-                gretamount = gretsmissed - System.Convert.ToDouble(drv["Minimum"]);
-                gretstemp = System.Convert.ToDouble(drv["MinDue"]) + gretamount * System.Convert.ToDouble(drv["Percentage"]);
-                return gretstemp < 0 ? 0 : gretstemp;
+                gretamount = taxable - System.Convert.ToDouble(drv["Minimum"]);
+                tax = System.Convert.ToDouble(drv["MinDue"]) + gretamount * System.Convert.ToDouble(drv["Percentage"]);
+                return tax < 0 ? 0 : tax;
             }
             catch (Exception ex)
             {
@@ -505,11 +503,11 @@ namespace LocalCalculator
         private double CalcCATax()
         {
             double castdexempt = 0;
-            double gretstemp = 0;
-            double gretexempt = 0;
-            double gretsmissed = 0;
+            double tax = 0;
+            double estimatedDeduction = 0;
+            double taxable = 0;
             string gridtable = null;
-            double gretamount = 0;
+            double exemptionCredit = 0;
             DataRowView drv;
 
             try
@@ -532,8 +530,7 @@ namespace LocalCalculator
                 }
                 if (castdexempt >= this.Emp.grossamt)
                 {
-                    gretstemp = 0;
-                    return (gretstemp < 0) ? 0 : gretstemp;
+                    return 0;
                 }
                 else
                 {
@@ -543,14 +540,14 @@ namespace LocalCalculator
                         if (this.Emp.AdditionalAllowances > 10)
                         {
                             drv = this.getRow(this.ds.Tables["CAEstimatedDeduction"], "Allowances=1");
-                            gretexempt = System.Convert.ToDouble(drv[this.Emp.PayPeriod]) * this.Emp.AdditionalAllowances;
+                            estimatedDeduction = System.Convert.ToDouble(drv[this.Emp.PayPeriod]) * this.Emp.AdditionalAllowances;
                         }
                         else
                         {
                             drv = this.getRow(this.ds.Tables["CAEstimatedDeduction"], "Allowances=" + this.Emp.AdditionalAllowances);
-                            gretexempt = System.Convert.ToDouble(drv[this.Emp.PayPeriod]);
+                            estimatedDeduction = System.Convert.ToDouble(drv[this.Emp.PayPeriod]);
                         }
-                    gretsmissed = this.Emp.grossamt - gretexempt;
+                    taxable = this.Emp.grossamt - estimatedDeduction;
                     drv = this.getRow(this.ds.Tables["CAStandardDeduction"], "PayPeriod='" + this.Emp.PayPeriod + "'");
                     switch (this.Emp.FilingStatus)
                     {
@@ -569,7 +566,7 @@ namespace LocalCalculator
                     }
                     // This result is not floored at zero before the bracket lookup. A negative
                     // amount finds no row and yields 0.
-                    gretsmissed = gretsmissed - castdexempt;
+                    taxable = taxable - castdexempt;
 
                     if (this.Emp.FilingStatus == "Single")
                     {
@@ -578,26 +575,25 @@ namespace LocalCalculator
                     }
                     else
                         gridtable = "CAM" + this.Emp.PayPeriod;
-                    drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + gretsmissed + " And Maximum>=" + gretsmissed);
+                    drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + taxable + " And Maximum>=" + taxable);
                     if (drv == null)
                         return 0;
-                    gretstemp = (gretsmissed - System.Convert.ToDouble(drv["Minimum"])) * System.Convert.ToDouble(drv["Percentage"]) +
+                    tax = (taxable - System.Convert.ToDouble(drv["Minimum"])) * System.Convert.ToDouble(drv["Percentage"]) +
                         System.Convert.ToDouble(drv["MinDue"]);
                     // The exemption credit uses the same over-10 rule as the deduction above.
                     if (this.Emp.StateExemptions > 0)
                         if (this.Emp.StateExemptions > 10)
                         {
                             drv = this.getRow(this.ds.Tables["CAExemptionAllowance"], "Allowances=1");
-                            gretamount = System.Convert.ToDouble(drv[this.Emp.PayPeriod]) * this.Emp.StateExemptions;
+                            exemptionCredit = System.Convert.ToDouble(drv[this.Emp.PayPeriod]) * this.Emp.StateExemptions;
                         }
                         else
                         {
                             drv = this.getRow(this.ds.Tables["CAExemptionAllowance"], "Allowances=" + this.Emp.StateExemptions);
-                            gretamount = System.Convert.ToDouble(drv[this.Emp.PayPeriod]);
+                            exemptionCredit = System.Convert.ToDouble(drv[this.Emp.PayPeriod]);
                         }
-                    gretstemp = gretstemp - gretamount;
-                    castdexempt = gretstemp;
-                    return castdexempt < 0 ? 0 : castdexempt;
+                    tax = tax - exemptionCredit;
+                    return tax < 0 ? 0 : tax;
                 }
             }
             catch (Exception ex)
@@ -616,7 +612,7 @@ namespace LocalCalculator
             int period = 0;
             double gretstemp;
             double gretsmissed;
-            double gretx;
+            double yearlyTaxable;
             DataRowView drv;
 
             try
@@ -642,17 +638,17 @@ namespace LocalCalculator
                 }
                 gretstemp = 0;
                 gretsmissed = 0;
-                gretx = 0;
+                yearlyTaxable = 0;
                 gretstemp = this.Emp.StateTaxable * period;
                 gretsmissed = this.Emp.StateExemptions * 3700;
-                gretx = gretstemp - gretsmissed;
-                drv = this.getRow(this.ds.Tables["MNTable"], "Minimum<=" + gretx + " And Maximum>=" + gretx +
+                yearlyTaxable = gretstemp - gretsmissed;
+                drv = this.getRow(this.ds.Tables["MNTable"], "Minimum<=" + yearlyTaxable + " And Maximum>=" + yearlyTaxable +
                     " And TRIM(Status)='" + this.Emp.FilingStatus.Substring(0, 1) + "'");
                 if (drv == null)
                     return 0;
                 // The row is applied as (amount - Subtract) * Percentage + Add, then divided back
                 // to one period and rounded to whole units.
-                gretsmissed = (gretx - System.Convert.ToDouble(drv["Subtract"])) * System.Convert.ToDouble(drv["Percentage"]) +
+                gretsmissed = (yearlyTaxable - System.Convert.ToDouble(drv["Subtract"])) * System.Convert.ToDouble(drv["Percentage"]) +
                     System.Convert.ToDouble(drv["Add"]);
                 gretstemp = Math.Round(gretsmissed / period, 0);
                 return (gretstemp < 0) ? 0 : gretstemp;
@@ -670,43 +666,43 @@ namespace LocalCalculator
         /// </summary>
         private double CalcOHTax()
         {
-            double impaydiv = 0;
+            double exemption = 0;
             string gridtable = "";
-            double virgretstemp = 0;
-            double yrretmissed = 0;
-            double yrretgross = 0;
+            double tax = 0;
+            double overMinimum = 0;
+            double taxable = 0;
             DataRowView drv;
 
             try
             {
-                yrretgross = this.Emp.grossamt;
+                taxable = this.Emp.grossamt;
                 drv = this.getRow(this.ds.Tables["OHExemptions"], "");
                 switch (this.Emp.PayPeriod)
                 {
                     case "Daily":
-                        impaydiv = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
                         break;
                     case "Weekly":
-                        impaydiv = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
                         break;
                     case "Biweekly":
-                        impaydiv = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
                         break;
                     case "Semimonthly":
-                        impaydiv = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
                         break;
                     case "Monthly":
-                        impaydiv = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
                         break;
                 }
                 gridtable = "OH" + this.Emp.PayPeriod;
-                yrretgross = this.Emp.StateTaxable - impaydiv;
-                if (yrretgross < 0) yrretgross = 0;
-                drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + yrretgross + " And Maximum>=" + yrretgross);
+                taxable = this.Emp.StateTaxable - exemption;
+                if (taxable < 0) taxable = 0;
+                drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + taxable + " And Maximum>=" + taxable);
                 if (drv == null) return 0;
-                yrretmissed = yrretgross - System.Convert.ToDouble(drv["Minimum"]);
-                virgretstemp = System.Convert.ToDouble(drv["MinDue"]) + yrretmissed * System.Convert.ToDouble(drv["Percentage"]);
-                return (virgretstemp < 0) ? 0 : virgretstemp;
+                overMinimum = taxable - System.Convert.ToDouble(drv["Minimum"]);
+                tax = System.Convert.ToDouble(drv["MinDue"]) + overMinimum * System.Convert.ToDouble(drv["Percentage"]);
+                return (tax < 0) ? 0 : tax;
             }
             catch (Exception ex)
             {
@@ -721,10 +717,10 @@ namespace LocalCalculator
         /// </summary>
         private double CalcOKTax()
         {
-            double okexemption = 0;
+            double exemption = 0;
             string gridtable = "";
-            double gretstemp = 0;
-            double gretsmissed = 0;
+            double tax = 0;
+            double taxable = 0;
             double gretamount = 0;
             DataRowView drv;
 
@@ -735,19 +731,19 @@ namespace LocalCalculator
                 switch (this.Emp.PayPeriod)
                 {
                     case "Daily":
-                        okexemption = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
                         break;
                     case "Weekly":
-                        okexemption = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
                         break;
                     case "Biweekly":
-                        okexemption = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
                         break;
                     case "Semimonthly":
-                        okexemption = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
                         break;
                     case "Monthly":
-                        okexemption = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
                         break;
                 }
                 if (this.Emp.FilingStatus == "Single")
@@ -755,17 +751,17 @@ namespace LocalCalculator
                 else
                     gridtable = "OKM" + this.Emp.PayPeriod;
 
-                gretsmissed = this.Emp.StateTaxable - okexemption;
-                if (gretsmissed < 0)
-                    gretsmissed = 0;
+                taxable = this.Emp.StateTaxable - exemption;
+                if (taxable < 0)
+                    taxable = 0;
                 
-                drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + gretsmissed + " And Maximum>=" + gretsmissed);
+                drv = this.getRow(this.ds.Tables[gridtable], "Minimum<=" + taxable + " And Maximum>=" + taxable);
                 if (drv == null)
                     return 0;
-                gretamount = gretsmissed - System.Convert.ToDouble(drv["Minimum"]);
-                gretstemp = System.Convert.ToDouble(drv["MinDue"]) + gretamount * System.Convert.ToDouble(drv["Percentage"]);
-                gretstemp = Math.Round(gretstemp, 0);
-                return gretstemp < 0 ? 0 : gretstemp;
+                gretamount = taxable - System.Convert.ToDouble(drv["Minimum"]);
+                tax = System.Convert.ToDouble(drv["MinDue"]) + gretamount * System.Convert.ToDouble(drv["Percentage"]);
+                tax = Math.Round(tax, 0);
+                return tax < 0 ? 0 : tax;
             }
             catch (Exception ex)
             {
@@ -781,7 +777,7 @@ namespace LocalCalculator
         private double CalcMITax()
         {
             string strsql = null;
-            double avhcurrent = 0;
+            double exemption = 0;
             double gretstemp = 0;
             double gretexempt = 0;
             DataRowView drv;
@@ -797,23 +793,23 @@ namespace LocalCalculator
                 switch (this.Emp.PayPeriod)
                 {
                     case "Daily":
-                        avhcurrent = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Daily"]) * this.Emp.StateExemptions;
                         break;
                     case "Weekly":
-                        avhcurrent = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Weekly"]) * this.Emp.StateExemptions;
                         break;
                     case "Biweekly":
-                        avhcurrent = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Biweekly"]) * this.Emp.StateExemptions;
                         break;
                     case "Semimonthly":
-                        avhcurrent = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Semimonthly"]) * this.Emp.StateExemptions;
                         break;
                     case "Monthly":
-                        avhcurrent = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
+                        exemption = System.Convert.ToDouble(drv["Monthly"]) * this.Emp.StateExemptions;
                         break;
                 }
                 gretexempt = System.Convert.ToDouble(drv["Perc"]);
-                gretstemp = (this.Emp.StateTaxable - avhcurrent) * gretexempt / 100;
+                gretstemp = (this.Emp.StateTaxable - exemption) * gretexempt / 100;
                 return (gretstemp < 0) ? 0 : gretstemp;
             }
             catch (Exception ex)

@@ -5,9 +5,9 @@ Partial Public Class FormCheckPrint
     Private Sub FieldLabel_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPayee.Move, lblWordAmount.Move, lblCheckDate.Move, lblCheckAmt.Move, lblGrossAmt.Move, lblGross.Move, lblFed.Move, lblFedTax.Move, lblSS.Move, lblSSTax.Move, lblMedi.Move, lblMediTax.Move, lblTips.Move, lblTipAmt.Move, lblYTDTips.Move, lblYTDTipAmt.Move, lblYTDMedi.Move, lblYTDMediTax.Move, lblYTDSS.Move, lblYTDSSTax.Move, lblYTDFed.Move, lblYTDFedTax.Move, lblYTDGross.Move, lblYTDGrossAmt.Move, lblPreTax1.Move, lblPreTax1Amt.Move, lblPreTax2.Move, lblPreTax2Amt.Move, lblPreTax3.Move, lblPreTax3Amt.Move, lblPreTax4.Move, lblPreTax4Amt.Move, lblDed4.Move, lblDed4Amt.Move, lblDed3.Move, lblDed3Amt.Move, lblDed2.Move, lblDed2Amt.Move, lblDed1.Move, lblDed1Amt.Move, lblYTDDed4.Move, lblYTDDed4Amt.Move, lblYTDDed3.Move, lblYTDDed3Amt.Move, lblYTDDed2.Move, lblYTDDed2Amt.Move, lblYTDDed1.Move, lblYTDDed1Amt.Move, lblYTDPreTax4.Move, lblYTDPreTax4Amt.Move, lblYTDPreTax3.Move, lblYTDPreTax3Amt.Move, lblYTDPreTax2.Move, lblYTDPreTax2Amt.Move, lblYTDPreTax1.Move, lblYTDPreTax1Amt.Move, lblAEIC.Move, lblAEICAmt.Move, lblYTDAEIC.Move, lblYTDAEICAmt.Move, lblState.Move, lblStateTax.Move, lblCompanyName.Move, lblCompanyAddr1.Move, lblCompanyAddr2.Move
 
         Try
-            Dim BackColor As System.Drawing.Color = sender.backcolor
+            Dim LabelBackColor As System.Drawing.Color = sender.backcolor
 
-            Select Case BackColor
+            Select Case LabelBackColor
 
                 Case Is = Color.Transparent
                     HorizLoc.Text = sender.left + sender.width
@@ -54,8 +54,7 @@ Partial Public Class FormCheckPrint
 
     Private Sub LoadSettings()
         Try
-            For Each c As Control In Me.Controls
-                Dim NextControl As Control = CType(c, Control)
+            For Each NextControl As Control In Me.Controls
 
                 If NextControl.GetType().ToString = "System.Windows.Forms.TextBox" Or NextControl.GetType().ToString = "System.Windows.Forms.Label" Then
                     With (Me.CheckPrintSettingsBindingSource)
@@ -75,8 +74,7 @@ Partial Public Class FormCheckPrint
 
     Private Sub SaveSettings()
         Try
-            For Each c As Control In Me.Controls
-                Dim NextControl As Control = CType(c, Control)
+            For Each NextControl As Control In Me.Controls
 
                 CheckPrintSettingsTableAdapter.Fill(Me.LordeTraDataSet.CheckPrintSettings)
 
@@ -142,13 +140,13 @@ Partial Public Class FormCheckPrint
 
 
     Private Sub mnuRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRename.Click
-        Dim o As Label
+        Dim SourceLabel As Label
         Dim newName As String
-        o = CType(MenuRename.SourceControl, Label)
+        SourceLabel = CType(MenuRename.SourceControl, Label)
         newName = InputBox(MenuRename.SourceControl.Text, "Rename", "")
         If newName <> "" Then
             MenuRename.SourceControl.Text = newName
-            My.Settings.Item(Replace(o.Tag, " ", "")) = newName
+            My.Settings.Item(Replace(SourceLabel.Tag, " ", "")) = newName
             My.Settings.Save()
         End If
     End Sub

@@ -43,7 +43,7 @@ Partial Public Class PayChecksPrem
             ' The relation is added only once per DataSet. Adding "EmpWagesRel" again on a later
             ' refill would throw a duplicate-name error.
             If LordeTraDataSet.Relations.Count = 0 Then
-                Dim relChecks As DataRelation = LordeTraDataSet.Relations.Add("EmpWagesRel", _
+                LordeTraDataSet.Relations.Add("EmpWagesRel", _
                                                                              tblEmployees.Columns("RecID"), _
                                                                              tblWages.Columns("EmpID"))
             End If

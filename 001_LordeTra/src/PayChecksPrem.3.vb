@@ -8,12 +8,12 @@ Imports LordeTra.Module1
 Partial Public Class PayChecksPrem
     Inherits System.Windows.Forms.Form
 
-    Dim iCurPayPRollYear As Integer
+    Dim PayPeriodMonth As Integer
 
     Private Sub CalculateMonthlyTotals(ByVal WageDrv As DataRowView)
         ' Holds the month number (1 to 12) of the pay period end date, which MonthName turns into
         ' the row label used as the lookup key.
-        iCurPayPRollYear = WageDrv("PayPeriodEnding").month
+        PayPeriodMonth = WageDrv("PayPeriodEnding").month
         Dim i As Integer = 0
         Dim MonthFound As Boolean
         Dim dtTotalsRow As ListViewItem
@@ -21,7 +21,7 @@ Partial Public Class PayChecksPrem
         ' Rows are matched by month name only, so checks from the same month in different years
         ' add into one row.
         For i = 0 To lstViewMonths.Items.Count - 1
-            If lstViewMonths.Items.Item(i).Text = MonthName(iCurPayPRollYear) Then
+            If lstViewMonths.Items.Item(i).Text = MonthName(PayPeriodMonth) Then
                 MonthFound = True
                 dtTotalsRow = lstViewMonths.Items.Item(i)
                 Exit For
@@ -51,7 +51,7 @@ Partial Public Class PayChecksPrem
         Else
             'Create a new Item and add it
             dtTotalsRow = New ListViewItem
-            dtTotalsRow.Text = MonthName(iCurPayPRollYear)
+            dtTotalsRow.Text = MonthName(PayPeriodMonth)
 
             dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(WageDrv("Gross"))))
             dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(WageDrv("Fed"))))
@@ -84,18 +84,18 @@ Partial Public Class PayChecksPrem
         Dim i, j As Integer
         Dim MonthFound As Boolean
         Dim dtTotalsRow As ListViewItem
-        Dim curcol As DataGridViewCellCollection
+        Dim RowCells As DataGridViewCellCollection
 
         For i = 0 To WagesDataGridView.RowCount - 1
 
-            curcol = WagesDataGridView.Rows(i).Cells
+            RowCells = WagesDataGridView.Rows(i).Cells
 
             ' Reset for every grid row, because dtTotalsRow would otherwise still point at the
             ' previous row's month.
             MonthFound = False
 
             For j = 0 To lsvCurEmpMonths.Items.Count - 1
-                If lsvCurEmpMonths.Items.Item(j).Text = MonthName(CDate(curcol("PayPeriodEnding").Value).Month) Then
+                If lsvCurEmpMonths.Items.Item(j).Text = MonthName(CDate(RowCells("PayPeriodEnding").Value).Month) Then
                     MonthFound = True
                     dtTotalsRow = lsvCurEmpMonths.Items.Item(j)
                     Exit For
@@ -104,32 +104,32 @@ Partial Public Class PayChecksPrem
 
             If MonthFound = True Then
                 'Add To the Existing Month Created
-                dtTotalsRow.SubItems.Item(1).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(1).Text) + curcol("Gross").Value)
-                dtTotalsRow.SubItems.Item(2).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(2).Text) + curcol("Fed").Value)
-                dtTotalsRow.SubItems.Item(3).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(3).Text) + curcol("SS").Value)
-                dtTotalsRow.SubItems.Item(4).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(4).Text) + curcol("Medicare").Value)
-                dtTotalsRow.SubItems.Item(5).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(5).Text) + curcol("StateTax").Value)
-                dtTotalsRow.SubItems.Item(6).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(6).Text) + curcol("AEIC").Value)
-                dtTotalsRow.SubItems.Item(7).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(7).Text) + curcol("Net").Value)
+                dtTotalsRow.SubItems.Item(1).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(1).Text) + RowCells("Gross").Value)
+                dtTotalsRow.SubItems.Item(2).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(2).Text) + RowCells("Fed").Value)
+                dtTotalsRow.SubItems.Item(3).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(3).Text) + RowCells("SS").Value)
+                dtTotalsRow.SubItems.Item(4).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(4).Text) + RowCells("Medicare").Value)
+                dtTotalsRow.SubItems.Item(5).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(5).Text) + RowCells("StateTax").Value)
+                dtTotalsRow.SubItems.Item(6).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(6).Text) + RowCells("AEIC").Value)
+                dtTotalsRow.SubItems.Item(7).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(7).Text) + RowCells("Net").Value)
                 ' Recomputed from the running gross total rather than added per check. This list
                 ' has no subitem 11.
-                dtTotalsRow.SubItems.Item(8).Text = FormatCurrency(CDbl(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.SS941Multiplier))
-                dtTotalsRow.SubItems.Item(9).Text = FormatCurrency(CDbl(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.Med941Multiplier))
+                dtTotalsRow.SubItems.Item(8).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.SS941Multiplier)
+                dtTotalsRow.SubItems.Item(9).Text = FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.Med941Multiplier)
                 dtTotalsRow.SubItems.Item(10).Text = FormatCurrency(Calculate941(CDbl(dtTotalsRow.SubItems.Item(1).Text)))
             Else
                 'Create a new Item and add it
                 dtTotalsRow = New ListViewItem
-                dtTotalsRow.Text = MonthName(CDate(curcol("PayPeriodEnding").Value).Month)
+                dtTotalsRow.Text = MonthName(CDate(RowCells("PayPeriodEnding").Value).Month)
 
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("Gross").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("Fed").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("SS").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("Medicare").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("StateTax").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("AEIC").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(curcol("Net").Value)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.SS941Multiplier)))
-                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.Med941Multiplier)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("Gross").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("Fed").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("SS").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("Medicare").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("StateTax").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("AEIC").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(RowCells("Net").Value)))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.SS941Multiplier))
+                dtTotalsRow.SubItems.Add(FormatCurrency(CDbl(dtTotalsRow.SubItems.Item(1).Text) * My.Settings.Med941Multiplier))
                 dtTotalsRow.SubItems.Add(FormatCurrency(Calculate941(CDbl(dtTotalsRow.SubItems.Item(1).Text))))
 
                 lsvCurEmpMonths.Items.Add(dtTotalsRow)
@@ -146,9 +146,7 @@ Partial Public Class PayChecksPrem
     ''' </summary>
     Private Function Calculate941(ByVal Taxable As Double) As Double
         Try
-            Dim total941 As Double = CDbl(Taxable * My.Settings.SS941Multiplier) + _
-                    CDbl(Taxable * My.Settings.Med941Multiplier)
-            Calculate941 = total941
+            Calculate941 = Taxable * My.Settings.SS941Multiplier + Taxable * My.Settings.Med941Multiplier
         Catch ex As Exception
             ReportError("PayChecksPrem Calculate941  line: " & Erl() & " ", ex)
         End Try

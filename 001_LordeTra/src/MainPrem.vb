@@ -297,7 +297,6 @@ Friend Class MainPrem
                     ' existed.
                     If strNewEmpName <> strOldEmpName Then
                         'move any stored emp files
-                        strOldEmpName = Me.EmployeesBindingSource.Current.Item("FormattedName")
                         dirEmp = New DirectoryInfo(strOldPath)
                         arrEmpFiles = Nothing
                         If dirEmp.Exists Then arrEmpFiles = dirEmp.GetFiles()
@@ -559,7 +558,6 @@ Friend Class MainPrem
         Dim EventRow As DataRowView
         Dim EventTable As DataTable
         Dim EventView As DataView
-        Dim AllForeignKey As DataRelation
 
         Try
             ShowFilterHeaders()
@@ -577,7 +575,7 @@ Friend Class MainPrem
             EventTable = Me.LordeTraDataSet.Tables("Events")
 
             If IsNothing(Me.LordeTraDataSet.Relations("EmpEventsRel")) Then
-                AllForeignKey = Me.LordeTraDataSet.Relations.Add("EmpEventsRel", EmpTable.Columns("RecID"), EventTable.Columns("EmpID"))
+                Me.LordeTraDataSet.Relations.Add("EmpEventsRel", EmpTable.Columns("RecID"), EventTable.Columns("EmpID"))
             End If
 
             EmpView = New DataView(EmpTable, "", "FormattedName", System.Data.DataViewRowState.CurrentRows)
@@ -637,7 +635,6 @@ Friend Class MainPrem
         Dim EventRow As DataRowView
         Dim EventTable As DataTable
         Dim EventView As DataView
-        Dim AllForeignKey As DataRelation
 
         Try
             ' Auto-delete runs at most once per day. CDate(Now.ToShortDateString) is today at
@@ -654,7 +651,7 @@ Friend Class MainPrem
             EventTable = Me.LordeTraDataSet.Tables("Events")
 
             If IsNothing(Me.LordeTraDataSet.Relations("EmpEventsRel")) Then
-                AllForeignKey = Me.LordeTraDataSet.Relations.Add("EmpEventsRel", EmpTable.Columns("RecID"), EventTable.Columns("EmpID"))
+                Me.LordeTraDataSet.Relations.Add("EmpEventsRel", EmpTable.Columns("RecID"), EventTable.Columns("EmpID"))
             End If
 
             EmpView = New DataView(EmpTable, "", "FormattedName", System.Data.DataViewRowState.CurrentRows)

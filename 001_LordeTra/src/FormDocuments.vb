@@ -86,13 +86,13 @@ Public Class FormDocuments
 
     Private Function AddDocument() As String
         If DocTreeView.SelectedNode.ForeColor.ToArgb = Color.CornflowerBlue.ToArgb() Then   'internal document 
-            Dim msgBox As New FormNotes("", True, EmpName)
-            With msgBox
+            Dim NoteForm As New FormNotes("", True, EmpName)
+            With NoteForm
                 .Text = "New Document"
                 .Owner = Me
                 .ShowDialog()
                 If .DialogResult = DialogResult.OK Then
-                    AddDocument = msgBox.NewCreatedFileName
+                    AddDocument = NoteForm.NewCreatedFileName
                 Else
                     AddDocument = ""
                 End If
@@ -102,9 +102,9 @@ Public Class FormDocuments
     Private Sub OpenDocument()
 
         If DocTreeView.SelectedNode.ForeColor.ToArgb = Color.CornflowerBlue.ToArgb() Then   'internal document 
-            Dim msgBox As FormNotes
-            msgBox = New FormNotes(DocTreeView.SelectedNode.Text, True, EmpName)
-            With msgBox
+            Dim NoteForm As FormNotes
+            NoteForm = New FormNotes(DocTreeView.SelectedNode.Text, True, EmpName)
+            With NoteForm
                 .Text = DocTreeView.SelectedNode.Text
                 .Owner = Me
                 .ShowDialog()
@@ -126,7 +126,7 @@ Public Class FormDocuments
                 Exit Sub
             End If
             ' Deleting an internal note removes its .rtf file as well as the node.
-            Dim sourcefile As New System.IO.FileInfo(Application.CommonAppDataPath & "/" & EmpName & "/" & DocTreeView.SelectedNode.Text & ".rtf" & "")
+            Dim sourcefile As New System.IO.FileInfo(Application.CommonAppDataPath & "/" & EmpName & "/" & DocTreeView.SelectedNode.Text & ".rtf")
             sourcefile.Delete()
         Else        'external document
             If MessageBox.Show("Please note that when you delete an External document" & vbCrLf & _
@@ -145,11 +145,11 @@ Public Class FormDocuments
 
     Private Sub ViewDocument()
         If DocTreeView.SelectedNode.ForeColor.ToArgb = Color.CornflowerBlue.ToArgb() Then   'internal document 
-            Dim msgBox As FormNotes
+            Dim NoteForm As FormNotes
             ' The only difference from OpenDocument is that False is passed here where True is
             ' passed there.
-            msgBox = New FormNotes(DocTreeView.SelectedNode.Text, False, EmpName)
-            With msgBox
+            NoteForm = New FormNotes(DocTreeView.SelectedNode.Text, False, EmpName)
+            With NoteForm
                 .Text = DocTreeView.SelectedNode.Text
                 .Owner = Me
                 .ShowDialog()
@@ -165,7 +165,6 @@ Public Class FormDocuments
     ''' folder is created first so the save has a place to go.
     ''' </summary>
     Private Sub SaveEmpDocTree(ByVal DefaultTreeView As Boolean)
-        Dim dta As New TreeViewDataAccess
         Dim dirName As String
         dirName = Application.CommonAppDataPath & "/" & EmpName
         If Not IO.Directory.Exists(dirName) Then
@@ -188,7 +187,6 @@ Public Class FormDocuments
     End Sub
 
     Private Sub LoadEmpDocTree(ByVal DefaultTreeView As Boolean)
-        Dim dta As New TreeViewDataAccess
         Dim dirName As String
         dirName = Application.CommonAppDataPath & "/" & EmpName
         If Not IO.Directory.Exists(dirName) Then
@@ -282,7 +280,7 @@ Public Class FormDocuments
         'Find the TreeNode that the mouse is currently over so that we can
         'use it as the drop target.
 
-        Dim p As System.Drawing.Point = CType(sender, TreeView).PointToClient(New System.Drawing.Point(e.X, e.Y))
+        Dim p As System.Drawing.Point = tvw.PointToClient(New System.Drawing.Point(e.X, e.Y))
         Dim node As TreeNode = tvw.GetNodeAt(p)
         If IsNothing(node) Then Exit Sub
 
@@ -443,11 +441,11 @@ Public Class FormDocuments
             ModifyaDocumentMenu.Visible = False
         End If
 
-        Dim tagName As String = DocTreeView.SelectedNode.Text
-        ModifyaDocumentMenu.Text = "Modify " & tagName
-        ViewaDocumentMenu.Text = "Open " & tagName
-        DeleteaDocumentMenu.Text = "Delete " & tagName
-        RenameaDocumentMenu.Text = "Rename " & tagName
+        Dim DocName As String = DocTreeView.SelectedNode.Text
+        ModifyaDocumentMenu.Text = "Modify " & DocName
+        ViewaDocumentMenu.Text = "Open " & DocName
+        DeleteaDocumentMenu.Text = "Delete " & DocName
+        RenameaDocumentMenu.Text = "Rename " & DocName
     End Sub
 
     Private Sub ContextMenuFolders_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuFolders.Opening
@@ -481,11 +479,11 @@ Public Class FormDocuments
             ModifyThisDocumentMenu.Visible = False
         End If
         
-        Dim tagName As String = DocTreeView.SelectedNode.Text
-        ModifyThisDocumentMenu.Text = "Modify " & tagName
-        ViewThisDocumentMenu.Text = "Open " & tagName
-        DeleteThisDocumentMenu.Text = "Delete " & tagName
-        RenameThisDocumentMenu.Text = "Rename " & tagName
+        Dim DocName As String = DocTreeView.SelectedNode.Text
+        ModifyThisDocumentMenu.Text = "Modify " & DocName
+        ViewThisDocumentMenu.Text = "Open " & DocName
+        DeleteThisDocumentMenu.Text = "Delete " & DocName
+        RenameThisDocumentMenu.Text = "Rename " & DocName
     End Sub
 
     Private Sub DeleteaFolderMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteaFolderMenu.Click, _

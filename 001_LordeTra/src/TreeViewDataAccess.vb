@@ -97,7 +97,6 @@ Public Class TreeViewDataAccess
         Finally
             fs.Close()
         End Try
-        fs = Nothing
     End Sub
 
     Public Shared Sub LoadTreeViewData(ByVal treeView As TreeView, ByVal path As String)

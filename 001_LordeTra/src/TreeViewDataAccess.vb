@@ -113,8 +113,6 @@ Public Class TreeViewDataAccess
             data.PopulateTree(treeView)
 
             xmlReader.Close()
-            fs.Close()
-            fs = Nothing
         Catch ex As Exception
             ReportError("TreeViewDataAccess LoadTreeViewData line: " & Erl & " ", ex)
         Finally

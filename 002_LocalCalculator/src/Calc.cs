@@ -234,19 +234,19 @@ namespace LocalCalculator
                 switch (this.Emp.PayPeriod)
                 {
                     case "Daily":
-                        period = (int)Factor.Daily;
+                        period = System.Convert.ToInt32(Factor.Daily);
                         break;
                     case "Weekly":
-                        period = (int)Factor.Weekly;
+                        period = System.Convert.ToInt32(Factor.Weekly);
                         break;
                     case "Biweekly":
-                        period = (int)Factor.BiWeekly;
+                        period = System.Convert.ToInt32(Factor.BiWeekly);
                         break;
                     case "Semimonthly":
-                        period = (int)Factor.SemiMonthly;
+                        period = System.Convert.ToInt32(Factor.SemiMonthly);
                         break;
                     case "Monthly":
-                        period = (int)Factor.Monthly;
+                        period = System.Convert.ToInt32(Factor.Monthly);
                         break;
                 }
                 grossamt = this.Emp.grossamt;

@@ -80,6 +80,17 @@ Public Class PayChecksPremTests
         Return MainWindow.MdiChildren.OfType(Of PayChecksPrem).Single()
     End Function
 
+    ''' <summary>
+    ''' Picks Year in the next years dialog and presses OK.
+    ''' </summary>
+    Private Sub AnswerYear(ByVal Year As Integer)
+        WhenShown(Function(f) TypeOf f Is DialogYears, Sub(f)
+                                                          Dim Years = CType(f, DialogYears)
+                                                          Years.ListBoxYears.SelectedIndex = Years.ListBoxYears.FindStringExact(CStr(Year))
+                                                          Years.OK_Button.PerformClick()
+                                                      End Sub)
+    End Sub
+
     Private Function Amount(ByVal Screen As PayChecksPrem, ByVal Column As String) As Decimal
         Return CDec(Screen.WagesBindingSource.Current(Column))
     End Function
@@ -316,11 +327,7 @@ Public Class PayChecksPremTests
             Assert.Equal(1, Screen.WagesBindingSource.Count)
 
             ' Last year's 2nd quarter: 6700 before it and 500 in it, so 200 is over the 7000 SUTA cap.
-            WhenShown(Function(f) TypeOf f Is DialogYears, Sub(f)
-                                                              Dim Years = CType(f, DialogYears)
-                                                              Years.ListBoxYears.SelectedIndex = Years.ListBoxYears.FindStringExact(CStr(Today.Year - 1))
-                                                              Years.OK_Button.PerformClick()
-                                                          End Sub)
+            AnswerYear(Today.Year - 1)
             Screen.btnYear.PerformClick()
             WhenShown(Function(f) TypeOf f Is DialogDuration, Sub(f)
                                                                  CType(f, DialogDuration).rdio2ndQTR.Checked = True
@@ -330,13 +337,7 @@ Public Class PayChecksPremTests
             Assert.Equal(FormatCurrency(200), Screen.lblInExcessOfSutaCap.Text)
             Assert.Equal(FormatCurrency(300), Screen.lblTaxableWages.Text)
 
-            WhenShown(Function(f) TypeOf f Is DialogYears, Sub(f)
-                                                              Dim Years = CType(f, DialogYears)
-                                                              For i = 0 To Years.ListBoxYears.Items.Count - 1
-                                                                  If Years.ListBoxYears.GetItemText(Years.ListBoxYears.Items(i)) = CStr(Today.Year - 1) Then Years.ListBoxYears.SelectedIndex = i
-                                                              Next
-                                                              Years.OK_Button.PerformClick()
-                                                          End Sub)
+            AnswerYear(Today.Year - 1)
             WhenShown(Function(f) f.Text = "Please Confirm", Sub(f) f.DialogResult = DialogResult.Yes)
             Screen.btnPurge.PerformClick()
             Pump()

@@ -153,7 +153,7 @@ namespace LocalCalculator
                     this.Emp.SSMedTaxable;
 
                 // Taken from the final FedTaxable, so it must stay after the federal step.
-                this.Emp.TaxableAmt = this.Emp.FedTaxable + Emp.TipsEarned - TotalAllowances;
+                this.Emp.TaxableAmt = this.Emp.FedTaxable;
                 return this.Emp;
             }
             catch (Exception er)
@@ -356,8 +356,8 @@ namespace LocalCalculator
             {
                 gross = this.Emp.grossamt;
                 drv = this.getRow(this.ds.Tables["NCAllowanceMax"], "");
-                // impaydiv is still 0 at this point, so gretamount is always 0 when compared
-                // against the caps below.
+                // The caps below are yearly, so the check's gross is annualized by the pay periods.
+                impaydiv = System.Convert.ToInt32(Enum.Parse(typeof(Factor), this.Emp.PayPeriod, true));
                 gretamount = gross * impaydiv;
                 // Substring(0, 6) throws when FilingStatus is shorter than six characters. Any
                 // status other than Single or Married leaves allowanceColumn empty, and the lookup on that

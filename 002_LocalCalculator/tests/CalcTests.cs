@@ -66,6 +66,8 @@ public class CalcTests
         Assert.Equal(650, emp.SSMedTaxable, 2);
         Assert.Equal(40.30, emp.SSTax, 2);
         Assert.Equal(9.425, emp.MedicareTax, 3);
+        // 650 less one allowance (67.31), with the tips and the allowance counted once
+        Assert.Equal(582.69, emp.TaxableAmt, 2);
         // Crossing the cap: 101800 + 550 is 350 over, so SS on 200 = 12.40
         var crossing = Weekly(500, 101800);
         crossing.TipsEarned = 50;
@@ -89,6 +91,17 @@ public class CalcTests
         var emp = Weekly(500);
         emp.TaxState = "VA";
         Assert.Equal(19.46, new Calc(Tables("Weekly", "Single"), emp, 0, 0).CalcStateTax(), 2);
+        Assert.Null(emp.Msg);
+    }
+
+    [Fact]
+    public void NorthCarolinaPicksTheAllowanceByYearlyPay()
+    {
+        // 1200 a week is 62400 a year, over the single cap of 60000, so one exemption is 38.46:
+        // 1161.54 * 7% - 6.49 = 74.82, rounded 75
+        var emp = Weekly(1200);
+        emp.TaxState = "NC";
+        Assert.Equal(75, new Calc(Tables("Weekly", "Single"), emp, 0, 0).CalcStateTax(), 2);
         Assert.Null(emp.Msg);
     }
 }

@@ -83,25 +83,24 @@ public class CalcTests
         Assert.Equal(0, Check(Weekly(700, aeic: true)).AEICAmt, 2);
     }
 
-    [Fact]
-    public void VirginiaAnnualizesAndDividesBack()
+    // A weekly single employee with one exemption in the given state, and that state's tax.
+    static double StateTax(string state, double gross)
     {
-        // 500 * 52 - (3000 + 930 for one exemption) = 22070; over 17000: 720 + 5070 * 5.75%
-        // = 1011.525, rounded 1012, over 52 = 19.46
-        var emp = Weekly(500);
-        emp.TaxState = "VA";
-        Assert.Equal(19.46, new Calc(Tables("Weekly", "Single"), emp, 0, 0).CalcStateTax(), 2);
+        var emp = Weekly(gross);
+        emp.TaxState = state;
+        double tax = new Calc(Tables("Weekly", "Single"), emp, 0, 0).CalcStateTax();
         Assert.Null(emp.Msg);
+        return tax;
     }
 
     [Fact]
-    public void NorthCarolinaPicksTheAllowanceByYearlyPay()
+    public void StateTaxIsFiguredOnYearlyPay()
     {
-        // 1200 a week is 62400 a year, over the single cap of 60000, so one exemption is 38.46:
-        // 1161.54 * 7% - 6.49 = 74.82, rounded 75
-        var emp = Weekly(1200);
-        emp.TaxState = "NC";
-        Assert.Equal(75, new Calc(Tables("Weekly", "Single"), emp, 0, 0).CalcStateTax(), 2);
-        Assert.Null(emp.Msg);
+        // Virginia: 500 * 52 - (3000 + 930 for one exemption) = 22070; over 17000: 720 + 5070 *
+        // 5.75% = 1011.525, rounded 1012, over 52 = 19.46
+        Assert.Equal(19.46, StateTax("VA", 500), 2);
+        // North Carolina: 1200 a week is 62400 a year, over the single cap of 60000, so one
+        // exemption is 38.46: 1161.54 * 7% - 6.49 = 74.82, rounded 75
+        Assert.Equal(75, StateTax("NC", 1200), 2);
     }
 }
